@@ -1,0 +1,63 @@
+Partial Class frmDreiecke
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lbl17 As System.Windows.Forms.Label
+    Friend WithEvents txtWHB As System.Windows.Forms.TextBox
+    Friend WithEvents lbl16 As System.Windows.Forms.Label
+    Friend WithEvents txtWHA As System.Windows.Forms.TextBox
+    Friend WithEvents lbl15 As System.Windows.Forms.Label
+    Friend WithEvents txtRI As System.Windows.Forms.TextBox
+    Friend WithEvents lbl14 As System.Windows.Forms.Label
+    Friend WithEvents txtRU As System.Windows.Forms.TextBox
+    Friend WithEvents lbl13 As System.Windows.Forms.Label
+    Friend WithEvents txtFA As System.Windows.Forms.TextBox
+    Friend WithEvents lbl12 As System.Windows.Forms.Label
+    Friend WithEvents txtUU As System.Windows.Forms.TextBox
+    Friend WithEvents lbl11 As System.Windows.Forms.Label
+    Friend WithEvents txtHC As System.Windows.Forms.TextBox
+    Friend WithEvents lbl10 As System.Windows.Forms.Label
+    Friend WithEvents txtHB As System.Windows.Forms.TextBox
+    Friend WithEvents lbl9 As System.Windows.Forms.Label
+    Friend WithEvents txtHA As System.Windows.Forms.TextBox
+    Friend WithEvents lbl8 As System.Windows.Forms.Label
+    Friend WithEvents txtWC As System.Windows.Forms.TextBox
+    Friend WithEvents cbWC As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl7 As System.Windows.Forms.Label
+    Friend WithEvents txtWB As System.Windows.Forms.TextBox
+    Friend WithEvents cbWB As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl6 As System.Windows.Forms.Label
+    Friend WithEvents txtWA As System.Windows.Forms.TextBox
+    Friend WithEvents cbWA As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl5 As System.Windows.Forms.Label
+    Friend WithEvents lbl8a As System.Windows.Forms.Label
+    Friend WithEvents txtSC As System.Windows.Forms.TextBox
+    Friend WithEvents cbSC As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl4 As System.Windows.Forms.Label
+    Friend WithEvents txtSB As System.Windows.Forms.TextBox
+    Friend WithEvents lbl3 As System.Windows.Forms.Label
+    Friend WithEvents cbSA As System.Windows.Forms.CheckBox
+    Friend WithEvents lblZaehler As System.Windows.Forms.Label
+    Friend WithEvents txtSA As System.Windows.Forms.TextBox
+    Friend WithEvents cbSB As System.Windows.Forms.CheckBox
+    Friend WithEvents Timer As System.Windows.Forms.Timer
+    Friend WithEvents lbl2 As System.Windows.Forms.Label
+    Friend WithEvents lbl1 As System.Windows.Forms.Label
+    Friend WithEvents lblBG As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl7a As System.Windows.Forms.Label
+    Friend WithEvents lbl6a As System.Windows.Forms.Label
+    Friend WithEvents lbl5a As System.Windows.Forms.Label
+    Friend WithEvents lblSHC As System.Windows.Forms.Label
+    Friend WithEvents lblSHB As System.Windows.Forms.Label
+    Friend WithEvents lblSHA As System.Windows.Forms.Label
+    Friend WithEvents lblWHC As System.Windows.Forms.Label
+    Friend WithEvents lblWHB As System.Windows.Forms.Label
+    Friend WithEvents lblWHA As System.Windows.Forms.Label
+    Friend WithEvents lblRI As System.Windows.Forms.Label
+    Friend WithEvents lblRU As System.Windows.Forms.Label
+    Friend WithEvents lblFA As System.Windows.Forms.Label
+    Friend WithEvents lblUU As System.Windows.Forms.Label
+    Friend WithEvents lblHC As System.Windows.Forms.Label
+    Friend WithEvents lblHB As System.Windows.Forms.Label
+    Friend WithEvents lblHA As System.Windows.Forms.Label
+
+End Class

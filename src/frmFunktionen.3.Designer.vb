@@ -1,0 +1,54 @@
+Partial Class frmFunktionen
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents bt66 As System.Windows.Forms.Button
+    Friend WithEvents bt55 As System.Windows.Forms.Button
+    Friend WithEvents bt44 As System.Windows.Forms.Button
+    Friend WithEvents bt33 As System.Windows.Forms.Button
+    Friend WithEvents bt22 As System.Windows.Forms.Button
+    Friend WithEvents bt11 As System.Windows.Forms.Button
+    Friend WithEvents btKomKom As System.Windows.Forms.Button
+    Friend WithEvents bt00 As System.Windows.Forms.Button
+    Friend WithEvents btPM As System.Windows.Forms.Button
+    Friend WithEvents btCB As System.Windows.Forms.Button
+    Friend WithEvents btPI As System.Windows.Forms.Button
+    Friend WithEvents btE As System.Windows.Forms.Button
+    Friend WithEvents btFKTStore As System.Windows.Forms.Button
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents btINT As System.Windows.Forms.Button
+    Friend WithEvents btFIX As System.Windows.Forms.Button
+    Friend WithEvents btBS As System.Windows.Forms.Button
+    Friend WithEvents btATN As System.Windows.Forms.Button
+    Friend WithEvents btSGN As System.Windows.Forms.Button
+    Friend WithEvents btSIN As System.Windows.Forms.Button
+    Friend WithEvents btCOS As System.Windows.Forms.Button
+    Friend WithEvents btTAN As System.Windows.Forms.Button
+    Friend WithEvents btABS As System.Windows.Forms.Button
+    Friend WithEvents btKZ As System.Windows.Forms.Button
+    Friend WithEvents btKA As System.Windows.Forms.Button
+    Friend WithEvents btSQR As System.Windows.Forms.Button
+    Friend WithEvents btMal As System.Windows.Forms.Button
+    Friend WithEvents btPlus As System.Windows.Forms.Button
+    Friend WithEvents btLOG As System.Windows.Forms.Button
+    Friend WithEvents btDurch As System.Windows.Forms.Button
+    Friend WithEvents btMinus As System.Windows.Forms.Button
+    Friend WithEvents btEXP As System.Windows.Forms.Button
+    Friend WithEvents btHoch As System.Windows.Forms.Button
+    Friend WithEvents btVarX As System.Windows.Forms.Button
+    Friend WithEvents bt9 As System.Windows.Forms.Button
+    Friend WithEvents bt8 As System.Windows.Forms.Button
+    Friend WithEvents bt7 As System.Windows.Forms.Button
+    Friend WithEvents bt6 As System.Windows.Forms.Button
+    Friend WithEvents bt5 As System.Windows.Forms.Button
+    Friend WithEvents bt4 As System.Windows.Forms.Button
+    Friend WithEvents bt3 As System.Windows.Forms.Button
+    Friend WithEvents btHilfe As System.Windows.Forms.Button
+    Friend WithEvents txtFKT6 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF6 As System.Windows.Forms.Label
+    Friend WithEvents txtFKT5 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF5 As System.Windows.Forms.Label
+    Friend WithEvents txtFKT4 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF4 As System.Windows.Forms.Label
+    Friend WithEvents txtFKT3 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF3 As System.Windows.Forms.Label
+End Class

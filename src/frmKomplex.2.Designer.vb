@@ -1,0 +1,60 @@
+Partial Class frmKomplex
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents cbEinhRL As System.Windows.Forms.ComboBox
+    Friend WithEvents lblRXL As System.Windows.Forms.Label
+    Friend WithEvents txtRXL As System.Windows.Forms.TextBox
+    Friend WithEvents cbEinhRC As System.Windows.Forms.ComboBox
+    Friend WithEvents lblRXC As System.Windows.Forms.Label
+    Friend WithEvents txtRXC As System.Windows.Forms.TextBox
+    Friend WithEvents cbEinhRR As System.Windows.Forms.ComboBox
+    Friend WithEvents lblRXR As System.Windows.Forms.Label
+    Friend WithEvents txtRXR As System.Windows.Forms.TextBox
+    Friend WithEvents btC As System.Windows.Forms.Button
+    Friend WithEvents cbEinhL As System.Windows.Forms.ComboBox
+    Friend WithEvents lblXL As System.Windows.Forms.Label
+    Friend WithEvents txtL As System.Windows.Forms.TextBox
+    Friend WithEvents cbEinhC As System.Windows.Forms.ComboBox
+    Friend WithEvents lblXC As System.Windows.Forms.Label
+    Friend WithEvents txtC As System.Windows.Forms.TextBox
+    Friend WithEvents cbEinhR As System.Windows.Forms.ComboBox
+    Friend WithEvents lblXR As System.Windows.Forms.Label
+    Friend WithEvents txtR As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents cbEinhF As System.Windows.Forms.ComboBox
+    Friend WithEvents lblKF As System.Windows.Forms.Label
+    Friend WithEvents txtF As System.Windows.Forms.TextBox
+    Friend WithEvents btMinus As System.Windows.Forms.Button
+    Friend WithEvents btMal As System.Windows.Forms.Button
+    Friend WithEvents btDurch As System.Windows.Forms.Button
+    Friend WithEvents btPlus As System.Windows.Forms.Button
+    Friend WithEvents btH3 As System.Windows.Forms.Button
+    Friend WithEvents btHn As System.Windows.Forms.Button
+    Friend WithEvents bt1DurchX As System.Windows.Forms.Button
+    Friend WithEvents btH2 As System.Windows.Forms.Button
+    Friend WithEvents btKonKom As System.Windows.Forms.Button
+    Friend WithEvents btPM As System.Windows.Forms.Button
+    Friend WithEvents btAbsBetrag As System.Windows.Forms.Button
+    Friend WithEvents btMemMinus8 As System.Windows.Forms.Button
+    Friend WithEvents btMemR8 As System.Windows.Forms.Button
+    Friend WithEvents btMemX8 As System.Windows.Forms.Button
+    Friend WithEvents btMemC8 As System.Windows.Forms.Button
+    Friend WithEvents btMemPlus8 As System.Windows.Forms.Button
+    Friend WithEvents btMemMinus7 As System.Windows.Forms.Button
+    Friend WithEvents btMemR7 As System.Windows.Forms.Button
+    Friend WithEvents btMemX7 As System.Windows.Forms.Button
+    Friend WithEvents btMemC7 As System.Windows.Forms.Button
+    Friend WithEvents btMemPlus7 As System.Windows.Forms.Button
+    Friend WithEvents txtMem8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtMem7 As System.Windows.Forms.TextBox
+    Friend WithEvents btHilfe As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmKurvendiskussion
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents btCFkt As System.Windows.Forms.Button
+    Friend WithEvents lblErgebnis As System.Windows.Forms.TextBox
+    Friend WithEvents txtF As System.Windows.Forms.TextBox
+    Friend WithEvents txtX As System.Windows.Forms.TextBox
+    Friend WithEvents btCX As System.Windows.Forms.Button
+    Friend WithEvents btHilfe As System.Windows.Forms.Button
+    Friend WithEvents txtHilfsgleichung As System.Windows.Forms.TextBox
+    Friend WithEvents lblF5 As System.Windows.Forms.Label
+    Friend WithEvents txtFKT4 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF4 As System.Windows.Forms.Label
+    Friend WithEvents txtFKT3 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF3 As System.Windows.Forms.Label
+    Friend WithEvents txtFKT2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF2 As System.Windows.Forms.Label
+    Friend WithEvents txtFKT1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF1 As System.Windows.Forms.Label
+    Friend WithEvents txtYA As System.Windows.Forms.ComboBox
+    Friend WithEvents txtXA As System.Windows.Forms.ComboBox
+    Friend WithEvents btHilfslinien As System.Windows.Forms.Button
+    Friend WithEvents txtIY2 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtIY1 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtIX2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lblFHA As System.Windows.Forms.Label
+    Friend WithEvents txtIX1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lblHGF As System.Windows.Forms.Label
+    Friend WithEvents cbAHC As System.Windows.Forms.Button
+    Friend WithEvents cbBackC As System.Windows.Forms.Button
+    Friend WithEvents txtStrich As System.Windows.Forms.ComboBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents txtIntervall As System.Windows.Forms.ComboBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents btVarB As System.Windows.Forms.Button
+    Friend WithEvents btVarA As System.Windows.Forms.Button
+    Friend WithEvents btVarD As System.Windows.Forms.Button
+    Friend WithEvents btVarC As System.Windows.Forms.Button
+    Friend WithEvents btVarG As System.Windows.Forms.Button
+    Friend WithEvents btVarF As System.Windows.Forms.Button
+    Friend WithEvents btStartKD As System.Windows.Forms.Button
+    Friend WithEvents btC As System.Windows.Forms.Button
+    Friend WithEvents rbX As System.Windows.Forms.RadioButton
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents btPI As System.Windows.Forms.Button
+    Friend WithEvents btE As System.Windows.Forms.Button
+    Friend WithEvents btINT As System.Windows.Forms.Button
+    Friend WithEvents btFIX As System.Windows.Forms.Button
+    Friend WithEvents btBS As System.Windows.Forms.Button
+    Friend WithEvents btATN As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmLinGS3x3
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmLinGS6x6
+    Inherits System.Windows.Forms.Form
+
+End Class

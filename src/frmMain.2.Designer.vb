@@ -1,0 +1,57 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btMI2KM As System.Windows.Forms.Button
+    Friend WithEvents btMS2KMH As System.Windows.Forms.Button
+    Friend WithEvents btL2Gal As System.Windows.Forms.Button
+    Friend WithEvents btGal2L As System.Windows.Forms.Button
+    Friend WithEvents btC2F As System.Windows.Forms.Button
+    Friend WithEvents btF2C As System.Windows.Forms.Button
+    Friend WithEvents btM2Yard As System.Windows.Forms.Button
+    Friend WithEvents btYard2M As System.Windows.Forms.Button
+    Friend WithEvents btCM2Inch As System.Windows.Forms.Button
+    Friend WithEvents btInch2CM As System.Windows.Forms.Button
+    Friend WithEvents txtSTOGes As System.Windows.Forms.TextBox
+    Friend WithEvents btM2Feet As System.Windows.Forms.Button
+    Friend WithEvents btFeet2M As System.Windows.Forms.Button
+    Friend WithEvents btGMS2Deg As System.Windows.Forms.Button
+    Friend WithEvents btDeg2GMS As System.Windows.Forms.Button
+    Friend WithEvents btM3X As System.Windows.Forms.Button
+    Friend WithEvents btM3C As System.Windows.Forms.Button
+    Friend WithEvents btM3R As System.Windows.Forms.Button
+    Friend WithEvents btM3M As System.Windows.Forms.Button
+    Friend WithEvents btM3P As System.Windows.Forms.Button
+    Friend WithEvents btM2X As System.Windows.Forms.Button
+    Friend WithEvents btM2C As System.Windows.Forms.Button
+    Friend WithEvents btM2R As System.Windows.Forms.Button
+    Friend WithEvents btM2M As System.Windows.Forms.Button
+    Friend WithEvents btM2P As System.Windows.Forms.Button
+    Friend WithEvents btM1X As System.Windows.Forms.Button
+    Friend WithEvents btM1C As System.Windows.Forms.Button
+    Friend WithEvents btM1R As System.Windows.Forms.Button
+    Friend WithEvents btM1M As System.Windows.Forms.Button
+    Friend WithEvents txtM3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtM2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtM1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtInput As System.Windows.Forms.TextBox
+    Friend WithEvents btM1P As System.Windows.Forms.Button
+    Friend WithEvents DateiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtrasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PeriodensystemDerChemischenElementeLangperiodensystemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HilfeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btKg2Lb As System.Windows.Forms.Button
+    Friend WithEvents btLb2Kg As System.Windows.Forms.Button
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btACothX As System.Windows.Forms.Button
+    Friend WithEvents btCothX As System.Windows.Forms.Button
+    Friend WithEvents btATanhX As System.Windows.Forms.Button
+    Friend WithEvents btTanhX As System.Windows.Forms.Button
+    Friend WithEvents btDeg2Rad As System.Windows.Forms.Button
+    Friend WithEvents btACoshX As System.Windows.Forms.Button
+    Friend WithEvents btCoshX As System.Windows.Forms.Button
+End Class

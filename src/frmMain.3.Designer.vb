@@ -1,0 +1,57 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btASinhX As System.Windows.Forms.Button
+    Friend WithEvents btSinhX As System.Windows.Forms.Button
+    Friend WithEvents btATanX As System.Windows.Forms.Button
+    Friend WithEvents btACosX As System.Windows.Forms.Button
+    Friend WithEvents btASinX As System.Windows.Forms.Button
+    Friend WithEvents btTanX As System.Windows.Forms.Button
+    Friend WithEvents btCosX As System.Windows.Forms.Button
+    Friend WithEvents btSinX As System.Windows.Forms.Button
+    Friend WithEvents btRad2Deg As System.Windows.Forms.Button
+    Friend WithEvents btXuberY As System.Windows.Forms.Button
+    Friend WithEvents btXFak As System.Windows.Forms.Button
+    Friend WithEvents btLgX As System.Windows.Forms.Button
+    Friend WithEvents bt10hX As System.Windows.Forms.Button
+    Friend WithEvents btLnX As System.Windows.Forms.Button
+    Friend WithEvents btEhX As System.Windows.Forms.Button
+    Friend WithEvents btCUR As System.Windows.Forms.Button
+    Friend WithEvents btXhY As System.Windows.Forms.Button
+    Friend WithEvents btReziprok As System.Windows.Forms.Button
+    Friend WithEvents btSQR As System.Windows.Forms.Button
+    Friend WithEvents btE As System.Windows.Forms.Button
+    Friend WithEvents btKubik As System.Windows.Forms.Button
+    Friend WithEvents btPi As System.Windows.Forms.Button
+    Friend WithEvents btQuadrat As System.Windows.Forms.Button
+    Friend WithEvents btPM As System.Windows.Forms.Button
+    Friend WithEvents btPlus As System.Windows.Forms.Button
+    Friend WithEvents btMinus As System.Windows.Forms.Button
+    Friend WithEvents btGleich As System.Windows.Forms.Button
+    Friend WithEvents bt3 As System.Windows.Forms.Button
+    Friend WithEvents btKomma As System.Windows.Forms.Button
+    Friend WithEvents bt2 As System.Windows.Forms.Button
+    Friend WithEvents bt0 As System.Windows.Forms.Button
+    Friend WithEvents bt1 As System.Windows.Forms.Button
+    Friend WithEvents btDurch As System.Windows.Forms.Button
+    Friend WithEvents bt6 As System.Windows.Forms.Button
+    Friend WithEvents bt5 As System.Windows.Forms.Button
+    Friend WithEvents bt4 As System.Windows.Forms.Button
+    Friend WithEvents btMal As System.Windows.Forms.Button
+    Friend WithEvents btC As System.Windows.Forms.Button
+    Friend WithEvents bt9 As System.Windows.Forms.Button
+    Friend WithEvents bt8 As System.Windows.Forms.Button
+    Friend WithEvents btBS As System.Windows.Forms.Button
+    Friend WithEvents bt7 As System.Windows.Forms.Button
+    Friend WithEvents btSharp As System.Windows.Forms.Button
+    Friend WithEvents txtDez As System.Windows.Forms.Label
+    Friend WithEvents txtRadDeg As System.Windows.Forms.Label
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents btKGzuLB As System.Windows.Forms.Button
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents AnwendungSchließenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblStatVorhXY As System.Windows.Forms.Label
+    Friend WithEvents menXtxtLaden As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menYtxtLaden As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menXYtxtLaden As System.Windows.Forms.ToolStripMenuItem
+End Class

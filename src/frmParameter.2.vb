@@ -1,0 +1,3 @@
+Partial Public Class frmParameter
+    Inherits System.Windows.Forms.Form
+End Class

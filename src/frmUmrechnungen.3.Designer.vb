@@ -1,0 +1,4 @@
+Partial Class frmUmrechnungen
+    Inherits System.Windows.Forms.Form
+
+End Class
