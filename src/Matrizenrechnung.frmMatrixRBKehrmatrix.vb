@@ -6,6 +6,11 @@
 ''' </summary>
 Public Class frmMatrixRBKehrmatrix
 
+    Dim dA10, dA11, dA12, dA20, dA21, dA22, dA30, dA31, dA32 As Double
+    Dim dC10, dC11, dC12, dC20, dC21, dC22, dC30, dC31, dC32 As Double
+    Dim SpA, ZeiA, SpB, ZeiB As Integer
+    Dim iA As MsgBoxResult
+
 
     '========================================================================================
     ' Bilden der Kehrmatrix von A bzw. B

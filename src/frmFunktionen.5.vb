@@ -16,9 +16,7 @@ Partial Public Class frmFunktionen
         'Für Bezug der Funktion zu Parametern
         Dim objSC As MSScriptControl.ScriptControl
         Dim objSCID As New Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC")
-        ' Creates the Script Control by its CLSID at run time rather than through a compiled-in
-        ' reference.
-        objSC = Activator.CreateInstance(System.Runtime.InteropServices.Marshal.GetTypeFromCLSID(objSCID))
+        objSC = New MSScriptControl.ScriptControl
 
         Dim SCXWert1 As String, SCXWert2 As String
         Dim Startpunkt As Double
@@ -180,7 +178,7 @@ Fehler1:
         'Für Bezug der Funktion zu Parametern
         Dim objSC As MSScriptControl.ScriptControl
         Dim objSCID As New Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC")
-        objSC = Activator.CreateInstance(System.Runtime.InteropServices.Marshal.GetTypeFromCLSID(objSCID))
+        objSC = New MSScriptControl.ScriptControl
 
         Dim SCXWert1 As String, SCXWert2 As String
         Dim Startpunkt As Double

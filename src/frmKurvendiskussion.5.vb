@@ -25,10 +25,8 @@ Partial Public Class frmKurvendiskussion
         Dim n As Integer 'Für die Anzahl der auszugebenden Punkte
         Dim Wert As Pen 'Stift zum Kreis zeichnen
 
-        ' The script control is created from its class id at run time. If msscript.ocx is not
-        ' registered, sc stays Nothing, and each later call on it raises error 91.
         Dim CLSID_ScriptControl As New Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC") 'Bestimmung, daß der ScriptControl für den ocx Files zuständig ist
-        sc = Activator.CreateInstance(Runtime.InteropServices.Marshal.GetTypeFromCLSID(CLSID_ScriptControl)) 'weißt die Eingabe zu
+        sc = New MSScriptControl.ScriptControl 'weißt die Eingabe zu
 
         ' Upper case lets "(X)", "(PI)", "(E)" and the function names match however the user typed
         ' them.
@@ -174,7 +172,7 @@ Fehler:
         Dim Wert As Pen 'Stift zum Kreis zeichnen
 
         Dim CLSID_ScriptControl As New Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC") 'Bestimmung, daß der ScriptControl für den ocx Files zuständig ist
-        sc = Activator.CreateInstance(Runtime.InteropServices.Marshal.GetTypeFromCLSID(CLSID_ScriptControl)) 'weißt die Eingabe zu
+        sc = New MSScriptControl.ScriptControl 'weißt die Eingabe zu
 
         Eingabetext = UCase(txtFKT4.Text)
         sc.Language = "VBScript" 'stellt die Sprache als Variante von VisualBasic ein '---------------------------------------------------------------------------------------
@@ -280,7 +278,7 @@ Fehler:
         Dim Wert As Pen 'Stift zum Kreis zeichnen
 
         Dim CLSID_ScriptControl As New Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC") 'Bestimmung, daß der ScriptControl für den ocx Files zuständig ist
-        sc = Activator.CreateInstance(Runtime.InteropServices.Marshal.GetTypeFromCLSID(CLSID_ScriptControl)) 'weißt die Eingabe zu
+        sc = New MSScriptControl.ScriptControl 'weißt die Eingabe zu
 
         Eingabetext = UCase(txtHilfsgleichung.Text)
         sc.Language = "VBScript" 'stellt die Sprache als Variante von VisualBasic ein '---------------------------------------------------------------------------------------

@@ -1,16 +1,6 @@
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Pending-operator flags. Every operator key clears the flag it applies and then sets its own,
-    ''' so normally at most one flag is True at a time.
-    ''' </summary>
-    Public bolMinus As Boolean
-    Public bolMal As Boolean
-    Public bolDurch As Boolean
-    Public bolXhY As Boolean
-    Public bolXuY As Boolean
-
     Private Sub btM2C_Click(sender As Object, e As EventArgs) Handles btM2C.Click
         txtM2.Text = ""
         flgErgebnis = 1

@@ -1,0 +1,3 @@
+Public Class frmAboutBox
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmColor
+
+End Class

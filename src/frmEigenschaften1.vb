@@ -1,0 +1,3 @@
+Public Class frmEigenschaften1
+
+End Class

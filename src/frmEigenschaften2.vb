@@ -1,0 +1,3 @@
+Public Class frmEigenschaften2
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmEigenschaften3
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmEigenschaften4
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmHelp3x3
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmHelp6x6
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmHelpDreieck
+
+End Class

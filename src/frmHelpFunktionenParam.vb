@@ -1,0 +1,3 @@
+Public Class frmHelpFunktionenParam
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmHelpKD
+
+End Class

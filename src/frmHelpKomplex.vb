@@ -1,0 +1,3 @@
+Public Class frmHelpKomplex
+
+End Class

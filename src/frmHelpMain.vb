@@ -1,0 +1,3 @@
+Public Class frmHelpMain
+
+End Class

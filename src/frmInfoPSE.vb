@@ -1,0 +1,3 @@
+Public Class frmInfoPSE
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmIntegral
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmLinGS10x10
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmLogarithmus
+
+End Class

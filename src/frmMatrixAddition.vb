@@ -1,0 +1,3 @@
+Public Class frmMatrixAddition
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmMatrixBegriffe
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmMatrixFalk
+
+End Class

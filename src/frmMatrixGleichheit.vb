@@ -1,0 +1,3 @@
+Public Class frmMatrixGleichheit
+
+End Class

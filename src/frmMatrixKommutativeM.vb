@@ -1,0 +1,3 @@
+Public Class frmMatrixKommutativeM
+
+End Class

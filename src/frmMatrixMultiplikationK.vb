@@ -1,0 +1,3 @@
+Public Class frmMatrixMultiplikationK
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmMatrixMultiplikationM
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmMatrixRBAddition
+
+End Class

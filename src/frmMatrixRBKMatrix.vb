@@ -1,0 +1,3 @@
+Public Class frmMatrixRBKMatrix
+
+End Class

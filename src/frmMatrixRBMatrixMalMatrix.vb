@@ -1,0 +1,3 @@
+Public Class frmMatrixRBMatrixMalMatrix
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmMatrixRBTransponieren
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmRom
+
+End Class
