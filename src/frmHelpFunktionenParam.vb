@@ -1,3 +1,7 @@
 Public Class frmHelpFunktionenParam
 
+    Private Sub btSchliessen_Click(sender As Object, e As EventArgs) Handles btSchliessen.Click
+        Me.Close()
+    End Sub
+
 End Class
