@@ -225,7 +225,7 @@ ErrorHandler:
         Me.Close()
     End Sub
 
-    Private Sub btHelp_Click(sender As Object, e As EventArgs) Handles btHelp.Click
+    Private Sub btHelp_Click(sender As Object, e As EventArgs) Handles btHelp.Click, btHilfe.Click
         frmHelpFunktionenParam.Show()
     End Sub
 
