@@ -1304,7 +1304,7 @@ Err:
         frmMatrixRBMatrixMalMatrix.B43.Text = ""
         frmMatrixRBMatrixMalMatrix.B44.Text = ""
         frmMatrixRBMatrixMalMatrix.B45.Text = ""
-        frmMatrixRBMatrixMalMatrix.B56.Text = ""
+        frmMatrixRBMatrixMalMatrix.B46.Text = ""
 
         frmMatrixRBMatrixMalMatrix.B51.Text = ""
         frmMatrixRBMatrixMalMatrix.B52.Text = ""
@@ -1402,7 +1402,7 @@ Err:
         frmMatrixRBMatrixMalMatrix.B43.Text = ""
         frmMatrixRBMatrixMalMatrix.B44.Text = ""
         frmMatrixRBMatrixMalMatrix.B45.Text = ""
-        frmMatrixRBMatrixMalMatrix.B56.Text = ""
+        frmMatrixRBMatrixMalMatrix.B46.Text = ""
 
         frmMatrixRBMatrixMalMatrix.B51.Text = ""
         frmMatrixRBMatrixMalMatrix.B52.Text = ""

@@ -20,17 +20,48 @@ Partial Class frmMatrixAddition
     'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.txtText = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
+        '
+        'txtText
+        '
+        Me.txtText.BackColor = System.Drawing.SystemColors.Window
+        Me.txtText.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtText.Font = New System.Drawing.Font("Courier New", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtText.Multiline = True
+        Me.txtText.Name = "txtText"
+        Me.txtText.ReadOnly = True
+        Me.txtText.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtText.TabIndex = 0
+        Me.txtText.Text = "Addieren (und subtrahieren) lassen sich nur Matrizen gleicher Ordnung." & vbCrLf & _
+            vbCrLf & _
+            "Man addiert die Elemente an gleicher Stelle:" & vbCrLf & _
+            "   C = A + B   mit   cik = aik + bik" & vbCrLf & _
+            vbCrLf & _
+            "Ebenso die Subtraktion:" & vbCrLf & _
+            "   C = A - B   mit   cik = aik - bik" & vbCrLf & _
+            vbCrLf & _
+            "Beispiel:" & vbCrLf & _
+            "   | 1  2 |     | 5  6 |     |  6   8 |" & vbCrLf & _
+            "   | 3  4 |  +  | 7  8 |  =  | 10  12 |" & vbCrLf & _
+            vbCrLf & _
+            "Rechengesetze:" & vbCrLf & _
+            "   A + B = B + A                   (kommutativ)" & vbCrLf & _
+            "   (A + B) + C = A + (B + C)       (assoziativ)" & vbCrLf & _
+            "   A + 0 = A                       (0 = Nullmatrix)"
         '
         'frmMatrixAddition
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.ClientSize = New System.Drawing.Size(920, 480)
+        Me.Controls.Add(Me.txtText)
         Me.Name = "frmMatrixAddition"
         Me.Text = "Addition von Matrizen"
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
 
+    Friend WithEvents txtText As System.Windows.Forms.TextBox
 End Class

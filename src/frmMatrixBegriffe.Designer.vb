@@ -20,17 +20,57 @@ Partial Class frmMatrixBegriffe
     'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.txtText = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
+        '
+        'txtText
+        '
+        Me.txtText.BackColor = System.Drawing.SystemColors.Window
+        Me.txtText.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtText.Font = New System.Drawing.Font("Courier New", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtText.Multiline = True
+        Me.txtText.Name = "txtText"
+        Me.txtText.ReadOnly = True
+        Me.txtText.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtText.TabIndex = 0
+        Me.txtText.Text = "Matrix" & vbCrLf & _
+            "Eine Matrix ist ein rechteckiges Zahlenschema aus m Zeilen und n Spalten. Die Zahlen heißen Elemente der Matrix." & vbCrLf & _
+            "Das Element aik steht in der i-ten Zeile und der k-ten Spalte (erst Zeile, dann Spalte)." & vbCrLf & _
+            vbCrLf & _
+            "Ordnung" & vbCrLf & _
+            "Eine Matrix mit m Zeilen und n Spalten hat die Ordnung (m, n), man schreibt auch m x n." & vbCrLf & _
+            vbCrLf & _
+            "Quadratische Matrix" & vbCrLf & _
+            "Zeilenanzahl = Spaltenanzahl (n x n). Die Elemente a11, a22, ..., ann bilden die Hauptdiagonale." & vbCrLf & _
+            vbCrLf & _
+            "Zeilenvektor und Spaltenvektor" & vbCrLf & _
+            "Eine Matrix mit nur einer Zeile (1 x n) heißt Zeilenvektor, eine mit nur einer Spalte (m x 1) Spaltenvektor." & vbCrLf & _
+            vbCrLf & _
+            "Nullmatrix" & vbCrLf & _
+            "Alle Elemente sind 0." & vbCrLf & _
+            vbCrLf & _
+            "Einheitsmatrix E" & vbCrLf & _
+            "Quadratische Matrix, deren Hauptdiagonale nur Einsen enthält; alle übrigen Elemente sind 0." & vbCrLf & _
+            vbCrLf & _
+            "Transponierte Matrix Aᵀ" & vbCrLf & _
+            "Sie entsteht aus A durch Vertauschen von Zeilen und Spalten: aus der i-ten Zeile von A wird die i-te Spalte von Aᵀ." & vbCrLf & _
+            "Aus einer m x n Matrix wird so eine n x m Matrix." & vbCrLf & _
+            vbCrLf & _
+            "Determinante" & vbCrLf & _
+            "Jeder quadratischen Matrix ist eine Zahl, ihre Determinante det A, zugeordnet. Ist det A = 0, heißt A singulär."
         '
         'frmMatrixBegriffe
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.ClientSize = New System.Drawing.Size(920, 480)
+        Me.Controls.Add(Me.txtText)
         Me.Name = "frmMatrixBegriffe"
         Me.Text = "Begriffe"
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
 
+    Friend WithEvents txtText As System.Windows.Forms.TextBox
 End Class

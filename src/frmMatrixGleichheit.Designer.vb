@@ -20,17 +20,43 @@ Partial Class frmMatrixGleichheit
     'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.txtText = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
+        '
+        'txtText
+        '
+        Me.txtText.BackColor = System.Drawing.SystemColors.Window
+        Me.txtText.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtText.Font = New System.Drawing.Font("Courier New", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtText.Multiline = True
+        Me.txtText.Name = "txtText"
+        Me.txtText.ReadOnly = True
+        Me.txtText.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtText.TabIndex = 0
+        Me.txtText.Text = "Zwei Matrizen A und B sind gleich (A = B), wenn" & vbCrLf & _
+            vbCrLf & _
+            "  1. sie dieselbe Ordnung haben (gleiche Zeilen- und Spaltenanzahl) und" & vbCrLf & _
+            "  2. alle Elemente an gleicher Stelle übereinstimmen: aik = bik für alle i und k." & vbCrLf & _
+            vbCrLf & _
+            "Beispiel:" & vbCrLf & _
+            "   | 1  2 |     | 1  2 |" & vbCrLf & _
+            "   | 3  4 |  =  | 3  4 |" & vbCrLf & _
+            vbCrLf & _
+            "Matrizen verschiedener Ordnung sind nie gleich, auch wenn sie dieselben Zahlen enthalten:" & vbCrLf & _
+            "Der Zeilenvektor (1  2  3) ist nicht gleich dem Spaltenvektor mit den Elementen 1, 2, 3."
         '
         'frmMatrixGleichheit
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.ClientSize = New System.Drawing.Size(920, 480)
+        Me.Controls.Add(Me.txtText)
         Me.Name = "frmMatrixGleichheit"
         Me.Text = "Gleichheit von Matrizen"
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
 
+    Friend WithEvents txtText As System.Windows.Forms.TextBox
 End Class

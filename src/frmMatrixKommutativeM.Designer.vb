@@ -20,17 +20,49 @@ Partial Class frmMatrixKommutativeM
     'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.txtText = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
+        '
+        'txtText
+        '
+        Me.txtText.BackColor = System.Drawing.SystemColors.Window
+        Me.txtText.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtText.Font = New System.Drawing.Font("Courier New", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtText.Multiline = True
+        Me.txtText.Name = "txtText"
+        Me.txtText.ReadOnly = True
+        Me.txtText.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtText.TabIndex = 0
+        Me.txtText.Text = "Zwei quadratische Matrizen A und B heißen kommutativ (vertauschbar), wenn A · B = B · A gilt." & vbCrLf & _
+            "Das ist eine Ausnahme, denn im Allgemeinen ist A · B ungleich B · A." & vbCrLf & _
+            vbCrLf & _
+            "Kommutativ zu jeder Matrix A derselben Ordnung ist die Einheitsmatrix E: A · E = E · A = A." & vbCrLf & _
+            vbCrLf & _
+            "Kehrmatrix (inverse Matrix)" & vbCrLf & _
+            "Die Kehrmatrix A⁻¹ ist die zu A kommutative Matrix, deren Produkt mit A die Einheitsmatrix ergibt:" & vbCrLf & _
+            "   A · A⁻¹ = A⁻¹ · A = E" & vbCrLf & _
+            vbCrLf & _
+            "Sie existiert nur für quadratische Matrizen mit det A ungleich 0 (reguläre Matrizen)." & vbCrLf & _
+            vbCrLf & _
+            "Für eine 2x2 Matrix gilt:" & vbCrLf & _
+            "   A = | a  b |        A⁻¹ = 1 / (a·d - b·c) · |  d  -b |" & vbCrLf & _
+            "       | c  d |                                 | -c   a |" & vbCrLf & _
+            vbCrLf & _
+            "Probe: Das Rechenblatt ""Kehrmatrix"" überträgt mit ""Probe"" eine Matrix und ihre Kehrmatrix in das" & vbCrLf & _
+            "Rechenblatt ""Matrix mal Matrix""; ihr Produkt ist die Einheitsmatrix."
         '
         'frmMatrixKommutativeM
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.ClientSize = New System.Drawing.Size(920, 480)
+        Me.Controls.Add(Me.txtText)
         Me.Name = "frmMatrixKommutativeM"
         Me.Text = "Kommutative Matrizen"
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
 
+    Friend WithEvents txtText As System.Windows.Forms.TextBox
 End Class

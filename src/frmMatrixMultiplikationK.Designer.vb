@@ -20,17 +20,47 @@ Partial Class frmMatrixMultiplikationK
     'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.txtText = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
+        '
+        'txtText
+        '
+        Me.txtText.BackColor = System.Drawing.SystemColors.Window
+        Me.txtText.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtText.Font = New System.Drawing.Font("Courier New", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtText.Multiline = True
+        Me.txtText.Name = "txtText"
+        Me.txtText.ReadOnly = True
+        Me.txtText.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtText.TabIndex = 0
+        Me.txtText.Text = "Eine Matrix wird mit einer Zahl k (einem Skalar) multipliziert, indem man jedes Element mit k multipliziert:" & vbCrLf & _
+            vbCrLf & _
+            "   B = k · A   mit   bik = k · aik" & vbCrLf & _
+            vbCrLf & _
+            "Die Ordnung der Matrix bleibt dabei erhalten." & vbCrLf & _
+            vbCrLf & _
+            "Beispiel:" & vbCrLf & _
+            "       | 1  2 |     | 3   6 |" & vbCrLf & _
+            "   3 · | 3  4 |  =  | 9  12 |" & vbCrLf & _
+            vbCrLf & _
+            "Rechengesetze:" & vbCrLf & _
+            "   k · (A + B) = k · A + k · B" & vbCrLf & _
+            "   (k + l) · A = k · A + l · A" & vbCrLf & _
+            "   k · (l · A) = (k · l) · A" & vbCrLf & _
+            "   1 · A = A,   0 · A = 0 (Nullmatrix)"
         '
         'frmMatrixMultiplikationK
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.ClientSize = New System.Drawing.Size(920, 480)
+        Me.Controls.Add(Me.txtText)
         Me.Name = "frmMatrixMultiplikationK"
         Me.Text = "Multiplikation mit einem Skalar"
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
 
+    Friend WithEvents txtText As System.Windows.Forms.TextBox
 End Class

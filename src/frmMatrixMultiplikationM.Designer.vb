@@ -20,17 +20,46 @@ Partial Class frmMatrixMultiplikationM
     'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.txtText = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
+        '
+        'txtText
+        '
+        Me.txtText.BackColor = System.Drawing.SystemColors.Window
+        Me.txtText.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtText.Font = New System.Drawing.Font("Courier New", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtText.Multiline = True
+        Me.txtText.Name = "txtText"
+        Me.txtText.ReadOnly = True
+        Me.txtText.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtText.TabIndex = 0
+        Me.txtText.Text = "Das Produkt A · B zweier Matrizen existiert nur, wenn die Spaltenanzahl von A gleich der Zeilenanzahl von B ist." & vbCrLf & _
+            vbCrLf & _
+            "   A (m x n)  ·  B (n x p)  =  C (m x p)" & vbCrLf & _
+            vbCrLf & _
+            "Das Element cik ist das Skalarprodukt der i-ten Zeile von A mit der k-ten Spalte von B:" & vbCrLf & _
+            vbCrLf & _
+            "   cik = ai1 · b1k + ai2 · b2k + ... + ain · bnk" & vbCrLf & _
+            vbCrLf & _
+            "Beispiel:" & vbCrLf & _
+            "   | 1  2 |     | 5  6 |     | 1·5 + 2·7   1·6 + 2·8 |     | 19  22 |" & vbCrLf & _
+            "   | 3  4 |  ·  | 7  8 |  =  | 3·5 + 4·7   3·6 + 4·8 |  =  | 43  50 |" & vbCrLf & _
+            vbCrLf & _
+            "Die Multiplikation ist im Allgemeinen nicht kommutativ: A · B ist meist ungleich B · A." & vbCrLf & _
+            "Sie ist assoziativ: (A · B) · C = A · (B · C), und es gilt A · E = E · A = A (E = Einheitsmatrix)."
         '
         'frmMatrixMultiplikationM
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.ClientSize = New System.Drawing.Size(920, 480)
+        Me.Controls.Add(Me.txtText)
         Me.Name = "frmMatrixMultiplikationM"
         Me.Text = "Multiplikation von Matrizen"
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
 
+    Friend WithEvents txtText As System.Windows.Forms.TextBox
 End Class
