@@ -20,20 +20,17 @@ Partial Class frmMatrixBegriffe
     'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.txtText = New System.Windows.Forms.TextBox()
+        Me.lblText = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
-        'txtText
+        'lblText
         '
-        Me.txtText.BackColor = System.Drawing.SystemColors.Window
-        Me.txtText.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.txtText.Font = New System.Drawing.Font("Courier New", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtText.Multiline = True
-        Me.txtText.Name = "txtText"
-        Me.txtText.ReadOnly = True
-        Me.txtText.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.txtText.TabIndex = 0
-        Me.txtText.Text = "Matrix" & vbCrLf & _
+        Me.lblText.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblText.Font = New System.Drawing.Font("Courier New", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblText.Name = "lblText"
+        Me.lblText.Padding = New System.Windows.Forms.Padding(10)
+        Me.lblText.TabIndex = 0
+        Me.lblText.Text = "Matrix" & vbCrLf & _
             "Eine Matrix ist ein rechteckiges Zahlenschema aus m Zeilen und n Spalten. Die Zahlen heißen Elemente der Matrix." & vbCrLf & _
             "Das Element aik steht in der i-ten Zeile und der k-ten Spalte (erst Zeile, dann Spalte)." & vbCrLf & _
             vbCrLf & _
@@ -64,7 +61,7 @@ Partial Class frmMatrixBegriffe
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(920, 480)
-        Me.Controls.Add(Me.txtText)
+        Me.Controls.Add(Me.lblText)
         Me.Name = "frmMatrixBegriffe"
         Me.Text = "Begriffe"
         Me.ResumeLayout(False)
@@ -72,5 +69,5 @@ Partial Class frmMatrixBegriffe
 
     End Sub
 
-    Friend WithEvents txtText As System.Windows.Forms.TextBox
+    Friend WithEvents lblText As System.Windows.Forms.Label
 End Class

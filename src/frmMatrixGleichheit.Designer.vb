@@ -20,20 +20,17 @@ Partial Class frmMatrixGleichheit
     'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.txtText = New System.Windows.Forms.TextBox()
+        Me.lblText = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
-        'txtText
+        'lblText
         '
-        Me.txtText.BackColor = System.Drawing.SystemColors.Window
-        Me.txtText.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.txtText.Font = New System.Drawing.Font("Courier New", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtText.Multiline = True
-        Me.txtText.Name = "txtText"
-        Me.txtText.ReadOnly = True
-        Me.txtText.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.txtText.TabIndex = 0
-        Me.txtText.Text = "Zwei Matrizen A und B sind gleich (A = B), wenn" & vbCrLf & _
+        Me.lblText.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblText.Font = New System.Drawing.Font("Courier New", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblText.Name = "lblText"
+        Me.lblText.Padding = New System.Windows.Forms.Padding(10)
+        Me.lblText.TabIndex = 0
+        Me.lblText.Text = "Zwei Matrizen A und B sind gleich (A = B), wenn" & vbCrLf & _
             vbCrLf & _
             "  1. sie dieselbe Ordnung haben (gleiche Zeilen- und Spaltenanzahl) und" & vbCrLf & _
             "  2. alle Elemente an gleicher Stelle übereinstimmen: aik = bik für alle i und k." & vbCrLf & _
@@ -50,7 +47,7 @@ Partial Class frmMatrixGleichheit
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(920, 480)
-        Me.Controls.Add(Me.txtText)
+        Me.Controls.Add(Me.lblText)
         Me.Name = "frmMatrixGleichheit"
         Me.Text = "Gleichheit von Matrizen"
         Me.ResumeLayout(False)
@@ -58,5 +55,5 @@ Partial Class frmMatrixGleichheit
 
     End Sub
 
-    Friend WithEvents txtText As System.Windows.Forms.TextBox
+    Friend WithEvents lblText As System.Windows.Forms.Label
 End Class

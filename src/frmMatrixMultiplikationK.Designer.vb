@@ -20,20 +20,17 @@ Partial Class frmMatrixMultiplikationK
     'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.txtText = New System.Windows.Forms.TextBox()
+        Me.lblText = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
-        'txtText
+        'lblText
         '
-        Me.txtText.BackColor = System.Drawing.SystemColors.Window
-        Me.txtText.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.txtText.Font = New System.Drawing.Font("Courier New", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtText.Multiline = True
-        Me.txtText.Name = "txtText"
-        Me.txtText.ReadOnly = True
-        Me.txtText.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.txtText.TabIndex = 0
-        Me.txtText.Text = "Eine Matrix wird mit einer Zahl k (einem Skalar) multipliziert, indem man jedes Element mit k multipliziert:" & vbCrLf & _
+        Me.lblText.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblText.Font = New System.Drawing.Font("Courier New", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblText.Name = "lblText"
+        Me.lblText.Padding = New System.Windows.Forms.Padding(10)
+        Me.lblText.TabIndex = 0
+        Me.lblText.Text = "Eine Matrix wird mit einer Zahl k (einem Skalar) multipliziert, indem man jedes Element mit k multipliziert:" & vbCrLf & _
             vbCrLf & _
             "   B = k · A   mit   bik = k · aik" & vbCrLf & _
             vbCrLf & _
@@ -54,7 +51,7 @@ Partial Class frmMatrixMultiplikationK
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(920, 480)
-        Me.Controls.Add(Me.txtText)
+        Me.Controls.Add(Me.lblText)
         Me.Name = "frmMatrixMultiplikationK"
         Me.Text = "Multiplikation mit einem Skalar"
         Me.ResumeLayout(False)
@@ -62,5 +59,5 @@ Partial Class frmMatrixMultiplikationK
 
     End Sub
 
-    Friend WithEvents txtText As System.Windows.Forms.TextBox
+    Friend WithEvents lblText As System.Windows.Forms.Label
 End Class

@@ -20,20 +20,17 @@ Partial Class frmMatrixMultiplikationM
     'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.txtText = New System.Windows.Forms.TextBox()
+        Me.lblText = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
-        'txtText
+        'lblText
         '
-        Me.txtText.BackColor = System.Drawing.SystemColors.Window
-        Me.txtText.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.txtText.Font = New System.Drawing.Font("Courier New", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtText.Multiline = True
-        Me.txtText.Name = "txtText"
-        Me.txtText.ReadOnly = True
-        Me.txtText.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.txtText.TabIndex = 0
-        Me.txtText.Text = "Das Produkt A · B zweier Matrizen existiert nur, wenn die Spaltenanzahl von A gleich der Zeilenanzahl von B ist." & vbCrLf & _
+        Me.lblText.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblText.Font = New System.Drawing.Font("Courier New", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblText.Name = "lblText"
+        Me.lblText.Padding = New System.Windows.Forms.Padding(10)
+        Me.lblText.TabIndex = 0
+        Me.lblText.Text = "Das Produkt A · B zweier Matrizen existiert nur, wenn die Spaltenanzahl von A gleich der Zeilenanzahl von B ist." & vbCrLf & _
             vbCrLf & _
             "   A (m x n)  ·  B (n x p)  =  C (m x p)" & vbCrLf & _
             vbCrLf & _
@@ -53,7 +50,7 @@ Partial Class frmMatrixMultiplikationM
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(920, 480)
-        Me.Controls.Add(Me.txtText)
+        Me.Controls.Add(Me.lblText)
         Me.Name = "frmMatrixMultiplikationM"
         Me.Text = "Multiplikation von Matrizen"
         Me.ResumeLayout(False)
@@ -61,5 +58,5 @@ Partial Class frmMatrixMultiplikationM
 
     End Sub
 
-    Friend WithEvents txtText As System.Windows.Forms.TextBox
+    Friend WithEvents lblText As System.Windows.Forms.Label
 End Class
