@@ -185,7 +185,7 @@ L0:
         ' The named multiples of π are mapped to their values. Any other text is read as a number
         ' through CDbl.
         Select Case txtXA.Text
-            Case "Pi"
+            Case "1Pi"
                 dX = PI
             Case "Pi/2"
                 dX = PI / 2
@@ -202,7 +202,7 @@ L0:
         End Select
 
         Select Case txtYA.Text
-            Case "Pi"
+            Case "1Pi"
                 dY = PI
             Case "Pi/2"
                 dY = PI / 2

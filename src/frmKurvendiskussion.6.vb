@@ -275,11 +275,10 @@ Partial Public Class frmKurvendiskussion
     Private Sub txtB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtB.KeyPress
         Dim n As Integer
         n = Asc(e.KeyChar)
-        ' Enter keeps focus in txtB and empties it. That fires txtB_TextChanged and so clears all
-        ' points and stored functions.
+        ' Enter moves to txtC and empties it, like txtA's Enter does with txtB.
         If n = Keys.Enter Then
-            txtB.Focus()
-            txtB.Text = ""
+            txtC.Focus()
+            txtC.Text = ""
             n = 0
         ElseIf n = Keys.Back Then
             Exit Sub
@@ -324,8 +323,8 @@ Partial Public Class frmKurvendiskussion
         Dim n As Integer
         n = Asc(e.KeyChar)
         If n = Keys.Enter Then
-            txtB.Focus()
-            txtB.Text = ""
+            txtD.Focus()
+            txtD.Text = ""
             n = 0
         ElseIf n = Keys.Back Then
             Exit Sub
@@ -370,8 +369,8 @@ Partial Public Class frmKurvendiskussion
         Dim n As Integer
         n = Asc(e.KeyChar)
         If n = Keys.Enter Then
-            txtB.Focus()
-            txtB.Text = ""
+            txtE.Focus()
+            txtE.Text = ""
             n = 0
         ElseIf n = Keys.Back Then
             Exit Sub
@@ -416,8 +415,8 @@ Partial Public Class frmKurvendiskussion
         Dim n As Integer
         n = Asc(e.KeyChar)
         If n = Keys.Enter Then
-            txtB.Focus()
-            txtB.Text = ""
+            txtP01X.Focus()
+            txtP01X.Text = ""
             n = 0
         ElseIf n = Keys.Back Then
             Exit Sub
@@ -512,8 +511,7 @@ Partial Public Class frmKurvendiskussion
         Dim n As Integer
         n = Asc(e.KeyChar)
         If n = Keys.Enter Then
-            txtB.Focus()
-            txtB.Text = ""
+            btStartKD.Focus()
             n = 0
         ElseIf n = Keys.Back Then
             Exit Sub
@@ -596,11 +594,11 @@ Partial Public Class frmKurvendiskussion
         txtF.Text = "PW1Y = " + txtPW1Y.Text
     End Sub
 
-    Private Sub txtPW2X_DblClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP02X.DoubleClick
+    Private Sub txtPW2X_DblClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPW2X.DoubleClick
         txtF.Text = "PW2X = " + txtPW2X.Text
     End Sub
 
-    Private Sub txtPW2Y_DblClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtP02Y.DoubleClick
+    Private Sub txtPW2Y_DblClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPW2Y.DoubleClick
         txtF.Text = "PW2Y = " + txtPW2Y.Text
     End Sub
 

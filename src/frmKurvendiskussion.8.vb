@@ -238,7 +238,7 @@ Partial Public Class frmKurvendiskussion
                     txtP01X.Text = ""
                     txtP01Y.Text = ""
                 Else
-                    txtP01X.Text = strPo1
+                    txtP01X.Text = Format(CDbl(strPo1), "0.0000")
                     txtP01Y.Text = "0"
                 End If
                 strPo2 = Mid(strGlei, iPos1 + 1, iPos2 - iPos1 - 1)
@@ -246,7 +246,7 @@ Partial Public Class frmKurvendiskussion
                     txtP02X.Text = ""
                     txtP02Y.Text = ""
                 Else
-                    txtP02X.Text = strPo2
+                    txtP02X.Text = Format(CDbl(strPo2), "0.0000")
                     txtP02Y.Text = "0"
                 End If
                 strPo3 = Mid(strGlei, iPos2 + 1, Len(strGlei) - iPos2)
@@ -254,7 +254,7 @@ Partial Public Class frmKurvendiskussion
                     txtP03X.Text = ""
                     txtP03Y.Text = ""
                 Else
-                    txtP03X.Text = strPo3
+                    txtP03X.Text = Format(CDbl(strPo3), "0.0000")
                     txtP03Y.Text = "0"
                 End If
 

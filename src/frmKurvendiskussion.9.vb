@@ -392,7 +392,7 @@ Fehler:
     Private Function KubGlei(ByVal A As Double, ByVal B As Double, ByVal C As Double, ByVal D As Double) As String
         On Error GoTo Fehler
         ' Solves A*x^3+B*x^2+C*x+D=0 by Cardano's method. It returns "x1||" when the discriminant
-        ' is positive or zero and "x1|x2|x3" when it is negative, each root rounded to four
+        ' is positive, "x1|x2|" (x2 the double root) when it is zero and "x1|x2|x3" when it is negative, each root rounded to four
         ' decimals. A runtime error returns "||", and A = 0 returns Nothing.
         Dim R As Double
         Dim q As Double
@@ -525,7 +525,7 @@ Fehler:
                 x3 = 0
             End If
 
-            Return CStr(x1) & "||"
+            Return CStr(x1) & "|" & CStr(x2) & "|"
         ElseIf D_par < 0 Then
             'Drei reale Loesungen
             ' a = dritte Wurzel aus r+i*q
