@@ -20,17 +20,32 @@ Partial Class frmHelpKD
     'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.txtHilfe = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
+        '
+        'txtHilfe
+        '
+        Me.txtHilfe.BackColor = System.Drawing.Color.White
+        Me.txtHilfe.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtHilfe.Multiline = True
+        Me.txtHilfe.Name = "txtHilfe"
+        Me.txtHilfe.ReadOnly = True
+        Me.txtHilfe.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtHilfe.TabIndex = 0
+        Me.txtHilfe.TabStop = False
         '
         'frmHelpKD
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.ClientSize = New System.Drawing.Size(620, 560)
+        Me.Controls.Add(Me.txtHilfe)
         Me.Name = "frmHelpKD"
         Me.Text = "Hilfe - Kurvendiskussion"
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
 
+    Friend WithEvents txtHilfe As System.Windows.Forms.TextBox
 End Class

@@ -103,6 +103,7 @@ L0:
         ' Flächen aktualisieren
 
         Me.Refresh()
+        Application.DoEvents()
 
         ' Bereich einlesen
 
