@@ -103,7 +103,7 @@ L0:
         ' Flächen aktualisieren
 
         Me.Refresh()
-        Application.DoEvents()
+        Application.DoEvents()      ' Neuzeichnen abwarten, sonst löscht es Achsen und Hilfslinien wieder
 
         ' Bereich einlesen
 
