@@ -581,9 +581,13 @@ Partial Public Class frmKurvendiskussion
         txtF.Text = "P04Y = " + txtP04Y.Text
     End Sub
 
-    Private Sub btHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btHelp.Click
+    Private Sub btHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btHelp.Click, btHilfe.Click
         ' Show opens the help window without blocking this form.
         Call frmHelpKD.Show()
+    End Sub
+
+    Private Sub lblErgebnis_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblErgebnis.DoubleClick
+        txtX.Text = lblErgebnis.Text
     End Sub
 
     Private Sub txtPW1X_DblClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPW1X.DoubleClick
