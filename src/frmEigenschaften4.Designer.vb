@@ -20,17 +20,26 @@ Partial Class frmEigenschaften4
     'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.lblEigenschaften = New System.Windows.Forms.Label()
         Me.SuspendLayout()
+        '
+        'lblEigenschaften
+        '
+        Me.lblEigenschaften.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblEigenschaften.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.lblEigenschaften.Name = "lblEigenschaften"
         '
         'frmEigenschaften4
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.ClientSize = New System.Drawing.Size(480, 400)
+        Me.Controls.Add(Me.lblEigenschaften)
         Me.Name = "frmEigenschaften4"
         Me.Text = "Eigenschaften"
         Me.ResumeLayout(False)
 
     End Sub
 
+    Friend WithEvents lblEigenschaften As System.Windows.Forms.Label
 End Class

@@ -153,7 +153,7 @@ Partial Public Class frmPeriodensystem
             StreamWriterDatei.WriteLine("101|Md|258|III||||101|2|8|18|32|31|8|2|k.a.|k.a.|k.a.||Mendelevium|Mendelevium|1955|Seaborg|USA|fest||")
             StreamWriterDatei.WriteLine("102|No|259|III||||102|2|8|18|32|32|8|2|k.a.|k.a.|k.a.||Nobelium|Nobelium|1958Seaborg|Seaborg|USA|||")
             StreamWriterDatei.WriteLine("103|Lr|266|||||103|2|8|18|32|32|9|2|k.a.|k.a.|k.a.||Lawrencium|Lawrencium|1961|Ghiorso|USA|fest||")
-            StreamWriterDatei.WriteLine("104|Rf|261,1|||||104|2|8|18|32|32|10|2||||||Rutherfordium|Rutherfordium|1964/1969|Flerow/Ghiorso|Sowjetunion/USA|||")
+            StreamWriterDatei.WriteLine("104|Rf|261,1|||||104|2|8|18|32|32|10|2|||||Rutherfordium|Rutherfordium|1964/1969|Flerow/Ghiorso|Sowjetunion/USA|||")
             ' From here on the outermost shell value has a trailing asterisk, as in "2*". That
             ' field is therefore not a plain integer, and the asterisk has to be removed before
             ' the shells can be summed or parsed.

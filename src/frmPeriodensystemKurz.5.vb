@@ -406,7 +406,7 @@ Partial Public Class frmPeriodensystemKurz
     ''' window. Calling it again while the window is open reuses that instance instead of opening a
     ''' second one. After the window is closed, the next access creates a new instance.
     ''' </summary>
-    Private Sub InfoToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub InfoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InfoToolStripMenuItem.Click
         frmInfoPSE.Show()
     End Sub
 End Class

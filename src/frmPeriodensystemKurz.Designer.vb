@@ -9,6 +9,7 @@ Partial Class frmPeriodensystemKurz
         Me.components = New System.ComponentModel.Container()
         Me.FileSystemWatcher1 = New System.IO.FileSystemWatcher()
         Me.EditElementeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.InfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolTip = New System.Windows.Forms.ToolTip(Me.components)
         Me.Label21 = New System.Windows.Forms.Label()
         Me.Label19 = New System.Windows.Forms.Label()
@@ -526,6 +527,8 @@ Partial Class frmPeriodensystemKurz
         Me.EditElementeToolStripMenuItem.Name = "EditElementeToolStripMenuItem"
         Me.EditElementeToolStripMenuItem.Size = New System.Drawing.Size(214, 20)
         Me.EditElementeToolStripMenuItem.Text = "Eigenschaften der Elemente editieren"
+        Me.InfoToolStripMenuItem.Name = "InfoToolStripMenuItem"
+        Me.InfoToolStripMenuItem.Text = "Info"
         '
         'Label21
         '

@@ -184,6 +184,7 @@ Partial Public Class frmPeriodensystemKurz
     Friend WithEvents lbl102b As System.Windows.Forms.Label
     Friend WithEvents lbl103b As System.Windows.Forms.Label
     Friend WithEvents lbl112b As System.Windows.Forms.Label
+    Friend WithEvents InfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart4()
