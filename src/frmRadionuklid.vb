@@ -414,6 +414,11 @@ L0:
         frmMain.txtInput.Text = txtZE3.Text
     End Sub
 
+    Private Sub txtZE4_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtZE4.DoubleClick
+        ' Inhlt der Txtbox in die Input-Txtbox des rechners schreiben
+        frmMain.txtInput.Text = txtZE4.Text
+    End Sub
+
     Private Function Meldung(ByVal Dateiname As String)
         MsgBox("Die Datei " & Dateiname & " existierte nicht" & vbNewLine & "und wurde neu angelegt." & _
               vbNewLine & "Sie enthält noch keine Daten.")

@@ -872,7 +872,8 @@ ENDE:
         ' Wenn der im Textfeld stehende Eintrag nicht schon im Array vorhanden ist,
         ' die Daten für einen neuen Eintrag aufbereiten.
         If i < 0 Then
-            lblIndexStoff.Text = ""
+            iNeuDSFest = 1
+            lblIndexStoff.Text = cbEFST.Items.Count + 1 ' erste freie Zeile
             txtLAK.Text = ""
             txtKAK.Text = ""
             txtST.Text = ""
@@ -883,7 +884,7 @@ ENDE:
         Else
             ' Wenn der im Textfeld stehende Eintrag schon im Array vorhanden ist,
             ' den Eintrag anzeigen.
-            lblIndexDichte.Text = i + 1
+            lblIndexStoff.Text = i + 1
             cbEFST.Text = arrEFST(0, i)
             txtLAK.Text = arrEFST(1, i)
             txtKAK.Text = arrEFST(2, i)
@@ -971,8 +972,6 @@ ENDE:
             i += 1
         Loop
 
-        Me.Close()
-
         ' Datei öffnen.
         Dim swriter As New StreamWriter(PfadFest)
 
@@ -1005,6 +1004,7 @@ ENDE:
         Me.cbEFST.Text = arrEFST(0, lblIndexStoff.Text)
         ' Fokus in das Stoff-Textfeld legen.
         cbEFST.Focus()
+        iNeuDSFest = 0
 
         Exit Sub
 
