@@ -40,7 +40,7 @@ Partial Public Class frmUmrechnungen
                 Wert = CDbl(txtD1.Text) * 0.001333224
             Case "mWS (Meter Wassers.)" 'mWS=m Wassersäule, W=Wasser
                 Wert = CDbl(txtD1.Text) * 0.0980665
-            Case "psi (lbf/In²)" 'psi=lbf/In²= Pfund-Kraft/In²
+            Case "psi (lbf/in²)" 'psi=lbf/In²= Pfund-Kraft/In²
                 Wert = CDbl(txtD1.Text) * 0.06894757
         End Select
         Einheit2 = cbDE2.Text
@@ -72,7 +72,7 @@ Partial Public Class frmUmrechnungen
                 txtD2.Text = CStr(Wert / 0.001333224)
             Case "mWS (Meter Wassers.)" 'mWS=m Wassersäule, W=Wasser
                 txtD2.Text = CStr(Wert / 0.0980665)
-            Case "psi (lbf/In²)" 'psi=lbf/In²= Pfund-Kraft/In²
+            Case "psi (lbf/in²)" 'psi=lbf/In²= Pfund-Kraft/In²
                 txtD2.Text = CStr(Wert / 0.06894757)
         End Select
         Exit Sub
@@ -166,7 +166,7 @@ FehlerA:
                 Wert = CDbl(txtL1.Text) * 1000
             Case "VA (Voltampere)"
                 Wert = CDbl(txtL1.Text)
-            Case "var (Var=Blindleistung)"
+            Case "va (va = Blindleistung)"
                 Wert = CDbl(txtL1.Text)
             Case "Nm/s (Newtonmeter pro s)"
                 Wert = CDbl(txtL1.Text)
@@ -189,7 +189,7 @@ FehlerA:
                 txtL2.Text = CStr(Wert / 1000)
             Case "VA (Voltampere)"
                 txtL2.Text = CStr(Wert)
-            Case "var (Var=Blindleistung)"
+            Case "va (va = Blindleistung)"
                 txtL2.Text = CStr(Wert)
             Case "Nm/s (Newtonmeter pro s)"
                 txtL2.Text = CStr(Wert)
@@ -233,7 +233,7 @@ FehlerL:
                 Wert = CDbl(txtT1.Text) * 5 / 9 - 273.15
             Case "°Rø (Rømer)"
                 Wert = (CDbl(txtT1.Text) - 7.5) * 40 / 21
-            Case " °De (Delisle)"
+            Case "°De (Delisle)"
                 Wert = 100 - CDbl(txtT1.Text) * 2 / 3
             Case "°N (Newton)"
                 Wert = CDbl(txtT1.Text) * 100 / 33

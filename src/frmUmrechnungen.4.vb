@@ -78,9 +78,9 @@ Partial Public Class frmUmrechnungen
                 txtM2.Text = kg / 31.1 * 1000
             Case "lb (Pfund)"
                 txtM2.Text = kg / 0.45359237
-            Case "ton dw(tons/deadweight)"
+            Case "ton dw (tons/deadweight)"
                 txtM2.Text = kg / 1016
-            Case "t dw(tons/deadweight)"
+            Case "t dw (tons/deadweight)"
                 txtM2.Text = kg / 1000
         End Select
 
@@ -196,9 +196,9 @@ ende:
                 sek = txtZ1.Text * 86400
             Case "wo (Woche)"
                 sek = txtZ1.Text * 604800
-            Case "mo (Monat=30D)"
+            Case "mo (Monat=30d)"
                 sek = txtZ1.Text * 2592000
-            Case "j (Jahr=360D)"
+            Case "j (Jahr=360d)"
                 ' 360 × 86400 = 31104000 s, so 1 j shows as 12 mo.
                 sek = txtZ1.Text * 31104000
         End Select
@@ -215,9 +215,9 @@ ende:
                 txtZ2.Text = sek / 86400
             Case "wo (Woche)"
                 txtZ2.Text = sek / 604800
-            Case "mo (Monat=30D)"
+            Case "mo (Monat=30d)"
                 txtZ2.Text = sek / 2592000
-            Case "j (Jahr=360D)"
+            Case "j (Jahr=360d)"
                 ' Dividing by 86400 and then by 360 equals dividing by 31104000, which matches the
                 ' input factor.
                 txtZ2.Text = sek / 86400 / 360
