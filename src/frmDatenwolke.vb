@@ -551,8 +551,8 @@ L0:
 
         For i = 1 To 200
             If arrDW(0, i) Is Nothing Then Exit Sub
-            kagge = 300 / DY * (arrDW(1, i) - Ymin - (-arrDW(1, i) + Ymax))
-            PixelX = 300 / DX * (Xmax - arrDW(0, i))
+            kagge = 300 / DX * (Xmax - arrDW(1, i))
+            PixelX = 300 / DY * (arrDW(0, i) - Ymin)
             ' A pen 3 wide drawn from -1 to +1 gives a small mark for each point.
             grafik.DrawLine(DPS, CSng(PixelX - 1), CSng(kagge - 1), CSng(PixelX + 1), CSng(kagge + 1))
         Next i

@@ -39,15 +39,16 @@ Public Class FrmUmrechnungenTests
 
     <Fact>
     Sub DoppelklickNimmtUndGibtWert()
+        Dim m = Hauptfenster()
         Dim f = Zeige(Fenster.frmUmrechnungen)
         Dim doppelklick = GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         f.cbDE1.Text = "bar (Bar)"
         f.cbDE2.Text = "mbar (Millibar)"
-        Hauptfenster().txtInput.Text = "2,5"
+        m.txtInput.Text = "2,5"
         doppelklick.Invoke(f.txtD1, {EventArgs.Empty})
         Assert.Equal("2500", f.txtD2.Text)
         f.txtD1.Text = "3"
         doppelklick.Invoke(f.txtD2, {EventArgs.Empty})
-        Assert.Equal("3000", Fenster.frmMain.txtInput.Text)
+        Assert.Equal("3000", m.txtInput.Text)
     End Sub
 End Class
