@@ -31,7 +31,7 @@ Partial Public Class frmDreiecke
            (cbSC.Checked = True And txtSC.Text = "") Or
            (cbWA.Checked = True And txtWA.Text = "") Or
            (cbWB.Checked = True And txtWB.Text = "") Or
-           (cbWB.Checked = True And txtWB.Text = "") Then
+           (cbWC.Checked = True And txtWC.Text = "") Then
 
             MsgBox("Keines der 3 mit Häkchen versehenen Eingabefelder darf leer sein!", MsgBoxStyle.Exclamation, "Fehler")
             Exit Sub

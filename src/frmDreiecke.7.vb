@@ -227,7 +227,7 @@ Partial Public Class frmDreiecke
                 dX1 = dXC * dZ
                 dY1 = dYC * dZ
                 dPstft.Width = 2
-                dPstft.Color = txtWHC.BackColor
+                dPstft.Color = txtWHA.BackColor
                 intX1 = CInt(dY + l + ShiftX)
                 intY1 = CInt(dX + ShiftY)
                 intX2 = CInt(dY + l + dX1 + ShiftX)
@@ -242,7 +242,7 @@ Partial Public Class frmDreiecke
                 dX1 = dXC * dZ
                 dY1 = dYC * dZ
                 dPstft.Width = 2
-                dPstft.Color = txtWHC.BackColor
+                dPstft.Color = txtWHB.BackColor
                 intX1 = CInt(dY + l - dX1 + ShiftX)
                 intY1 = CInt(dX - dY1 + ShiftY)
                 intX2 = CInt(dY + l + dB + ShiftX)
@@ -575,7 +575,7 @@ Partial Public Class frmDreiecke
                 dX1 = dXC * dZ
                 dY1 = dYC * dZ
                 dPstft.Width = 2
-                dPstft.Color = txtWHC.BackColor
+                dPstft.Color = txtWHA.BackColor
                 intX1 = CInt(dY + ShiftX)
                 intY1 = CInt(dX + ShiftY)
                 intX2 = CInt(dY + dX1 + ShiftX)
@@ -590,7 +590,7 @@ Partial Public Class frmDreiecke
                 dX1 = dXC * dZ
                 dY1 = dYC * dZ
                 dPstft.Width = 2
-                dPstft.Color = txtWHC.BackColor
+                dPstft.Color = txtWHB.BackColor
                 intX1 = CInt(dY + dB - dX1 + ShiftX)
                 intY1 = CInt(dX - dY1 + ShiftY)
                 intX2 = CInt(dY + dB + ShiftX)
@@ -912,7 +912,7 @@ Partial Public Class frmDreiecke
                 dX1 = dXC * dZ
                 dY1 = dYC * dZ
                 dPstft.Width = 2
-                dPstft.Color = txtWHC.BackColor
+                dPstft.Color = txtWHA.BackColor
                 intX1 = CInt(dY + ShiftX)
                 intY1 = CInt(dX + ShiftY)
                 intX2 = CInt(dY + dX1 + ShiftX)
@@ -927,7 +927,7 @@ Partial Public Class frmDreiecke
                 dX1 = dXC * dZ
                 dY1 = dYC * dZ
                 dPstft.Width = 2
-                dPstft.Color = txtWHC.BackColor
+                dPstft.Color = txtWHB.BackColor
                 intX1 = CInt(dY + dB - dX1 + ShiftX)
                 intY1 = CInt(dX - dY1 + ShiftY)
                 intX2 = CInt(dY + dB + ShiftX)

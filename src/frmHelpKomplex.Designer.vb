@@ -20,17 +20,30 @@ Partial Class frmHelpKomplex
     'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.txtHilfe = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
+        '
+        'txtHilfe
+        '
+        Me.txtHilfe.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtHilfe.Multiline = True
+        Me.txtHilfe.Name = "txtHilfe"
+        Me.txtHilfe.ReadOnly = True
+        Me.txtHilfe.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtHilfe.TabIndex = 0
         '
         'frmHelpKomplex
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.ClientSize = New System.Drawing.Size(560, 460)
+        Me.Controls.Add(Me.txtHilfe)
         Me.Name = "frmHelpKomplex"
         Me.Text = "Hilfe - Komplexe Zahlen"
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
 
+    Friend WithEvents txtHilfe As System.Windows.Forms.TextBox
 End Class

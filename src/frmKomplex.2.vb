@@ -38,6 +38,8 @@ Partial Public Class frmKomplex
                 EinhL = 0.000001 '^-6
             Case "nH"
                 EinhL = 0.000000001 '^-9
+            Case "pH"
+                EinhL = 0.000000000001 '^-12
         End Select
     End Function
     Private Function EinhC(ByVal sEinhC As String) As Double

@@ -590,6 +590,7 @@ SubERROR:
             If JS < 0 Then
                 txtResult.Text = CStr(RS) & " - " & CStr(Math.Abs(JS)) & " j"
             End If
+            bolGleich = True
         End If
         txtResult.Focus()
         Exit Sub
