@@ -1,0 +1,80 @@
+Public Class FrmDreieckeTests
+
+    ''' <summary>Setzt die Häkchen genau bei den genannten Eingaben, trägt die Werte ein und rechnet.</summary>
+    Private Shared Function Rechne(ParamArray Werte() As Object) As frmDreiecke
+        Dim f = Zeige(Fenster.frmDreiecke)
+        Dim boxen = {f.cbSA, f.cbSB, f.cbSC, f.cbWA, f.cbWB, f.cbWC}
+        For Each cb In boxen : cb.Checked = False : Next
+        f.btClear.PerformClick()
+        For i = 0 To Werte.Length - 1 Step 2
+            Dim cb As CheckBox = Werte(i)
+            cb.Checked = True
+            f.Controls.Find("txt" & cb.Name.Substring(2), True)(0).Text = Werte(i + 1)
+        Next
+        f.btStart.PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Sub DreiSeiten345()
+        Dim f = Fenster.frmDreiecke
+        Rechne(f.cbSA, "3", f.cbSB, "4", f.cbSC, "5")
+        Assert.Equal({"36,8699", "53,1301", "90,0000"}, {f.txtWA.Text, f.txtWB.Text, f.txtWC.Text})
+        Assert.Equal("6,0000", f.txtFA.Text)
+        Assert.Equal("12,0000", f.txtUU.Text)
+        Assert.Equal("2,5000", f.txtRU.Text)
+        Assert.Equal("1,0000", f.txtRI.Text)
+    End Sub
+
+    <Fact>
+    Sub SeiteWinkelSeite()
+        Dim f = Fenster.frmDreiecke
+        Rechne(f.cbSA, "5", f.cbSB, "3", f.cbWC, "60")
+        Assert.Equal({"83,4132", "36,5868", "4,3589"}, {f.txtWA.Text, f.txtWB.Text, f.txtSC.Text})
+    End Sub
+
+    <Fact>
+    Sub ZweiLoesungen()
+        Dim f = Fenster.frmDreiecke
+        f.ob1.Checked = False : f.ob2.Checked = False
+        Using m As New Meldungen
+            Rechne(f.cbSA, "3", f.cbSB, "4", f.cbWA, "30")
+            Application.DoEvents()
+            Assert.Contains(m.Texte, Function(t) t.Contains("2 Möglichkeiten"))
+        End Using
+        Assert.True(f.ob1.Visible And f.ob2.Visible)
+        f.ob1.PerformClick()
+        Assert.Equal({"41,8103", "5,7002"}, {f.txtWB.Text, f.txtSC.Text})
+        f.ob2.PerformClick()
+        Assert.Equal({"138,1897", "1,2280"}, {f.txtWB.Text, f.txtSC.Text})
+    End Sub
+
+    <Fact>
+    Sub LeeresAngehaktesFeldMeldet()
+        Dim f = Fenster.frmDreiecke
+        Using m As New Meldungen
+            Rechne(f.cbSA, "5", f.cbSB, "3", f.cbWC, "")
+            Application.DoEvents()
+            Assert.Contains(m.Texte, Function(t) t.Contains("darf leer sein"))
+        End Using
+        Assert.Equal("", f.txtSC.Text)
+    End Sub
+
+    <Fact>
+    Sub FarbeWaehlenUndBehalten()
+        Dim f = Fenster.frmDreiecke
+        Rechne(f.cbSA, "3", f.cbSB, "4", f.cbSC, "5")
+        ' Doppelklick auf die Winkelhalbierende wb öffnet frmColor
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txtWHB, {EventArgs.Empty})
+        Application.DoEvents()
+        Dim c = Fenster.frmColor
+        Dim feld = c.pnlFarben.Controls.Cast(Of Button)().First(Function(b) b.BackColor.ToArgb() <> f.txtWHB.BackColor.ToArgb())
+        feld.PerformClick()
+        c.btOK.PerformClick()
+        Assert.Equal(feld.BackColor.ToArgb(), f.txtWHB.BackColor.ToArgb())
+        Assert.Equal("6,0000", f.txtFA.Text)
+        ' beim Schließen in Dreiecke.ini gespeichert, beim nächsten Öffnen wieder geladen
+        f.Close()
+        Assert.Equal(feld.BackColor.ToArgb(), Zeige(Fenster.frmDreiecke).txtWHB.BackColor.ToArgb())
+    End Sub
+End Class
