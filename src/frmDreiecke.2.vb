@@ -322,6 +322,7 @@ Fehler:
         lblA.Visible = False
         lblB.Visible = False
         lblC.Visible = False
+        lblBG.Image = Nothing
         ' Refresh repaints the form at once rather than on the next idle paint.
         Refresh()
     End Sub

@@ -4,8 +4,8 @@ Partial Public Class frmDreiecke
     ''' <summary>
     ''' Draws the triangle onto lblBG. The three If blocks below test dWA and dWB against 90 degrees
     ''' and exclude each other, so at most one layout runs. When both angles are 90 or more, none
-    ''' runs and the panel stays cleared. Graphics from CreateGraphics are not kept by the control,
-    ''' so any repaint of lblBG wipes the figure until this runs again.
+    ''' runs and the panel stays cleared. The figure is drawn into lblBG.Image, so it survives a
+    ''' repaint of lblBG; btClear removes it.
     ''' </summary>
     Private Sub Dreieck_zeichnen()
 
@@ -28,8 +28,9 @@ Partial Public Class frmDreiecke
         ' or CInt on a value outside the Integer range.
         On Error GoTo Fehler
 
-        'Grafikobjekt erzeugen
-        dGraphic = lblBG.CreateGraphics
+        'Grafikobjekt erzeugen (in ein Bild, damit die Zeichnung ein Neuzeichnen von lblBG übersteht)
+        lblBG.Image = New Bitmap(lblBG.Width, lblBG.Height)
+        dGraphic = Graphics.FromImage(lblBG.Image)
 
         'Stift erzeugen
         dPstft = New System.Drawing.Pen(lblBG.BackColor)

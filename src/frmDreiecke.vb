@@ -135,6 +135,7 @@ Partial Public Class frmDreiecke
         ' -----------------------------------------------------------
 
         bolFormStart = True
+        frmDreiecke_Resize(sender, e) ' Lage der Felder nach der Skalierung des Fensters neu setzen
 
         Dim c$ ' Verwendet in der Routine für die Farbwerte
 
