@@ -11,7 +11,7 @@ Public Class frmHelpDreieck
             "Inkreisradius, Winkelhalbierende und Seitenhalbierende berechnet und das Dreieck gezeichnet." & vbCrLf & vbCrLf &
             "2. Zwei Lösungen" & vbCrLf &
             "Sind zwei Seiten und ein nicht eingeschlossener Winkel gegeben, kann es zwei Dreiecke geben." & vbCrLf &
-            "Dann erscheint ""Variante wählen"": mit den Knöpfen 1 und 2 wählen Sie das Dreieck." & vbCrLf & vbCrLf &
+            "Dann erscheint ""Variante wählen"": mit den beiden runden Knöpfen darunter wählen Sie das Dreieck." & vbCrLf & vbCrLf &
             "3. Zusatzlinien" & vbCrLf &
             "Die Häkchen neben Höhen, Umkreis, Inkreis, Winkelhalbierenden und Seitenhalbierenden sowie" & vbCrLf &
             "MSa, MSb, MSc (Mittelsenkrechte) blenden diese Linien in der Zeichnung ein oder aus." & vbCrLf &
@@ -20,7 +20,7 @@ Public Class frmHelpDreieck
             "+ und - vergrößern bzw. verkleinern die Zeichnung, die Pfeiltasten verschieben sie." & vbCrLf &
             """Normalgröße"" stellt die Fenstergröße wieder her. Die Maßeinheit ändert nur die Beschriftung." & vbCrLf & vbCrLf &
             "5. Farben" & vbCrLf &
-            "Ein Doppelklick auf ein Ergebnisfeld (oder auf den Text zur Mittelsenkrechten) öffnet die" & vbCrLf &
+            "Ein Doppelklick auf ein farbiges Feld (oder auf den Text zur Mittelsenkrechten) öffnet die" & vbCrLf &
             "Farbauswahl. ""Hintergrundfarbe"" und ""Schriftfarbe"" ändern Zeichenfläche und Eckpunkte," & vbCrLf &
             """Color reset"" stellt alle Farben zurück. Die Farben werden in Dreiecke.ini gespeichert." & vbCrLf & vbCrLf &
             "6. Bewerten und Löschen" & vbCrLf &

@@ -389,7 +389,7 @@ MyError:
         End If
 
         If bolHN Then
-            bolGleich = True
+            txtResult.Focus() : bolGleich = True
             ' R1 is turned into text here, so a fractional exponent is found only where the
             ' current culture writes a comma as decimal separator. A fractional exponent is
             ' allowed only for a real base (JP = 0).
