@@ -20,17 +20,22 @@ Public Class frmColor
 
     Private Sub btOK_Click(sender As Object, e As EventArgs) Handles btOK.Click
         Dim c As Color = lblNew.BackColor
-        ' Höhen, Winkel- und Seitenhalbierende haben je eine gemeinsame Farbe (so wird sie in Dreiecke.ini gespeichert)
         With frmDreiecke
             Select Case bolColor
                 Case 1 : .txtSA.BackColor = c
                 Case 2 : .txtSB.BackColor = c
                 Case 3 : .txtSC.BackColor = c
-                Case 4 To 6 : .txtHA.BackColor = c : .txtHB.BackColor = c : .txtHC.BackColor = c
+                Case 4 : .txtHA.BackColor = c
+                Case 5 : .txtHB.BackColor = c
+                Case 6 : .txtHC.BackColor = c
                 Case 7 : .txtRU.BackColor = c
                 Case 8 : .txtRI.BackColor = c
-                Case 9 To 11 : .txtWHA.BackColor = c : .txtWHB.BackColor = c : .txtWHC.BackColor = c
-                Case 12 To 14 : .txtSHA.BackColor = c : .txtSHB.BackColor = c : .txtSHC.BackColor = c
+                Case 9 : .txtWHA.BackColor = c
+                Case 10 : .txtWHB.BackColor = c
+                Case 11 : .txtWHC.BackColor = c
+                Case 12 : .txtSHA.BackColor = c
+                Case 13 : .txtSHB.BackColor = c
+                Case 14 : .txtSHC.BackColor = c
                 Case 15 : .cbMSA.BackColor = c : .cbMSB.BackColor = c : .cbMSC.BackColor = c
                 Case 16 : .lblBG.BackColor = c : .lblA.BackColor = c : .lblB.BackColor = c : .lblC.BackColor = c
                 Case 17 : .lblA.ForeColor = c : .lblB.ForeColor = c : .lblC.ForeColor = c

@@ -61,20 +61,26 @@ Public Class FrmDreieckeTests
     End Sub
 
     <Fact>
-    Sub FarbeWaehlenUndBehalten()
+    Sub FarbeWaehlenZeichnenUndBehalten()
         Dim f = Fenster.frmDreiecke
+        f.cbWHA.Checked = True : f.txtWHA.BackColor = Color.Pink : f.txtWHC.BackColor = Color.Pink
         Rechne(f.cbSA, "3", f.cbSB, "4", f.cbSC, "5")
-        ' Doppelklick auf die Winkelhalbierende wb öffnet frmColor
-        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txtWHB, {EventArgs.Empty})
+        ' Doppelklick auf die Winkelhalbierende wa öffnet frmColor
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txtWHA, {EventArgs.Empty})
         Application.DoEvents()
         Dim c = Fenster.frmColor
-        Dim feld = c.pnlFarben.Controls.Cast(Of Button)().First(Function(b) b.BackColor.ToArgb() <> f.txtWHB.BackColor.ToArgb())
-        feld.PerformClick()
+        Dim lila = Color.Purple.ToArgb()
+        c.pnlFarben.Controls.Cast(Of Button)().First(Function(b) b.BackColor.ToArgb() = lila).PerformClick()
         c.btOK.PerformClick()
-        Assert.Equal(feld.BackColor.ToArgb(), f.txtWHB.BackColor.ToArgb())
-        Assert.Equal("6,0000", f.txtFA.Text)
+        Assert.Equal(lila, f.txtWHA.BackColor.ToArgb())
+        Assert.NotEqual(lila, f.txtWHC.BackColor.ToArgb())
+        ' wa ist in ihrer Farbe gezeichnet
+        Dim bild As Bitmap = f.lblBG.Image
+        Assert.True(Enumerable.Range(0, bild.Width).Any(Function(x) Enumerable.Range(0, bild.Height).Any(Function(y) bild.GetPixel(x, y).ToArgb() = lila)))
         ' beim Schließen in Dreiecke.ini gespeichert, beim nächsten Öffnen wieder geladen
         f.Close()
-        Assert.Equal(feld.BackColor.ToArgb(), Zeige(Fenster.frmDreiecke).txtWHB.BackColor.ToArgb())
+        Application.DoEvents()
+        Assert.True(f.IsDisposed)
+        Assert.Equal(lila, Zeige(Fenster.frmDreiecke).txtWHA.BackColor.ToArgb())
     End Sub
 End Class
