@@ -4,8 +4,8 @@ Partial Public Class frmDreiecke
     ''' <summary>
     ''' Draws the triangle onto lblBG. The three If blocks below test dWA and dWB against 90 degrees
     ''' and exclude each other, so at most one layout runs. When both angles are 90 or more, none
-    ''' runs and the panel stays cleared. Graphics from CreateGraphics are not kept by the control,
-    ''' so any repaint of lblBG wipes the figure until this runs again.
+    ''' runs and the panel stays cleared. The figure is drawn into lblBG.Image, so it survives a
+    ''' repaint of lblBG; btClear removes it.
     ''' </summary>
     Private Sub Dreieck_zeichnen()
 
@@ -28,8 +28,9 @@ Partial Public Class frmDreiecke
         ' or CInt on a value outside the Integer range.
         On Error GoTo Fehler
 
-        'Grafikobjekt erzeugen
-        dGraphic = lblBG.CreateGraphics
+        'Grafikobjekt erzeugen (in ein Bild, damit die Zeichnung ein Neuzeichnen von lblBG übersteht)
+        lblBG.Image = New Bitmap(lblBG.Width, lblBG.Height)
+        dGraphic = Graphics.FromImage(lblBG.Image)
 
         'Stift erzeugen
         dPstft = New System.Drawing.Pen(lblBG.BackColor)
@@ -227,7 +228,7 @@ Partial Public Class frmDreiecke
                 dX1 = dXC * dZ
                 dY1 = dYC * dZ
                 dPstft.Width = 2
-                dPstft.Color = txtWHC.BackColor
+                dPstft.Color = txtWHA.BackColor
                 intX1 = CInt(dY + l + ShiftX)
                 intY1 = CInt(dX + ShiftY)
                 intX2 = CInt(dY + l + dX1 + ShiftX)
@@ -242,7 +243,7 @@ Partial Public Class frmDreiecke
                 dX1 = dXC * dZ
                 dY1 = dYC * dZ
                 dPstft.Width = 2
-                dPstft.Color = txtWHC.BackColor
+                dPstft.Color = txtWHB.BackColor
                 intX1 = CInt(dY + l - dX1 + ShiftX)
                 intY1 = CInt(dX - dY1 + ShiftY)
                 intX2 = CInt(dY + l + dB + ShiftX)
@@ -575,7 +576,7 @@ Partial Public Class frmDreiecke
                 dX1 = dXC * dZ
                 dY1 = dYC * dZ
                 dPstft.Width = 2
-                dPstft.Color = txtWHC.BackColor
+                dPstft.Color = txtWHA.BackColor
                 intX1 = CInt(dY + ShiftX)
                 intY1 = CInt(dX + ShiftY)
                 intX2 = CInt(dY + dX1 + ShiftX)
@@ -590,7 +591,7 @@ Partial Public Class frmDreiecke
                 dX1 = dXC * dZ
                 dY1 = dYC * dZ
                 dPstft.Width = 2
-                dPstft.Color = txtWHC.BackColor
+                dPstft.Color = txtWHB.BackColor
                 intX1 = CInt(dY + dB - dX1 + ShiftX)
                 intY1 = CInt(dX - dY1 + ShiftY)
                 intX2 = CInt(dY + dB + ShiftX)
@@ -912,7 +913,7 @@ Partial Public Class frmDreiecke
                 dX1 = dXC * dZ
                 dY1 = dYC * dZ
                 dPstft.Width = 2
-                dPstft.Color = txtWHC.BackColor
+                dPstft.Color = txtWHA.BackColor
                 intX1 = CInt(dY + ShiftX)
                 intY1 = CInt(dX + ShiftY)
                 intX2 = CInt(dY + dX1 + ShiftX)
@@ -927,7 +928,7 @@ Partial Public Class frmDreiecke
                 dX1 = dXC * dZ
                 dY1 = dYC * dZ
                 dPstft.Width = 2
-                dPstft.Color = txtWHC.BackColor
+                dPstft.Color = txtWHB.BackColor
                 intX1 = CInt(dY + dB - dX1 + ShiftX)
                 intY1 = CInt(dX - dY1 + ShiftY)
                 intX2 = CInt(dY + dB + ShiftX)
