@@ -41,7 +41,7 @@ Partial Class frmMain
             End If
         End If
 
-        If intKeyChar = 46 Then intKeyChar = 44
+        If intKeyChar = 46 Then intKeyChar = 44 : e.KeyChar = ","
         ' Without "#" there is only one number, so a second comma is rejected.
         If InStr(txtInput.Text, ",") > 0 And intKeyChar = 44 And InStr(txtInput.Text, "#") = 0 Then
             e.KeyChar = vbNullChar

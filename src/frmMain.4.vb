@@ -236,7 +236,7 @@ L0:     txtInput.Text = "ERROR"
 
         ' After a result or an operator key, the first digit replaces the display instead of being
         ' appended to it.
-        If bolGleich = -1 Then txtInput.Text = "" : bolGleich = 0
+        If bolGleich = -1 Or flgErgebnis = 1 Then txtInput.Text = "" : bolGleich = 0 : flgErgebnis = 0
         strZW = txtInput.Text
         If strZW = "" Then txtInput.Text = Taste : Exit Sub
         ' A lone "0" is replaced rather than extended, so "0" then "7" gives "7". The entry "0,"
@@ -380,6 +380,7 @@ L0:     txtInput.Text = "ERROR"
 
     Private Sub btGleich_Click(sender As Object, e As EventArgs) Handles btGleich.Click
         If txtInput.Text = "" Then Exit Sub
+        If bolPlus = False And bolMinus = False And bolDurch = False And bolMal = False And bolXhY = False And bolXuY = False Then dZW = CDbl(txtInput.Text)
         If bolPlus = True Then dZW = dZW + CDbl(txtInput.Text) : bolPlus = False
         If bolMinus = True Then dZW = dZW - CDbl(txtInput.Text) : bolMinus = False
         If bolMal = True Then dZW = dZW * CDbl(txtInput.Text) : bolMal = False
@@ -519,6 +520,14 @@ L0:     txtInput.Text = "ERROR"
         If bolMal = True Then dZW = dZW * CDbl(txtInput.Text) : bolMal = False
         If bolDurch = True Then dZW = dZW / CDbl(txtInput.Text) : bolDurch = False
         If bolXhY = True Then dZW = dZW ^ CDbl(txtInput.Text) : bolXhY = False
+        If bolXuY = True Then
+            Dim i As Integer = 0, result As Double = 1
+            For i = 1 To CInt(CDbl(txtInput.Text))
+                result = result * (dZW - i + 1) / i
+            Next
+            dZW = result
+            bolXuY = False
+        End If
         bolGleich = -1
         bolXhY = True
         lblZW.Text = CStr(dZW)

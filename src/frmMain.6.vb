@@ -413,10 +413,10 @@ Fehlermeldung:
 
         If txtDez.Text = "oct" Then
 
-            'Überprüfung ob kein Wert über 8 in Oct vorhanden
+            'Überprüfung ob kein Wert über 7 in Oct vorhanden
             For lngIndex = 1 To Len(strQuelle)
                 ' CInt on a non-digit character fails here as well and ends in ERROR.
-                If CInt(Mid(strQuelle, lngIndex, 1)) > 8 Then
+                If CInt(Mid(strQuelle, lngIndex, 1)) > 7 Then
                     txtInput.Text = "ERROR"
                     flgErgebnis = 1
                     Exit Sub
@@ -508,28 +508,28 @@ Fehlermeldung:
         ' The base switches to hex before a letter digit is appended, so the shown base always
         ' accepts A to F.
         txtDez.Text = "hex"
-        txtInput.Text = txtInput.Text + "A"
+        Zifferntasten("A")
     End Sub
     Private Sub btBh_Click(sender As Object, e As EventArgs) Handles btBh.Click
         txtDez.Text = "hex"
-        txtInput.Text = txtInput.Text + "B"
+        Zifferntasten("B")
     End Sub
     Private Sub btCh_Click(sender As Object, e As EventArgs) Handles btCh.Click
         txtDez.Text = "hex"
-        txtInput.Text = txtInput.Text + "C"
+        Zifferntasten("C")
     End Sub
     Private Sub btDh_Click(sender As Object, e As EventArgs) Handles btDh.Click
         txtDez.Text = "hex"
-        txtInput.Text = txtInput.Text + "D"
+        Zifferntasten("D")
     End Sub
     Private Sub btEh_Click(sender As Object, e As EventArgs) Handles btEh.Click
         txtDez.Text = "hex"
-        txtInput.Text = txtInput.Text + "E"
+        Zifferntasten("E")
 
     End Sub
     Private Sub btFh_Click(sender As Object, e As EventArgs) Handles btFh.Click
         txtDez.Text = "hex"
-        txtInput.Text = txtInput.Text + "F"
+        Zifferntasten("F")
     End Sub
     Private Sub btCX_Click(sender As Object, e As EventArgs) Handles btCX.Click
 

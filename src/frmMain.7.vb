@@ -492,8 +492,8 @@ Fehler:
         cbXin.Checked = False
         cbYin.Checked = False
         cbXYin.Checked = False
-        lblStatVorhX.Visible = True
-        lblStatVorhY.Visible = True
+        lblStatVorhX.Visible = False
+        lblStatVorhY.Visible = False
         lblStatVorhXY.Visible = False
 
         btInX.Visible = True

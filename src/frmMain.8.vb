@@ -226,18 +226,22 @@ L0:     txtInput.Text = "ERROR"
         ' This rounds to four decimals, half up: 0.12346 gives Int(1235.1)/10000 = 0.1235.
         intV2 = Int((intV2 * 10000) + 0.5) / 10000
         txtInput.Text = intV2
+        flgErgebnis = 1
     End Sub
 
     Private Sub btSummeXY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSummeXY.Click
         txtInput.Text = SInnProduktXY
+        flgErgebnis = 1
     End Sub
 
     Private Sub btRGX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btRGX.Click
         txtInput.Text = RGX
+        flgErgebnis = 1
     End Sub
 
     Private Sub btRGY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btRGY.Click
         txtInput.Text = RGY
+        flgErgebnis = 1
     End Sub
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
