@@ -227,8 +227,7 @@ Public Class FrmMainTests
         f.btCX.PerformClick() : f.btM1C.PerformClick()
         Tasten(f, f.bt5, f.btM1P, f.bt2, f.btInX, f.bt4, f.btInX)
         For Each t In {f.btM1R, f.btM1X, f.btNX, f.btSummeX, f.btMWX, f.btVX, f.btSAbwX, f.bt2DEC, f.bt2HEX}
-            Tasten(f, f.bt1, f.bt2, t, f.bt7)
-            Assert.Equal("7", f.txtInput.Text)
+            Assert.Equal("7", Tasten(f, f.bt1, f.bt2, t, f.bt7))
         Next
         ' auch eine Hex-Ziffer beginnt nach einem Ergebnis neu
         Tasten(f, f.bt1, f.bt2, f.bt2HEX, f.btAh)
@@ -330,8 +329,9 @@ Public Class FrmMainTests
         Assert.True(f.lblStatVorhXY.Visible)
         Assert.Equal({"1", "28", "X = 0,000 + 0,500 y", "Y = 0,000 + 2,000 x"}, {f.btRXY, f.btSummeXY, f.btRGX, f.btRGY}.Select(Function(b) Tasten(f, b)))
         ' nach r und RG beginnt die nächste Ziffer neu
-        f.btRGY.PerformClick() : f.bt7.PerformClick()
-        Assert.Equal("7", f.txtInput.Text)
+        For Each t In {f.btRXY, f.btSummeXY, f.btRGX, f.btRGY}
+            Assert.Equal("7", Tasten(f, f.bt1, t, f.bt7))
+        Next
         Assert.Equal(4, IO.File.ReadAllLines(DateinameXY).Length)
         ' Löschen schaltet alle "Daten vorhanden"-Lichter aus
         f.btCXY.PerformClick()
