@@ -49,13 +49,13 @@ Partial Public Class frmLinGS6x6
     End Sub
     Private Sub txtA15_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtA15.TextChanged
         lblA15.Text = txtA15.Text
-        lblA15.Text = txtA15.Text
+        lblA15G.Text = txtA15.Text
         Loeschen()
         Loesung_ausblenden()
     End Sub
     Private Sub txtA16_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtA16.TextChanged
         lblA16.Text = txtA16.Text
-        lblA16.Text = txtA16.Text
+        lblA16G.Text = txtA16.Text
         Loeschen()
         Loesung_ausblenden()
     End Sub

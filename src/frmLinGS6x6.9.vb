@@ -148,6 +148,25 @@ Partial Public Class frmLinGS6x6
         End If
     End Sub
     ''' <summary>
+    ''' Same key filter as for txtA12, for the six coefficient boxes of row 6.
+    ''' </summary>
+    Private Sub txtA6x_KeyPress1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtA61.KeyPress, txtA62.KeyPress, txtA63.KeyPress, txtA64.KeyPress, txtA65.KeyPress, txtA66.KeyPress
+        Dim Box As TextBox = sender
+        Dim ASCII = Asc(e.KeyChar)
+        If ASCII = 3 Or ASCII = 22 Then e.KeyChar = Chr(ASCII) : Exit Sub
+        If ASCII = 46 Then ASCII = 44
+        If InStr(1, Box.Text, ",") > 0 And ASCII = 44 Then ASCII = 0
+        If Box.Text = "" And ASCII = 44 Then Box.Text = "0," : Box.SelectionStart = Len(Box.Text) : ASCII = 0
+        If ASCII = 8 And Box.Text <> "" Then Box.SelectionStart = Len(Box.Text) : Exit Sub
+        If (InStr(1, Box.Text, "-") > 0 Or InStr(1, Box.Text, "+") > 0) And (ASCII = 45 Or ASCII = 43) Then ASCII = 0
+        Select Case Chr(ASCII)
+            Case "0", "1", "2", "3", "4", "5", "6", "7", "8", "9", ",", "-", "+"
+            Case Else
+                ASCII = 0
+        End Select
+        e.KeyChar = Chr(ASCII)
+    End Sub
+    ''' <summary>
     ''' Result fields are read-only for typing. Each key is replaced by an empty character, so their
     ''' text is set only from code.
     ''' </summary>

@@ -264,7 +264,7 @@ ExitButton:
         ' 86.
         X0 = -1 * xwert1 * 430 / (xwert2 - xwert1)
 
-        If X0 > 0 And Y0 < 430 Then
+        If X0 > 0 And X0 < 430 Then
             MeinGrafik.DrawLine(MeinStift, X0, 0, X0, 430)
         End If
 

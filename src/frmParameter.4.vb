@@ -237,7 +237,6 @@ err_Refresh:
     Private Sub txtIX1_TextChanged(sender As Object, e As EventArgs) Handles txtIX1.TextChanged
         If bolRefresh = True Then Exit Sub
         If bolZoom = 1 Then Exit Sub
-        bolRefresh = True
         ' bolReset is set by btReset_Click, so its six assignments do not each start a redraw.
         If bolReset = True Then Exit Sub
         If txtIX1.Text = "," Then
@@ -247,6 +246,7 @@ err_Refresh:
             txtIX1.Text = "-0,"
         Else
             If txtIX1.Text = "" Or txtIX2.Text = "" Or txtIY1.Text = "" Or txtIY2.Text = "" Then Exit Sub
+            bolRefresh = True
             btHilfslinien_Click(sender, e)
             btHilfslinien_Click(sender, e)
             bolRefresh = False

@@ -153,8 +153,8 @@ Partial Public Class frmParameter
 
                 If Err.Number > 0 Then GoTo Fehler
                 fx = 0
-                If Abs(f) > 1000000.0 Then GoTo weiter
-                If f < CDbl(txtIY2.Text) And f > CDbl(txtIY1.Text) Then
+                If Abs(c) > 1000000.0 Then GoTo weiter
+                If c < CDbl(txtIY2.Text) And c > CDbl(txtIY1.Text) Then
                     ' This maps the x range IX1..IX2 onto 0..430 pixels. For example, with IX1 =
                     ' -10 and IX2 = 10, a = 0 gives 215.
                     X1 = 0 + (a - CDbl(txtIX1.Text)) / (CDbl(txtIX2.Text) - CDbl(txtIX1.Text)) * 430

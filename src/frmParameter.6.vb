@@ -212,7 +212,7 @@ Partial Public Class frmParameter
                 a_y = 0
 
 
-                If y < CDbl(txtIY2.Text) And y > CDbl(txtIY1.Text) Then
+                If fkt2x < CDbl(txtIY2.Text) And fkt2x > CDbl(txtIY1.Text) Then
 
                     ' ZEichnen
 

@@ -174,7 +174,7 @@ Partial Public Class frmParameter
                 End If
                 X32 = 0
 
-                If zyPruef < CDbl(txtIY2.Text) And zyPruef > CDbl(txtIY1.Text) Then
+                If X3 < CDbl(txtIY2.Text) And X3 > CDbl(txtIY1.Text) Then
                     ' Maps the value from the txtIX1 to txtIX2 range onto 430 pixels. With -10 to
                     ' 10 and Y3 = 0, zx = 215.
                     zx = 0 + ((Y3 - CDbl(txtIX1.Text)) / (CDbl(txtIX2.Text) - CDbl(txtIX1.Text))) * 430

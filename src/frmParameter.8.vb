@@ -217,7 +217,7 @@ Partial Public Class frmParameter
                     '-------------------------------------------------------------------------------------------
                     'Nur Kurvenabschnitt in gewähltem Koordinatensystem zeichnen
                     '-------------------------------------------------------------------------------------------
-                    If GLTHoechsteStelle < CDbl(txtIY2.Text) And GLTHoechsteStelle > CDbl(txtIY1.Text) Then
+                    If Ya < CDbl(txtIY2.Text) And Ya > CDbl(txtIY1.Text) Then
                         '-------------------------------------------------------------------------------------------
                         'Koordinaten der zwei Punkte berechnen:
                         '-------------------------------------------------------------------------------------------
