@@ -227,6 +227,7 @@ ExitButton:
         ' Refresh repaints the form and erases earlier lines, because drawing through
         ' CreateGraphics is not kept.
         Refresh()
+        lblBG.Update()
 
         ' If any range field is empty, nothing is drawn after the refresh.
         If txtIX1.Text = "" Or txtIX2.Text = "" Or txtIY1.Text = "" Or txtIY2.Text = "" Then Exit Sub

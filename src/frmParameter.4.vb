@@ -194,7 +194,6 @@ err_Refresh:
         Dim intChar As Integer
 
         If bolRefresh = True Then Exit Sub
-        bolRefresh = True
         If CStr(e.KeyChar) = "-" Then
             e.KeyChar = ""
         Else
