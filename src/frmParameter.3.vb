@@ -227,6 +227,7 @@ ExitButton:
         ' Refresh repaints the form and erases earlier lines, because drawing through
         ' CreateGraphics is not kept.
         Refresh()
+        lblBG.Update()
 
         ' If any range field is empty, nothing is drawn after the refresh.
         If txtIX1.Text = "" Or txtIX2.Text = "" Or txtIY1.Text = "" Or txtIY2.Text = "" Then Exit Sub
@@ -264,7 +265,7 @@ ExitButton:
         ' 86.
         X0 = -1 * xwert1 * 430 / (xwert2 - xwert1)
 
-        If X0 > 0 And Y0 < 430 Then
+        If X0 > 0 And X0 < 430 Then
             MeinGrafik.DrawLine(MeinStift, X0, 0, X0, 430)
         End If
 
