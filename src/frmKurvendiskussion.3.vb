@@ -436,7 +436,6 @@ L0:
 
         If bolRefresh = True Then GoTo L0
         If bolZoom = 1 Then GoTo L0
-        bolRefresh = True            'Nicht zeichnen
         If bolReset = True Then GoTo L0
 
         ' Neuberechnung

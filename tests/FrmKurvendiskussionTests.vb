@@ -114,6 +114,8 @@ Public Class FrmKurvendiskussionTests
         Assert.Equal({"1", "3", "1", "3", "10"}, {f.txtIX1.Text, f.txtIX2.Text, f.txtIY1.Text, f.txtIY2.Text, f.lblZoom.Text})
         f.btReset.PerformClick()
         Assert.Equal({"-10", "1"}, {f.txtIX1.Text, f.lblZoom.Text})
+        ' Nach dem Zurücksetzen zeichnet eine Bereichsänderung wieder neu (bolRefresh bleibt nicht hängen).
+        Assert.False(f.bolRefresh)
     End Sub
 
     <Fact>
