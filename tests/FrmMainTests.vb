@@ -223,7 +223,7 @@ Public Class FrmMainTests
     <Fact>
     Sub NachErgebnisBeginntEineNeueZahl()
         Dim f = Hauptfenster()
-        If f.btCXY.Visible Then f.btCXY.PerformClick()
+        PaareLoeschen(f)
         f.btCX.PerformClick() : f.btM1C.PerformClick()
         Tasten(f, f.bt5, f.btM1P, f.bt2, f.btInX, f.bt4, f.btInX)
         For Each t In {f.btM1R, f.btM1X, f.btNX, f.btSummeX, f.btMWX, f.btVX, f.btSAbwX, f.bt2DEC, f.bt2HEX}
@@ -268,7 +268,7 @@ Public Class FrmMainTests
     <Fact>
     Sub StatistikXMitDatei()
         Dim f = Hauptfenster()
-        If f.btCXY.Visible Then f.btCXY.PerformClick()
+        PaareLoeschen(f)
         f.btCX.PerformClick()
         Assert.False(f.lblStatVorhX.Visible)
         Loesche("X.txt")
@@ -293,7 +293,7 @@ Public Class FrmMainTests
     <Fact>
     Sub StatistikYMitDatei()
         Dim f = Hauptfenster()
-        If f.btCXY.Visible Then f.btCXY.PerformClick()
+        PaareLoeschen(f)
         f.btCY.PerformClick()
         Loesche("Y.txt")
         Using New Dateidialoge
@@ -313,10 +313,15 @@ Public Class FrmMainTests
         f.btCY.PerformClick()
     End Sub
 
+    ''' <summary>Löscht die Paardaten früherer Tests; C(x,y) ist erst nach einem eingegebenen Paar sichtbar.</summary>
+    Private Sub PaareLoeschen(f As frmMain)
+        f.txtInput.Text = "0 # 0" : f.btInXY.PerformClick() : f.btCXY.PerformClick()
+    End Sub
+
     <Fact>
     Sub PaarstatistikMitRegression()
         Dim f = Hauptfenster()
-        If f.btCXY.Visible Then f.btCXY.PerformClick()
+        PaareLoeschen(f)
         f.btCX.PerformClick() : f.btCY.PerformClick()
         Assert.Equal("#-Zeichen fehlt!", Tasten(f, f.bt1, f.btInXY))
         Loesche("XY.txt")
