@@ -19,26 +19,6 @@ Public Class FrmFunktionenTests
         GetType(Control).GetMethod(Methode, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
-    ''' <summary>Füllt die InputBox (ein Form mit diesem Titel) aus und bestätigt sie mit OK.</summary>
-    Private Class Eingabe
-        Implements IDisposable
-        Private ReadOnly Titel As String, Antwort As String
-        Private WithEvents Uhr As New Timer With {.Interval = 50, .Enabled = True}
-        Sub New(Titel As String, Antwort As String)
-            Me.Titel = Titel : Me.Antwort = Antwort
-        End Sub
-        Private Sub Uhr_Tick(sender As Object, e As EventArgs) Handles Uhr.Tick
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                If f.Text <> Titel Then Continue For
-                f.Controls.OfType(Of TextBox)().First().Text = Antwort
-                f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
-            Next
-        End Sub
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Uhr.Dispose()
-        End Sub
-    End Class
-
     <Fact>
     Sub Gleich_RechnetFormelMitX()
         Dim f = Fenster_Funktionen()

@@ -170,29 +170,6 @@ Public Class FrmParameterTests
         f.btCF1.PerformClick() : f.btCF2.PerformClick() : f.btCA.PerformClick()
     End Sub
 
-    ''' <summary>Füllt das Eingabefenster (InputBox) mit dem Titel, sobald es erscheint, und bestätigt es.</summary>
-    Private Class Eingabe
-        Implements IDisposable
-        Private ReadOnly Titel, Antwort As String
-        Private WithEvents Uhr As New Timer With {.Interval = 50, .Enabled = True}
-
-        Sub New(titel As String, antwort As String)
-            Me.Titel = titel : Me.Antwort = antwort
-        End Sub
-
-        Private Sub Uhr_Tick(sender As Object, e As EventArgs) Handles Uhr.Tick
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                If f.Text <> Titel Then Continue For
-                f.Controls.OfType(Of TextBox)().Single().Text = Antwort
-                f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Uhr.Dispose()
-        End Sub
-    End Class
-
     <Fact>
     Sub GespeicherteFormelnWaehlenSpeichernUndLoeschen()
         Dim f = Bereit()

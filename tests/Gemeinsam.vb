@@ -46,3 +46,26 @@ Class Meldungen
         Uhr.Dispose()
     End Sub
 End Class
+
+''' <summary>Füllt die InputBox mit diesem Titel aus, sobald sie erscheint, und bestätigt sie mit OK.</summary>
+Class Eingabe
+    Implements IDisposable
+    Private ReadOnly Titel, Antwort As String
+    Private WithEvents Uhr As New Timer With {.Interval = 50, .Enabled = True}
+
+    Sub New(Titel As String, Antwort As String)
+        Me.Titel = Titel : Me.Antwort = Antwort
+    End Sub
+
+    Private Sub Uhr_Tick(sender As Object, e As EventArgs) Handles Uhr.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.Text <> Titel Then Continue For
+            f.Controls.OfType(Of TextBox)().Single().Text = Antwort
+            f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Uhr.Dispose()
+    End Sub
+End Class
