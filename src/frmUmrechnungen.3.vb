@@ -63,7 +63,7 @@ Partial Public Class frmUmrechnungen
             Case "mbar (Millibar)"
                 txtD2.Text = CStr(Wert * 1000)
             Case "mmHg (mm Quecksilber)" 'mm Hg=mm Quecksilbers
-                txtD2.Text = CStr(CStr((Wert / 0.001333224) * 1000000! + 0.5) / 1000000)
+                txtD2.Text = CStr(Int((Wert / 0.001333224) * 1000000! + 0.5) / 1000000)
             Case "atm (phys.Atmosp.)"
                 txtD2.Text = CStr(Wert / 1.01325)
             Case "at (techn.Atmosp.)"
@@ -240,27 +240,27 @@ FehlerL:
         End Select
         Einheit2 = cbTE2.Text
         Select Case Einheit2
-            ' Each result is kept to two decimals by scaling by 100, converting with CLng and
-            ' dividing by 100. For example, 37.7777 °C gives 3777.77 + 0.5, which CLng turns into
-            ' 3778, so 37.78 is shown.
+            ' Each result is kept to two decimals by scaling by 100, rounding with CLng and
+            ' dividing by 100. For example, 37.7777 °C gives 3777.77, which CLng rounds to 3778,
+            ' so 37.78 is shown.
             Case "°C (Celsius)"
-                txtT2.Text = CStr(CLng(Wert * 100 + 0.5) / 100)
+                txtT2.Text = CStr(CLng(Wert * 100) / 100)
             Case "°F (Fahrenheit)"
-                txtT2.Text = CStr(CLng((Wert * 9 / 5 + 32) * 100 + 0.5) / 100)
+                txtT2.Text = CStr(CLng((Wert * 9 / 5 + 32) * 100) / 100)
             Case "K (Kelvin)"
-                txtT2.Text = CStr(CLng((Wert + 273.15) * 100 + 0.5) / 100)
+                txtT2.Text = CStr(CLng((Wert + 273.15) * 100) / 100)
             Case "°R (Réaumur)"
-                txtT2.Text = CStr(CLng((Wert * 0.8 * 100 + 0.5)) / 100)
+                txtT2.Text = CStr(CLng((Wert * 0.8 * 100)) / 100)
             Case "°Ra (Rankine)"
-                txtT2.Text = CStr(CLng((Wert * 1.8 + 491.67) * 100 + 0.5) / 100)
+                txtT2.Text = CStr(CLng((Wert * 1.8 + 491.67) * 100) / 100)
             Case "°Rø (Rømer)"
-                txtT2.Text = CStr(CLng((Wert * 21 / 40 + 7.5) * 100 + 0.5) / 100)
+                txtT2.Text = CStr(CLng((Wert * 21 / 40 + 7.5) * 100) / 100)
             Case "°De (Delisle)"
                 ' Delisle counts downward from 150 at 0 °C, so 100 - Wert is taken before scaling
                 ' by 1.5. For example, 0 °C gives 150.
-                txtT2.Text = CStr(CLng(((100 - Wert) * 1.5 * 100 + 0.5)) / 100)
+                txtT2.Text = CStr(CLng(((100 - Wert) * 1.5 * 100)) / 100)
             Case "°N (Newton)"
-                txtT2.Text = CStr((CLng(Wert * 0.33 * 100 + 0.5)) / 100)
+                txtT2.Text = CStr((CLng(Wert * 0.33 * 100)) / 100)
         End Select
         Exit Sub
 FehlerT:

@@ -26,6 +26,22 @@ Public Class FrmUmrechnungenTests
         Assert.Equal(erwartet, Math.Round(CDbl(f.Controls("txt" & g & "2").Text), 4))
     End Sub
 
+    ''' <summary>Temperaturen auf zwei Stellen richtig gerundet, mmHg ohne aufgeschlagenes 5E-07.</summary>
+    <Theory>
+    <InlineData("T", "K (Kelvin)", "°C (Celsius)", "0", "-273,15")>
+    <InlineData("T", "°F (Fahrenheit)", "K (Kelvin)", "212", "373,15")>
+    <InlineData("T", "°F (Fahrenheit)", "°C (Celsius)", "0", "-17,78")>
+    <InlineData("D", "Pa (Pascal)", "mmHg (mm Quecksilber)", "0", "0")>
+    <InlineData("D", "Pa (Pascal)", "mmHg (mm Quecksilber)", "133,3224", "1")>
+    Sub GerundetOhneAufschlag(g As String, e1 As String, e2 As String, wert As String, erwartet As String)
+        Dim f = Zeige(Fenster.frmUmrechnungen)
+        f.Controls("cb" & g & "E1").Text = e1
+        f.Controls("cb" & g & "E2").Text = e2
+        f.Controls("txt" & g & "1").Text = ""
+        f.Controls("txt" & g & "1").Text = wert
+        Assert.Equal(erwartet, f.Controls("txt" & g & "2").Text)
+    End Sub
+
     <Fact>
     Sub FarbeJeEinheit()
         Dim f = Zeige(Fenster.frmUmrechnungen)
