@@ -325,6 +325,7 @@ MyError:
         ' R1 and J1 come from the display and serve as the second operand. Each flag below is
         ' cleared after its operation runs.
         R1J1(txtResult.Text)
+        If txtResult.Text = "ERROR" Then Exit Sub
 
         If bolPlus = True Then
             R2 = R1 + RS

@@ -63,6 +63,10 @@ Public Class FrmKomplexTests
         Dim f = Komplex()
         Tasten(f, f.bt3, f.btVZPlus, f.btVZPlus, f.bt4, f.btJ, f.btH2)
         Assert.Equal("ERROR", f.txtResult.Text)
+        ' "=" auf leerer Anzeige rechnet nicht mit dem alten Operanden weiter.
+        Tasten(f, f.btC, f.bt3, f.btVZPlus, f.bt4, f.btJ, f.btPlus, f.btGleich)
+        Assert.Equal("ERROR", f.txtResult.Text)
+        f.btC.PerformClick()
     End Sub
 
     <Fact>
