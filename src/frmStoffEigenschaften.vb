@@ -884,7 +884,10 @@ ENDE:
         Else
             ' Wenn der im Textfeld stehende Eintrag schon im Array vorhanden ist,
             ' den Eintrag anzeigen.
-            lblIndexStoff.Text = i + 1
+            For i = 1 To 300
+                If arrEFST(0, i) = cbEFST.Text Then Exit For
+            Next
+            lblIndexStoff.Text = i
             cbEFST.Text = arrEFST(0, i)
             txtLAK.Text = arrEFST(1, i)
             txtKAK.Text = arrEFST(2, i)

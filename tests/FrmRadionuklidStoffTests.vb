@@ -74,6 +74,29 @@ Public Class FrmRadionuklidStoffTests
     End Sub
 
     <Fact>
+    Sub FestDSNeuZeigtDenGezeigtenStoff()
+        Dim datei = Path.Combine(Ordner, "fest.txt")
+        Dim alt = If(File.Exists(datei), File.ReadAllBytes(datei), Nothing)
+        Try
+            File.WriteAllLines(datei, {"Stoff|a|b|c|d|e|f|g", "Zinn|1||||||Z", "Blei|2||||||B", "Kupfer|3||||||K"})
+            Fenster.frmStoffEigenschaften.Close()
+            Dim f As frmStoffEigenschaften
+            Using New Meldungen
+                f = Zeige(Fenster.frmStoffEigenschaften)
+            End Using
+            ' Blei steht in der sortierten Liste zuerst, Kupfer an zweiter Stelle; in der Datei sind es die Zeilen 2 und 3.
+            For Each n In {"Kupfer", "Blei"}
+                f.cbEFST.Text = n
+                f.btEigenNeu.PerformClick()
+                Assert.Equal(n & "|" & n(0), f.cbEFST.Text & "|" & f.txtSVW.Text)
+            Next
+        Finally
+            Fenster.frmStoffEigenschaften.Close()
+            If alt Is Nothing Then File.Delete(datei) Else File.WriteAllBytes(datei, alt)
+        End Try
+    End Sub
+
+    <Fact>
     Sub DoppelklickUebergibtWertAnHauptfenster()
         Dim h = Hauptfenster()
         Using New Meldungen
