@@ -206,6 +206,8 @@ L0:     txtInput.Text = "ERROR"
 
     Private Sub btKomma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btKomma.Click
         On Error GoTo L0
+        ' After a result or an operator key the comma starts a new number, as a digit does.
+        If bolGleich = -1 Or flgErgebnis = 1 Then txtInput.Text = "" : bolGleich = 0
 
         ' With a "#" in the entry, the text before it and the text after it are treated as
         ' separate numbers, each of which may hold one comma.

@@ -44,6 +44,14 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
+    Sub KommaNachRechenzeichenBeginntNeueZahl()
+        Dim f = Hauptfenster()
+        Assert.Equal("1,5", Tasten(f, f.bt3, f.btMal, f.btKomma, f.bt5, f.btGleich))
+        Assert.Equal("1,25", Tasten(f, f.bt2, f.btKomma, f.bt5, f.btMal, f.btKomma, f.bt5, f.btGleich))
+        Assert.Equal("0,5", Tasten(f, f.bt2, f.btGleich, f.btKomma, f.bt5))
+    End Sub
+
+    <Fact>
     Sub Prozent()
         Dim f = Hauptfenster()
         Assert.Equal("30", Tasten(f, f.bt2, f.bt0, f.bt0, f.btMal, f.bt1, f.bt5, f.btProzent))
