@@ -219,7 +219,7 @@ L0:     txtInput.Text = "ERROR"
             If flgKomma = 1 Then
                 ' The comma belongs to the part before the "#", so the flag is cleared and the
                 ' part after it may take a comma of its own.
-                If flgKomma = 1 And CDbl(Mid(txtInput.Text, 1, InStr(txtInput.Text, ","))) > 0 And InStr(DM, ",") = 0 Then flgKomma = 0
+                If flgKomma = 1 And InStr(DF, ",") > 0 And InStr(DM, ",") = 0 Then flgKomma = 0
             End If
         End If
 

@@ -358,6 +358,17 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
+    Sub KommaImPaarBeiXUnterEinsOderNegativ()
+        Dim f = Hauptfenster()
+        PaareLoeschen(f)
+        Assert.Equal("0,5 # 2,5", Tasten(f, f.bt0, f.btKomma, f.bt5, f.btSharp, f.bt2, f.btKomma, f.bt5))
+        f.btInXY.PerformClick()
+        Assert.Equal({"1", "1,25"}, {f.btNX, f.btSummeXY}.Select(Function(b) Tasten(f, b)))
+        Assert.Equal("-0,5 # 2,5", Tasten(f, f.bt0, f.btKomma, f.bt5, f.btPM, f.btSharp, f.bt2, f.btKomma, f.bt5))
+        f.btCXY.PerformClick()
+    End Sub
+
+    <Fact>
     Sub Schliessen()
         Dim f = Hauptfenster()
         f.AnwendungSchließenToolStripMenuItem.PerformClick()
