@@ -15,6 +15,7 @@ Partial Public Class frmMain
     Private Sub btInX_Click(sender As System.Object, e As System.EventArgs) Handles btInX.Click
         On Error GoTo Fehler
         bXYXY = "X"
+        Dim dbWert As Double = CDbl(txtInput.Text)  'keine Zahl -> Fehler, bevor gezählt wird
 
         ' The count is raised before the limit check, so the 200th input is refused and data
         ' occupies columns 1 to 199 of the 201 columns.
@@ -251,6 +252,7 @@ Fehler:
 
     Private Sub btInY_Click(sender As System.Object, e As System.EventArgs) Handles btInY.Click
         On Error GoTo Fehler
+        Dim dbWert As Double = CDbl(txtInput.Text)  'keine Zahl -> Fehler, bevor gezählt wird
 
         DatenanzahlY += 1
 

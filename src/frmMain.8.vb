@@ -35,6 +35,9 @@ Partial Public Class frmMain
         ' The counters are raised before the limit check, so the 200th pair triggers the message
         ' and is not stored. Data rows run from 1 to 199.
         bolGleich = -1
+        ' A value CDbl cannot parse jumps to L0 and shows ERROR, before anything is counted.
+        db1 = CDbl(Mid(txtInput.Text, 1, lng2 - 1))
+        db2 = CDbl(Mid(txtInput.Text, lng2 + 2, lng1 - lng2 - 1))
         DatenanzahlXY += 1
         DatenanzahlX += 1
         DatenanzahlY += 1
@@ -67,9 +70,6 @@ Partial Public Class frmMain
             PictureBox1.Visible = False
         End If
 
-        ' A value CDbl cannot parse jumps to L0 and shows ERROR.
-        db1 = CDbl(Mid(txtInput.Text, 1, lng2 - 1))
-        db2 = CDbl(Mid(txtInput.Text, lng2 + 2, lng1 - lng2 - 1))
         DatensummeX = DatensummeX + db1
         ' Both means divide by the pair count, not by the single-variable counts.
         MittelwertX = DatensummeX / DatenanzahlXY

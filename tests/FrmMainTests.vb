@@ -321,6 +321,25 @@ Public Class FrmMainTests
         f.btCY.PerformClick()
     End Sub
 
+    <Fact>
+    Sub AbgelehnterWertZaehltNicht()
+        Dim f = Hauptfenster()
+        PaareLoeschen(f)
+        f.btCX.PerformClick() : f.btCY.PerformClick()
+        For Each t In {(f.btInX, f.btNX, f.btMWX), (f.btInY, f.btNY, f.btMWY)}
+            f.txtInput.Text = "" : t.Item1.PerformClick()
+            Assert.Equal("ERROR", f.txtInput.Text)
+            Tasten(f, f.bt2, t.Item1) : Tasten(f, f.bt4, t.Item1)
+            Assert.Equal({"2", "3"}, {t.Item2, t.Item3}.Select(Function(b) Tasten(f, b)))
+        Next
+        f.btCX.PerformClick() : f.btCY.PerformClick()
+        f.txtInput.Text = "A # 4" : f.btInXY.PerformClick()
+        Assert.Equal("ERROR", f.txtInput.Text)
+        Tasten(f, f.bt2, f.btSharp, f.bt1, f.btInXY) : Tasten(f, f.bt4, f.btSharp, f.bt1, f.btInXY)
+        Assert.Equal({"2", "3"}, {f.btNX, f.btMWX}.Select(Function(b) Tasten(f, b)))
+        f.btCXY.PerformClick()
+    End Sub
+
     ''' <summary>Löscht die Paardaten früherer Tests; C(x,y) ist erst nach einem eingegebenen Paar sichtbar.</summary>
     Private Sub PaareLoeschen(f As frmMain)
         f.txtInput.Text = "0 # 0" : f.btInXY.PerformClick() : f.btCXY.PerformClick()
