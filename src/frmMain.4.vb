@@ -206,6 +206,8 @@ L0:     txtInput.Text = "ERROR"
 
     Private Sub btKomma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btKomma.Click
         On Error GoTo L0
+        ' After a result or an operator key the comma starts a new number, as a digit does.
+        If bolGleich = -1 Or flgErgebnis = 1 Then txtInput.Text = "" : bolGleich = 0
 
         ' With a "#" in the entry, the text before it and the text after it are treated as
         ' separate numbers, each of which may hold one comma.
@@ -217,7 +219,7 @@ L0:     txtInput.Text = "ERROR"
             If flgKomma = 1 Then
                 ' The comma belongs to the part before the "#", so the flag is cleared and the
                 ' part after it may take a comma of its own.
-                If flgKomma = 1 And CDbl(Mid(txtInput.Text, 1, InStr(txtInput.Text, ","))) > 0 And InStr(DM, ",") = 0 Then flgKomma = 0
+                If flgKomma = 1 And InStr(DF, ",") > 0 And InStr(DM, ",") = 0 Then flgKomma = 0
             End If
         End If
 

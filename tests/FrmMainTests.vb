@@ -44,6 +44,14 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
+    Sub KommaNachRechenzeichenBeginntNeueZahl()
+        Dim f = Hauptfenster()
+        Assert.Equal("1,5", Tasten(f, f.bt3, f.btMal, f.btKomma, f.bt5, f.btGleich))
+        Assert.Equal("1,25", Tasten(f, f.bt2, f.btKomma, f.bt5, f.btMal, f.btKomma, f.bt5, f.btGleich))
+        Assert.Equal("0,5", Tasten(f, f.bt2, f.btGleich, f.btKomma, f.bt5))
+    End Sub
+
+    <Fact>
     Sub Prozent()
         Dim f = Hauptfenster()
         Assert.Equal("30", Tasten(f, f.bt2, f.bt0, f.bt0, f.btMal, f.bt1, f.bt5, f.btProzent))
@@ -313,6 +321,25 @@ Public Class FrmMainTests
         f.btCY.PerformClick()
     End Sub
 
+    <Fact>
+    Sub AbgelehnterWertZaehltNicht()
+        Dim f = Hauptfenster()
+        PaareLoeschen(f)
+        f.btCX.PerformClick() : f.btCY.PerformClick()
+        For Each t In {(f.btInX, f.btNX, f.btMWX), (f.btInY, f.btNY, f.btMWY)}
+            f.txtInput.Text = "" : t.Item1.PerformClick()
+            Assert.Equal("ERROR", f.txtInput.Text)
+            Tasten(f, f.bt2, t.Item1) : Tasten(f, f.bt4, t.Item1)
+            Assert.Equal({"2", "3"}, {t.Item2, t.Item3}.Select(Function(b) Tasten(f, b)))
+        Next
+        f.btCX.PerformClick() : f.btCY.PerformClick()
+        f.txtInput.Text = "A # 4" : f.btInXY.PerformClick()
+        Assert.Equal("ERROR", f.txtInput.Text)
+        Tasten(f, f.bt2, f.btSharp, f.bt1, f.btInXY) : Tasten(f, f.bt4, f.btSharp, f.bt1, f.btInXY)
+        Assert.Equal({"2", "3"}, {f.btNX, f.btMWX}.Select(Function(b) Tasten(f, b)))
+        f.btCXY.PerformClick()
+    End Sub
+
     ''' <summary>Löscht die Paardaten früherer Tests; C(x,y) ist erst nach einem eingegebenen Paar sichtbar.</summary>
     Private Sub PaareLoeschen(f As frmMain)
         f.txtInput.Text = "0 # 0" : f.btInXY.PerformClick() : f.btCXY.PerformClick()
@@ -346,6 +373,17 @@ Public Class FrmMainTests
             f.menXYtxtLaden.PerformClick()
         End Using
         Assert.Equal({"3", "1", "28"}, {f.btNX, f.btRXY, f.btSummeXY}.Select(Function(b) Tasten(f, b)))
+        f.btCXY.PerformClick()
+    End Sub
+
+    <Fact>
+    Sub KommaImPaarBeiXUnterEinsOderNegativ()
+        Dim f = Hauptfenster()
+        PaareLoeschen(f)
+        Assert.Equal("0,5 # 2,5", Tasten(f, f.bt0, f.btKomma, f.bt5, f.btSharp, f.bt2, f.btKomma, f.bt5))
+        f.btInXY.PerformClick()
+        Assert.Equal({"1", "1,25"}, {f.btNX, f.btSummeXY}.Select(Function(b) Tasten(f, b)))
+        Assert.Equal("-0,5 # 2,5", Tasten(f, f.bt0, f.btKomma, f.bt5, f.btPM, f.btSharp, f.bt2, f.btKomma, f.bt5))
         f.btCXY.PerformClick()
     End Sub
 
