@@ -186,6 +186,7 @@ Fehlerroutine:
         ' Refresh runs before the input checks, so empty or invalid ranges leave the plotting area
         ' blank.
         Me.Refresh()                                            'alte Darstellung überschreiben
+        lblBG.Update()
         If txtIX1.Text = "" Or txtIX2.Text = "" Or txtIY1.Text = "" Or txtIY2.Text = "" Then Exit Sub 'keine Daten vorhanden, abbrechen
 
         intXmin = CDbl(txtIX1.Text)

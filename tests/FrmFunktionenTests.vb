@@ -88,6 +88,31 @@ Public Class FrmFunktionenTests
     End Sub
 
     <Fact>
+    Sub Zeichenflaeche_AchsenSichtbarNachOeffnen_R_Zoom()
+        Dim f = Fenster_Funktionen()
+        Do While f.Timer1.Enabled                                   'erstes Zeichnen nach dem Öffnen
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        f.BringToFront()
+        Dim Achsen = Function()
+                         Application.DoEvents()
+                         Dim Bild As New Bitmap(430, 430)
+                         Using g = Graphics.FromImage(Bild)
+                             g.CopyFromScreen(f.lblBG.PointToScreen(Point.Empty), Point.Empty, Bild.Size)
+                         End Using
+                         Return {Bild.GetPixel(215, 20), Bild.GetPixel(20, 215)}.All(Function(c) c.ToArgb() = f.lblFHA.BackColor.ToArgb())
+                     End Function
+        Assert.True(Achsen(), "nach dem Öffnen")
+        f.btReset.PerformClick()
+        Assert.True(Achsen(), "nach R")
+        Ausloesen(f.lblBG, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 215, 215, 0))
+        Assert.Equal("10", f.lblZoom.Text)
+        Assert.True(Achsen(), "nach dem Zoom")
+        f.btReset.PerformClick()
+    End Sub
+
+    <Fact>
     Sub GespeicherteFunktion_Speichern_Laden_Loeschen()
         Dim f = Fenster_Funktionen()
         Dim Datei = IO.Path.Combine(Taschenrechner.My.Application.Info.DirectoryPath, "Functions.txt")
