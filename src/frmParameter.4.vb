@@ -21,9 +21,6 @@ Partial Public Class frmParameter
         If txtIX1.Text = "-" Or txtIX2.Text = "-" Or txtIY1.Text = "-" Or txtIY2.Text = "-" Then Exit Sub
         If txtXA.Text = "" Then Exit Sub
         If txtYA.Text = "" Then Exit Sub
-        ' A step of exactly "0" would give a pixel spacing of zero, and the loops below would then
-        ' never leave their start position.
-        If txtXA.Text = "0" Or txtYA.Text = "0" Then Exit Sub
         dblIX1 = txtIX1.Text
         dblIX2 = txtIX2.Text
         dblIY1 = txtIY1.Text
@@ -65,6 +62,9 @@ Partial Public Class frmParameter
         ' 10 with step 1 gives 430 / 20 * 1 = 21.5 pixels.
         sngAX = 430 / (dblIX2 - dblIX1) * dblXA
         sngAY = 430 / (dblIY2 - dblIY1) * dblYA
+        ' A step of 0 or a reversed range gives no positive pixel spacing, and the loops below would
+        ' then never end.
+        If sngAX <= 0 Or sngAY <= 0 Then Exit Sub
 
         ' Each loop starts at count 1, so no helper line is drawn at X0 or Y0 itself.
         lngCount = 1

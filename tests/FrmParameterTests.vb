@@ -124,6 +124,20 @@ Public Class FrmParameterTests
     End Sub
 
     <Fact>
+    Sub UmgekehrterBereichUndSchrittNullKommaNullHaengenNicht()
+        Dim f = Bereit()
+        f.btReset.PerformClick()
+        Using m As New Meldungen
+            f.txtIX2.Text = "-20"
+            Assert.Contains(m.Texte, Function(t) t.StartsWith("Der linke Wert des Def.-Bereichs"))
+        End Using
+        f.btReset.PerformClick()
+        f.txtXA.Text = "0,0"
+        f.btCFkt.PerformClick()
+        f.btReset.PerformClick()
+    End Sub
+
+    <Fact>
     Sub FormelBearbeitenUndInDieFelderUebernehmen()
         Dim f = Bereit()
         f.btC.PerformClick()
