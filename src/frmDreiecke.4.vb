@@ -242,9 +242,8 @@ Fehler:
                 Exit Sub
             ElseIf ob2.Checked = True Then
                 Dim dbetR As Double
-                Dim dbetRb As Double
                 dbetR = 180 - dbet
-                dbetRb = dbetR * dPI / 180
+                dWBb = dbetR * dPI / 180
                 txtWB.Text = Format(dbetR, "0.0000")
                 dWB = dbetR
                 dWC = 180 - dWA - dbetR
@@ -382,8 +381,7 @@ Fehler:
                     Exit Sub
                 End If
 
-                Dim dNeuWAb As Double
-                dNeuWAb = dNeuWA * dPI / 180
+                dWAb = dNeuWA * dPI / 180
                 txtWA.Text = Format(dNeuWA, "0.0000")
                 dWA = dNeuWA
                 dWC = 180 - dWB - dNeuWA
@@ -505,9 +503,8 @@ Fehler:
                 Exit Sub
             ElseIf ob2.Checked = True Then
                 Dim dw2 As Double
-                Dim dw2b As Double
                 dw2 = 180 - dtempwl
-                dw2b = dw2 * dPI / 180
+                dWCb = dw2 * dPI / 180
                 txtWC.Text = Format(dw2, "0.0000")
                 dWC = dw2
                 dWB = 180 - dWA - dw2

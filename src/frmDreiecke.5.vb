@@ -165,7 +165,7 @@ Partial Public Class frmDreiecke
                 ElseIf ob2.Checked = True Then
                     ' ob2 takes the obtuse supplement 180° − alpha.
                     da7 = 180 - dWAx1
-                    Dim da7b As Double = da7 * dPI / 180
+                    dWAb = da7 * dPI / 180
                     txtWA.Text = Format$(da7, "0.0000")
                     dWA = da7
                     dWB = 180 - dWC - da7
@@ -316,7 +316,7 @@ Fehler:
                 ElseIf ob2.Checked = True Then
                     ' ob2 takes the obtuse supplement 180° − gamma.
                     da7 = 180 - dWCx1
-                    Dim da7b As Double = da7 * dPI / 180
+                    dWCb = da7 * dPI / 180
                     txtWC.Text = Format$(da7, "0.0000")
                     dWC = da7
                     dWA = 180 - dWB - da7
@@ -462,7 +462,7 @@ Fehler:
                     ElseIf ob2.Checked = True Then
                         ' ob2 takes the obtuse supplement 180° − beta.
                         dDZ2 = 180 - dWB1
-                        Dim dWB2b As Double = dDZ2 * dPI / 180
+                        dWBb = dDZ2 * dPI / 180
                         txtWB.Text = Format$(dDZ2, "0.0000")
                         dWB = dDZ2
                         dWA = 180 - dWC - dDZ2

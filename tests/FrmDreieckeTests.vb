@@ -50,6 +50,24 @@ Public Class FrmDreieckeTests
     End Sub
 
     <Fact>
+    Sub ZweiteVarianteSeitenhalbierende()
+        ' Kurze Seite 3, lange Seite 4, Winkel 30 gegenüber der kurzen: ob2 gibt den stumpfen Winkel 138,19°,
+        ' die Seitenhalbierende durch seine Ecke ist 1,1198 (in allen sechs Fällen)
+        Dim f = Fenster.frmDreiecke
+        Dim faelle = {(f.cbSA, f.cbSB, f.cbWA, f.txtSHB), (f.cbSB, f.cbSA, f.cbWB, f.txtSHA),
+                      (f.cbSA, f.cbSC, f.cbWA, f.txtSHC), (f.cbSC, f.cbSA, f.cbWC, f.txtSHA),
+                      (f.cbSB, f.cbSC, f.cbWB, f.txtSHC), (f.cbSC, f.cbSB, f.cbWC, f.txtSHB)}
+        Dim werte As New List(Of String)
+        For Each fall In faelle
+            f.ob1.Checked = False : f.ob2.Checked = True
+            Rechne(fall.Item1, "3", fall.Item2, "4", fall.Item3, "30")
+            werte.Add(fall.Item4.Text)
+        Next
+        f.ob2.Checked = False
+        Assert.Equal(Enumerable.Repeat("1,1198", 6), werte)
+    End Sub
+
+    <Fact>
     Sub LeeresAngehaktesFeldMeldet()
         Dim f = Fenster.frmDreiecke
         Using m As New Meldungen
