@@ -384,14 +384,14 @@ Fehler:
             Varianten_Zuruecksetzen()
 
             dWCb = dWC * dPI / 180
-            ' Winkel alpha = allg. Winkel A berechnen
-            dWA = 90
-            dWAb = 90 * dPI / 180
-            txtWA.Text = "90,0000"
             ' Winkel beta = allg. Winkel B berechnen
-            dWB = 180 - dWA - dWC
-            dWBb = dWB * dPI / 180
-            txtWB.Text = Format$(dWB, "0.0000")
+            dWB = 90
+            dWBb = 90 * dPI / 180
+            txtWB.Text = "90,0000"
+            ' Winkel alpha = allg. Winkel A berechnen
+            dWA = 180 - dWB - dWC
+            dWAb = dWA * dPI / 180
+            txtWA.Text = Format$(dWA, "0.0000")
             ' Seite a mit dem allg. Winkel A berechnen
             dSA = dSC * Math.Sin(dWAb) / Math.Sin(dWCb)
             txtSA.Text = Format$(dSA, "0.0000")

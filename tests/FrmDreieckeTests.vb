@@ -68,6 +68,14 @@ Public Class FrmDreieckeTests
     End Sub
 
     <Fact>
+    Sub GrenzfallRechterWinkelBeiB()
+        ' b = 2, c = 1, C = 30: c ist die Höhe b·sin C, der rechte Winkel liegt bei B
+        Dim f = Fenster.frmDreiecke
+        Rechne(f.cbSB, "2", f.cbSC, "1", f.cbWC, "30")
+        Assert.Equal({"60,0000", "90,0000", "1,7321"}, {f.txtWA.Text, f.txtWB.Text, f.txtSA.Text})
+    End Sub
+
+    <Fact>
     Sub LeeresAngehaktesFeldMeldet()
         Dim f = Fenster.frmDreiecke
         Using m As New Meldungen
