@@ -134,6 +134,7 @@ Partial Public Class frmDreiecke
         End If
         If (dWA <> Nothing And dWC <> Nothing And dSC <> Nothing) And
            txtWB.Text = "" And txtSA.Text = "" And txtSB.Text = "" Then
+            If dWA + dWC >= 180 Then Call modwAsBwC() : Exit Sub ' meldet die Winkelsumme A + C
             dWB = 180 - dWA - dWC
             dWBb = dWB * dPI / 180
             txtWB.Text = dWB
@@ -142,6 +143,7 @@ Partial Public Class frmDreiecke
 
         If (dWB <> Nothing And dWC <> Nothing And dSC <> Nothing) And
            txtWA.Text = "" And txtSA.Text = "" And txtSB.Text = "" Then
+            If dWB + dWC >= 180 Then Call modwBsAwC() : Exit Sub ' meldet die Winkelsumme B + C
             dWA = 180 - dWB - dWC
             dWAb = dWA * dPI / 180
             txtWA.Text = dWA
@@ -158,6 +160,7 @@ Partial Public Class frmDreiecke
 
         If (dWA <> Nothing And dWB <> Nothing And dSB <> Nothing) And
            txtWC.Text = "" And txtSA.Text = "" And txtSC.Text = "" Then
+            If dWA + dWB >= 180 Then Call modwAsCwB() : Exit Sub ' meldet die Winkelsumme A + B
             dWC = 180 - dWA - dWB
             dWCb = dWC * dPI / 180
             txtWC.Text = dWC
@@ -166,6 +169,7 @@ Partial Public Class frmDreiecke
 
         If (dWB <> Nothing And dWC <> Nothing And dSB <> Nothing) And
            txtWA.Text = "" And txtSA.Text = "" And txtSC.Text = "" Then
+            If dWB + dWC >= 180 Then Call modwBsAwC() : Exit Sub ' meldet die Winkelsumme B + C
             dWA = 180 - dWB - dWC
             dWAb = dWA * dPI / 180
             txtWA.Text = dWA
@@ -185,6 +189,7 @@ Partial Public Class frmDreiecke
 
         If (dWA <> Nothing And dWC <> Nothing And dSA <> Nothing) And
            txtWB.Text = "" And txtSB.Text = "" And txtSC.Text = "" Then
+            If dWA + dWC >= 180 Then Call modwAsBwC() : Exit Sub ' meldet die Winkelsumme A + C
             dWB = 180 - dWA - dWC
             dWBb = dPI * dWB / 180
             txtWB.Text = dWB
@@ -193,6 +198,7 @@ Partial Public Class frmDreiecke
 
         If (dWA <> Nothing And dWB <> Nothing And dSA <> Nothing) And
            txtWC.Text = "" And txtSB.Text = "" And txtSC.Text = "" Then
+            If dWA + dWB >= 180 Then Call modwAsCwB() : Exit Sub ' meldet die Winkelsumme A + B
             dWC = 180 - dWA - dWB
             dWCb = dWC * dPI / 180
             txtWC.Text = dWC

@@ -76,6 +76,24 @@ Public Class FrmDreieckeTests
     End Sub
 
     <Fact>
+    Sub WinkelsummeZweierWinkelMeldet()
+        ' Zwei gegebene Winkel mit der Summe 180 und eine Seite: jede der neun Kombinationen meldet die Winkelsumme
+        Dim f = Fenster.frmDreiecke
+        Dim erwartet As New List(Of String), ist As New List(Of String)
+        For Each w In {(f.cbWA, f.cbWB, "A + B"), (f.cbWA, f.cbWC, "A + C"), (f.cbWB, f.cbWC, "B + C")}
+            For Each s In {f.cbSA, f.cbSB, f.cbSC}
+                Using m As New Meldungen
+                    Rechne(w.Item1, "100", w.Item2, "80", s, "5")
+                    Application.DoEvents()
+                    erwartet.Add("Die Winkelsumme " & w.Item3 & " >=180°." & vbNewLine & "Das ergibt kein Dreieck.|5")
+                    ist.Add(String.Join("/", m.Texte) & "|" & f.txtSA.Text & f.txtSB.Text & f.txtSC.Text)
+                End Using
+            Next
+        Next
+        Assert.Equal(erwartet, ist)
+    End Sub
+
+    <Fact>
     Sub LeeresAngehaktesFeldMeldet()
         Dim f = Fenster.frmDreiecke
         Using m As New Meldungen
