@@ -50,6 +50,50 @@ Public Class FrmDreieckeTests
     End Sub
 
     <Fact>
+    Sub ZweiteVarianteSeitenhalbierende()
+        ' Kurze Seite 3, lange Seite 4, Winkel 30 gegenüber der kurzen: ob2 gibt den stumpfen Winkel 138,19°,
+        ' die Seitenhalbierende durch seine Ecke ist 1,1198 (in allen sechs Fällen)
+        Dim f = Fenster.frmDreiecke
+        Dim faelle = {(f.cbSA, f.cbSB, f.cbWA, f.txtSHB), (f.cbSB, f.cbSA, f.cbWB, f.txtSHA),
+                      (f.cbSA, f.cbSC, f.cbWA, f.txtSHC), (f.cbSC, f.cbSA, f.cbWC, f.txtSHA),
+                      (f.cbSB, f.cbSC, f.cbWB, f.txtSHC), (f.cbSC, f.cbSB, f.cbWC, f.txtSHB)}
+        Dim werte As New List(Of String)
+        For Each fall In faelle
+            f.ob1.Checked = False : f.ob2.Checked = True
+            Rechne(fall.Item1, "3", fall.Item2, "4", fall.Item3, "30")
+            werte.Add(fall.Item4.Text)
+        Next
+        f.ob2.Checked = False
+        Assert.Equal(Enumerable.Repeat("1,1198", 6), werte)
+    End Sub
+
+    <Fact>
+    Sub GrenzfallRechterWinkelBeiB()
+        ' b = 2, c = 1, C = 30: c ist die Höhe b·sin C, der rechte Winkel liegt bei B
+        Dim f = Fenster.frmDreiecke
+        Rechne(f.cbSB, "2", f.cbSC, "1", f.cbWC, "30")
+        Assert.Equal({"60,0000", "90,0000", "1,7321"}, {f.txtWA.Text, f.txtWB.Text, f.txtSA.Text})
+    End Sub
+
+    <Fact>
+    Sub WinkelsummeZweierWinkelMeldet()
+        ' Zwei gegebene Winkel mit der Summe 180 und eine Seite: jede der neun Kombinationen meldet die Winkelsumme
+        Dim f = Fenster.frmDreiecke
+        Dim erwartet As New List(Of String), ist As New List(Of String)
+        For Each w In {(f.cbWA, f.cbWB, "A + B"), (f.cbWA, f.cbWC, "A + C"), (f.cbWB, f.cbWC, "B + C")}
+            For Each s In {f.cbSA, f.cbSB, f.cbSC}
+                Using m As New Meldungen
+                    Rechne(w.Item1, "100", w.Item2, "80", s, "5")
+                    Application.DoEvents()
+                    erwartet.Add("Die Winkelsumme " & w.Item3 & " >=180°." & vbNewLine & "Das ergibt kein Dreieck.|5")
+                    ist.Add(String.Join("/", m.Texte) & "|" & f.txtSA.Text & f.txtSB.Text & f.txtSC.Text)
+                End Using
+            Next
+        Next
+        Assert.Equal(erwartet, ist)
+    End Sub
+
+    <Fact>
     Sub LeeresAngehaktesFeldMeldet()
         Dim f = Fenster.frmDreiecke
         Using m As New Meldungen
