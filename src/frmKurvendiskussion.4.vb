@@ -189,6 +189,8 @@ Fehler:
         End If
 
         strFormel = MultiplikationszeichenEinfuegen(strFormel)
+        strFormel = Replace(strFormel, "(PI)", "(3.14159265358979)")
+        strFormel = Replace(strFormel, "(E)", "(2.71828182845905)")
         txtX.Text = Replace(txtX.Text, ",", ".")
         ' Only the literal text (X) is replaced, so the value is inserted only where X stands in
         ' parentheses.

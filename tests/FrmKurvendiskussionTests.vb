@@ -87,6 +87,17 @@ Public Class FrmKurvendiskussionTests
     End Sub
 
     <Fact>
+    Sub WertAnDerStelleMitPiUndE()
+        Dim f = Zeige(Fenster.frmKurvendiskussion)
+        f.txtF.Text = "SIN((PI)/2)"
+        f.btGleich.PerformClick()
+        Assert.Equal("1", f.lblErgebnis.Text)
+        f.txtF.Text = "(E)"
+        f.btGleich.PerformClick()
+        Assert.StartsWith("2,718", f.lblErgebnis.Text)
+    End Sub
+
+    <Fact>
     Sub FunktionsfelderZeichnen()
         Dim f = Zeige(Fenster.frmKurvendiskussion)
         f.btReset.PerformClick()
