@@ -68,7 +68,7 @@ Partial Public Class frmKurvendiskussion
 
         If txtC Is Nothing OrElse txtC.Text = "" Then
             dC = 0
-            sAnzeigeC = "+"
+            sAnzeigeC = ""
         Else
             dC = CDbl(txtC.Text)
             If dC >= 0.0 Then sAnzeigeC = "+" & Format(dC, "0.########") & "*(X)^2"

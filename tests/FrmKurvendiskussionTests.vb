@@ -53,6 +53,12 @@ Public Class FrmKurvendiskussionTests
     End Sub
 
     <Fact>
+    Sub AnalyseLinear()
+        Dim f = Analyse("", "", "", "2", "-5")
+        Assert.Equal({"+2*(X)-5", "2,5000"}, {f.txtFKT1.Text, f.txtP01X.Text})
+    End Sub
+
+    <Fact>
     Sub EnterSpringtInsNaechsteKoeffizientenfeld()
         Dim f = Analyse("1", "2", "3", "4", "5")
         For Each t In {f.txtC, f.txtD, f.txtE}
