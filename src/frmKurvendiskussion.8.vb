@@ -310,8 +310,8 @@ Partial Public Class frmKurvendiskussion
                 strGlei = QuadGlei(dC, dD, dF)
                 'Nullstellen ermitteln:
                 iPos1 = InStr(1, strGlei, "|")
-                strWert = CDbl(Mid(strGlei, 1, iPos1 - 1))
-                strPo1 = CDbl(Mid(strGlei, iPos1 + 1, Len(strGlei) - iPos1))
+                strWert = Mid(strGlei, 1, iPos1 - 1)
+                strPo1 = Mid(strGlei, iPos1 + 1, Len(strGlei) - iPos1)
                 If strWert = "" Then
                     txtP01X.Text = ""
                     txtP01Y.Text = ""

@@ -59,6 +59,13 @@ Public Class FrmKurvendiskussionTests
     End Sub
 
     <Fact>
+    Sub Analyse2GradesOhneReelleNullstellen()
+        Dim f = Analyse("", "", "1", "2", "5")
+        Assert.Empty(Nullstellen(f))
+        Assert.Equal({"-1,0000", "4,0000", "min", "5"}, {f.txtPE1X.Text, f.txtPE1Y.Text, f.lblMMPE1.Text, f.txtPYY.Text})
+    End Sub
+
+    <Fact>
     Sub EnterSpringtInsNaechsteKoeffizientenfeld()
         Dim f = Analyse("1", "2", "3", "4", "5")
         For Each t In {f.txtC, f.txtD, f.txtE}
