@@ -287,12 +287,15 @@ FEHLFKT:
                 ' Marks that an error comes from evaluating the formula. Errors outside the loop,
                 ' such as an unconvertible pen width, end without a message.
                 intBremse = 1
+                On Error Resume Next
                 strFormelX1 = Replace(strFormel, "(X)", "(" & strXVARI & ")")
                 strFormelX2 = Replace(strFormel, "(X)", "(" & strXVARI2 & ")")
                 dblY1 = sc.Eval(strFormelX1)
                 dblY2 = sc.Eval(strFormelX2)
 
                 If Err.Number = 5 Then
+                ElseIf Err.Number > 0 Then
+                    GoTo FehlerUnd91
                 ElseIf dblY1 < CDbl(txtIY2.Text) And dblY1 > CDbl(txtIY1.Text) Then
                     dblSY10 = 0 + (((dblXI - CDbl(txtIX1.Text)) / ((CDbl(txtIX2.Text) - CDbl(txtIX1.Text)))) * 430)
                     dblSY20 = 0 + (((dblXI + (CDbl(txtIX2.Text) - CDbl(txtIX1.Text)) / intIntervall - CDbl(txtIX1.Text)) / (CDbl(txtIX2.Text) - CDbl(txtIX1.Text))) * 430)

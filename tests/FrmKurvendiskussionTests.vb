@@ -129,6 +129,20 @@ Public Class FrmKurvendiskussionTests
     End Sub
 
     <Fact>
+    Sub Funktion1UeberspringtUndefiniertePunkte()
+        Dim f = Zeige(Fenster.frmKurvendiskussion)
+        f.btReset.PerformClick()
+        f.lblF1.BackColor = Color.Orange
+        f.txtFKT1.Text = "SQR((X))"
+        Using m As New Meldungen
+            f.btF1.PerformClick()
+            f.txtFKT1.Text = ""                 ' sonst zeichnet btReset sie in späteren Tests mit
+            Assert.Empty(m.Texte)
+        End Using
+        Assert.True(Bildpunkte(f, Color.Orange) > 100)
+    End Sub
+
+    <Fact>
     Sub KlickUndZoom()
         Dim f = Zeige(Fenster.frmKurvendiskussion)
         f.btReset.PerformClick()
