@@ -130,7 +130,7 @@ L0:
         ' Nullinie Y-Achse
 
         X0 = CLng(-1 * IX1 * 430 / (IX2 - IX1))
-        If X0 > 0 And Y0 < 430 Then g.DrawLine(p, X0, 0, X0, 430)
+        If X0 > 0 And X0 < 430 Then g.DrawLine(p, X0, 0, X0, 430)
 
 L0:
     End Sub

@@ -28,6 +28,13 @@ Public Class FrmKurvendiskussionTests
         End Using
     End Function
 
+    Private Function Bildpunkt(f As frmKurvendiskussion, x As Integer, y As Integer) As Integer
+        Using bmp As New Bitmap(430, 430), g = Graphics.FromImage(bmp)
+            g.CopyFromScreen(f.lblBG.PointToScreen(Point.Empty), Point.Empty, bmp.Size)
+            Return bmp.GetPixel(x, y).ToArgb()
+        End Using
+    End Function
+
     Private Function Nullstellen(f As frmKurvendiskussion) As String()
         Return {f.txtP01X.Text, f.txtP02X.Text, f.txtP03X.Text, f.txtP04X.Text}.Where(Function(s) s <> "").OrderBy(Function(s) CDbl(s)).ToArray()
     End Function
@@ -169,6 +176,17 @@ Public Class FrmKurvendiskussionTests
             Assert.Equal(Color.Blue.ToArgb(), bmp.GetPixel(100, 215 - 68).ToArgb())
             Assert.NotEqual(Color.Blue.ToArgb(), bmp.GetPixel(100, 215 - 43).ToArgb())
         End Using
+    End Sub
+
+    <Fact>
+    Sub YAchseBeiPositivemWertebereich()
+        Dim f = Zeige(Fenster.frmKurvendiskussion)
+        f.btReset.PerformClick()
+        f.lblFHA.BackColor = Color.Blue
+        f.txtIX1.Text = "-5" : f.txtIY1.Text = "1"
+        ' x -5..10 auf 430 Punkten: die y-Achse steht bei 143, die x-Achse (Y0 = 478) außerhalb.
+        Assert.Equal(Color.Blue.ToArgb(), Bildpunkt(f, 143, 300))
+        f.btReset.PerformClick()
     End Sub
 
     <Fact>
