@@ -371,7 +371,6 @@ L0:
     Private Sub txtYA_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtYA.KeyPress
 
         If bolRefresh = True Then GoTo L0     'Nicht zeichnen
-        bolRefresh = True                     'Nur einmal zeichnen
 
         ' - ausfiltern
 

@@ -190,6 +190,17 @@ Public Class FrmKurvendiskussionTests
     End Sub
 
     <Fact>
+    Sub BereichZeichnetNachTasteInYAbstNeu()
+        Dim f = Zeige(Fenster.frmKurvendiskussion)
+        f.btReset.PerformClick()
+        f.lblFHA.BackColor = Color.Blue
+        Ausloesen(f.txtYA, "OnKeyPress", New KeyPressEventArgs("2"c))
+        f.txtIX1.Text = "-5"
+        Assert.Equal(Color.Blue.ToArgb(), Bildpunkt(f, 143, 100))
+        f.btReset.PerformClick()
+    End Sub
+
+    <Fact>
     Sub HilfeZeigtText()
         Dim f = Zeige(Fenster.frmKurvendiskussion)
         f.btHelp.PerformClick()
