@@ -28,6 +28,13 @@ Public Class FrmKurvendiskussionTests
         End Using
     End Function
 
+    Private Function Bildpunkt(f As frmKurvendiskussion, x As Integer, y As Integer) As Integer
+        Using bmp As New Bitmap(430, 430), g = Graphics.FromImage(bmp)
+            g.CopyFromScreen(f.lblBG.PointToScreen(Point.Empty), Point.Empty, bmp.Size)
+            Return bmp.GetPixel(x, y).ToArgb()
+        End Using
+    End Function
+
     Private Function Nullstellen(f As frmKurvendiskussion) As String()
         Return {f.txtP01X.Text, f.txtP02X.Text, f.txtP03X.Text, f.txtP04X.Text}.Where(Function(s) s <> "").OrderBy(Function(s) CDbl(s)).ToArray()
     End Function
@@ -50,6 +57,19 @@ Public Class FrmKurvendiskussionTests
         Assert.Equal({"1,0000", "0,0000", "min"}, {f.txtPE1X.Text, f.txtPE1Y.Text, f.lblMMPE1.Text})
         Assert.Equal({"-1,0000", "4,0000", "max"}, {f.txtPE2X.Text, f.txtPE2Y.Text, f.lblMMPE2.Text})
         Assert.Equal({"0,0000", "2,0000"}, {f.txtPW1X.Text, f.txtPW1Y.Text})
+    End Sub
+
+    <Fact>
+    Sub AnalyseLinear()
+        Dim f = Analyse("", "", "", "2", "-5")
+        Assert.Equal({"+2*(X)-5", "2,5000"}, {f.txtFKT1.Text, f.txtP01X.Text})
+    End Sub
+
+    <Fact>
+    Sub Analyse2GradesOhneReelleNullstellen()
+        Dim f = Analyse("", "", "1", "2", "5")
+        Assert.Empty(Nullstellen(f))
+        Assert.Equal({"-1,0000", "4,0000", "min", "5"}, {f.txtPE1X.Text, f.txtPE1Y.Text, f.lblMMPE1.Text, f.txtPYY.Text})
     End Sub
 
     <Fact>
@@ -87,6 +107,17 @@ Public Class FrmKurvendiskussionTests
     End Sub
 
     <Fact>
+    Sub WertAnDerStelleMitPiUndE()
+        Dim f = Zeige(Fenster.frmKurvendiskussion)
+        f.txtF.Text = "SIN((PI)/2)"
+        f.btGleich.PerformClick()
+        Assert.Equal("1", f.lblErgebnis.Text)
+        f.txtF.Text = "(E)"
+        f.btGleich.PerformClick()
+        Assert.StartsWith("2,718", f.lblErgebnis.Text)
+    End Sub
+
+    <Fact>
     Sub FunktionsfelderZeichnen()
         Dim f = Zeige(Fenster.frmKurvendiskussion)
         f.btReset.PerformClick()
@@ -102,6 +133,20 @@ Public Class FrmKurvendiskussionTests
         End Using
         Assert.True(Bildpunkte(f, Color.Lime) > 300)
         Assert.True(Bildpunkte(f, Color.Magenta) > 300)
+    End Sub
+
+    <Fact>
+    Sub Funktion1UeberspringtUndefiniertePunkte()
+        Dim f = Zeige(Fenster.frmKurvendiskussion)
+        f.btReset.PerformClick()
+        f.lblF1.BackColor = Color.Orange
+        f.txtFKT1.Text = "SQR((X))"
+        Using m As New Meldungen
+            f.btF1.PerformClick()
+            f.txtFKT1.Text = ""                 ' sonst zeichnet btReset sie in späteren Tests mit
+            Assert.Empty(m.Texte)
+        End Using
+        Assert.True(Bildpunkte(f, Color.Orange) > 100)
     End Sub
 
     <Fact>
@@ -131,6 +176,28 @@ Public Class FrmKurvendiskussionTests
             Assert.Equal(Color.Blue.ToArgb(), bmp.GetPixel(100, 215 - 68).ToArgb())
             Assert.NotEqual(Color.Blue.ToArgb(), bmp.GetPixel(100, 215 - 43).ToArgb())
         End Using
+    End Sub
+
+    <Fact>
+    Sub YAchseBeiPositivemWertebereich()
+        Dim f = Zeige(Fenster.frmKurvendiskussion)
+        f.btReset.PerformClick()
+        f.lblFHA.BackColor = Color.Blue
+        f.txtIX1.Text = "-5" : f.txtIY1.Text = "1"
+        ' x -5..10 auf 430 Punkten: die y-Achse steht bei 143, die x-Achse (Y0 = 478) außerhalb.
+        Assert.Equal(Color.Blue.ToArgb(), Bildpunkt(f, 143, 300))
+        f.btReset.PerformClick()
+    End Sub
+
+    <Fact>
+    Sub BereichZeichnetNachTasteInYAbstNeu()
+        Dim f = Zeige(Fenster.frmKurvendiskussion)
+        f.btReset.PerformClick()
+        f.lblFHA.BackColor = Color.Blue
+        Ausloesen(f.txtYA, "OnKeyPress", New KeyPressEventArgs("2"c))
+        f.txtIX1.Text = "-5"
+        Assert.Equal(Color.Blue.ToArgb(), Bildpunkt(f, 143, 100))
+        f.btReset.PerformClick()
     End Sub
 
     <Fact>
