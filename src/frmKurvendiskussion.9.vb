@@ -59,7 +59,7 @@ Partial Public Class frmKurvendiskussion
 
         If txtB Is Nothing OrElse txtB.Text = "" Then
             dB = 0
-            sAnzeigeB = "+"
+            sAnzeigeB = ""
         Else
             dB = CDbl(txtB.Text)
             If dB > 0.0 Then sAnzeigeB = "+" & Format(dB, "0.########") & "*(X)^3"
@@ -99,7 +99,7 @@ Partial Public Class frmKurvendiskussion
 
         ' Terms are joined with their own sign prefixes, so neighbouring terms can give doubled
         ' signs such as "+-3". "--" is replaced first, then the mixed pairs collapse to one sign.
-        ' An empty term "+" vanishes the same way: "+" & "+2*(X)^2" gives "+2*(X)^2".
+        ' An empty term adds no text, so no sign of its own.
         txtFKT1.Text = Replace(txtFKT1.Text, "--", "-")
         txtFKT1.Text = Replace(txtFKT1.Text, "++", "+")
         txtFKT1.Text = Replace(txtFKT1.Text, "-+", "-")

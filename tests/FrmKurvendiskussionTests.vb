@@ -63,6 +63,7 @@ Public Class FrmKurvendiskussionTests
     Sub AnalyseLinear()
         Dim f = Analyse("", "", "", "2", "-5")
         Assert.Equal({"+2*(X)-5", "2,5000"}, {f.txtFKT1.Text, f.txtP01X.Text})
+        Assert.Equal("1*(X)^4", Analyse("1", "", "", "", "").txtFKT1.Text)    'kein Rechenzeichen am Ende
     End Sub
 
     <Fact>
