@@ -89,12 +89,12 @@ Public Class FrmFunktionenTests
 
     <Fact>
     Sub Zeichenflaeche_AchsenSichtbarNachOeffnen_R_Zoom()
+        Fenster.frmFunktionen.Close()                               'neu öffnen, oben auf dem Bildschirm
         Dim f = Fenster_Funktionen()
         Do While f.Timer1.Enabled                                   'erstes Zeichnen nach dem Öffnen
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         Loop
-        f.BringToFront()
         Dim Achsen = Function()
                          Application.DoEvents()
                          Dim Bild As New Bitmap(430, 430)
