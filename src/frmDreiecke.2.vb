@@ -36,7 +36,7 @@ Partial Public Class frmDreiecke
             e.KeyChar = e.KeyChar
         ElseIf vallPos = 1 And Len(strVal) > 1 Then
             ' The key is dropped because the new text is written straight into the box.
-            e.KeyChar = ControlChars.NullChar : txtSC.Text = Mid(strVal, vallPos + 1, Len(CDbl(strVal) - vallPos))
+            e.KeyChar = ControlChars.NullChar : txtSC.Text = Mid(strVal, vallPos + 1, Len(strVal) - vallPos)
         End If
         Exit Sub
 Fehler:
@@ -59,7 +59,7 @@ Fehler:
             If e.KeyChar = "," And varTxt = "" Then txtWA.Text = "0," : txtWA.Select(Len(txtWA.Text), 1) : e.KeyChar = ControlChars.NullChar : Exit Sub
             e.KeyChar = e.KeyChar
         ElseIf vallPos = 1 And Len(strVal) > 1 Then
-            e.KeyChar = ControlChars.NullChar : txtWA.Text = Mid(strVal, vallPos + 1, Len(CDbl(strVal) - vallPos))
+            e.KeyChar = ControlChars.NullChar : txtWA.Text = Mid(strVal, vallPos + 1, Len(strVal) - vallPos)
         End If
         Exit Sub
 Fehler:
@@ -73,7 +73,7 @@ Fehler:
         On Error GoTo Fehler
         Dim varWA As Double = CDbl(txtWA.Text)
         ' Focus is returned to the box so the angle can be corrected before moving on.
-        If varWA >= 180 Then MsgBox("Der Winkel A muß kleiner 180° und größer als 0°  sein, " & ControlChars.CrLf & "damit ein Dreieck konstruierbar wird.", MsgBoxStyle.Critical, "Fehler") : txtWA.Focus()
+        If varWA <= 0 Or varWA >= 180 Then MsgBox("Der Winkel A muß kleiner 180° und größer als 0°  sein, " & ControlChars.CrLf & "damit ein Dreieck konstruierbar wird.", MsgBoxStyle.Critical, "Fehler") : txtWA.Focus()
 Fehler:
     End Sub
 
@@ -93,7 +93,7 @@ Fehler:
             If e.KeyChar = "," And varTxt = "" Then txtWB.Text = "0," : txtWB.Select(Len(txtWB.Text), 1) : e.KeyChar = ControlChars.NullChar : Exit Sub
             e.KeyChar = e.KeyChar
         ElseIf vallPos = 1 And Len(strVal) > 1 Then
-            e.KeyChar = ControlChars.NullChar : txtWB.Text = Mid(strVal, vallPos + 1, Len(CDbl(strVal) - vallPos))
+            e.KeyChar = ControlChars.NullChar : txtWB.Text = Mid(strVal, vallPos + 1, Len(strVal) - vallPos)
         End If
         Exit Sub
 Fehler:
@@ -105,7 +105,7 @@ Fehler:
     Private Sub txtWB_LostFocus(ByVal sender As Object, e As EventArgs) Handles txtWB.LostFocus
         On Error GoTo Fehler
         Dim varWB As Double = CDbl(txtWB.Text)
-        If varWB >= 180 Then MsgBox("Der Winkel A muß kleiner 180° und größer als 0°  sein, " & ControlChars.CrLf & "damit ein Dreieck konstruierbar wird.", MsgBoxStyle.Critical, "Fehler") : txtWB.Focus()
+        If varWB <= 0 Or varWB >= 180 Then MsgBox("Der Winkel A muß kleiner 180° und größer als 0°  sein, " & ControlChars.CrLf & "damit ein Dreieck konstruierbar wird.", MsgBoxStyle.Critical, "Fehler") : txtWB.Focus()
 Fehler:
     End Sub
 
@@ -125,7 +125,7 @@ Fehler:
             If e.KeyChar = "," And varTxt = "" Then txtWC.Text = "0," : txtWC.Select(Len(txtWC.Text), 1) : e.KeyChar = ControlChars.NullChar : Exit Sub
             e.KeyChar = e.KeyChar
         ElseIf vallPos = 1 And Len(strVal) > 1 Then
-            e.KeyChar = ControlChars.NullChar : txtWC.Text = Mid(strVal, vallPos + 1, Len(CDbl(strVal) - vallPos))
+            e.KeyChar = ControlChars.NullChar : txtWC.Text = Mid(strVal, vallPos + 1, Len(strVal) - vallPos)
         End If
         Exit Sub
 Fehler:
@@ -137,7 +137,7 @@ Fehler:
     Private Sub txtWC_LostFocus(ByVal sender As Object, e As EventArgs) Handles txtWC.LostFocus
         On Error GoTo Fehler
         Dim varWC As Double = CDbl(txtWC.Text)
-        If varWC >= 180 Then MsgBox("Der Winkel A muß kleiner 180° und größer als 0°  sein, " & ControlChars.CrLf & "damit ein Dreieck konstruierbar wird.", MsgBoxStyle.Critical, "Fehler") : txtWC.Focus()
+        If varWC <= 0 Or varWC >= 180 Then MsgBox("Der Winkel A muß kleiner 180° und größer als 0°  sein, " & ControlChars.CrLf & "damit ein Dreieck konstruierbar wird.", MsgBoxStyle.Critical, "Fehler") : txtWC.Focus()
 Fehler:
     End Sub
 
@@ -234,7 +234,7 @@ Fehler:
             If e.KeyChar = "," And varTxt = "" Then txtShiftX.Text = "0," : txtShiftX.Select(Len(txtShiftX.Text), 1) : e.KeyChar = ControlChars.NullChar : Exit Sub
             e.KeyChar = e.KeyChar
         ElseIf vallPos = 1 And Len(strVal) > 1 Then
-            e.KeyChar = ControlChars.NullChar : txtShiftX.Text = Mid(strVal, vallPos + 1, Len(CDbl(strVal) - vallPos))
+            e.KeyChar = ControlChars.NullChar : txtShiftX.Text = Mid(strVal, vallPos + 1, Len(strVal) - vallPos)
         End If
         Exit Sub
 Fehler:
@@ -262,7 +262,7 @@ Fehler:
             If e.KeyChar = "," And varTxt = "" Then txtShiftY.Text = "0," : txtShiftY.Select(Len(txtShiftY.Text), 1) : e.KeyChar = ControlChars.NullChar : Exit Sub
             e.KeyChar = e.KeyChar
         ElseIf vallPos = 1 And Len(strVal) > 1 Then
-            e.KeyChar = ControlChars.NullChar : txtShiftY.Text = Mid(strVal, vallPos + 1, Len(CDbl(strVal) - vallPos))
+            e.KeyChar = ControlChars.NullChar : txtShiftY.Text = Mid(strVal, vallPos + 1, Len(strVal) - vallPos)
         End If
         Exit Sub
 Fehler:
