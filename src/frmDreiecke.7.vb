@@ -286,7 +286,7 @@ Partial Public Class frmDreiecke
                     intX1 = CInt(dY + l + dB - dX1 + ShiftX - dImax)
                     intY1 = CInt(dX - dY1 + dImax * Math.Tan((90 - dWB) * dPI / 180) + ShiftY)
                     intX2 = CInt(dY + l + dB - dX1 + ShiftX - dImax - 1)
-                    intY2 = CInt(dX - dY1 + (dImax - 1) * Math.Tan((90 - dWB) * dPI / 180) + ShiftY)
+                    intY2 = CInt(dX - dY1 + (dImax + 1) * Math.Tan((90 - dWB) * dPI / 180) + ShiftY)
                     dGraphic.DrawLine(dPstft, intX1, intY1, intX2, intY2)
                 Next
             End If
@@ -310,7 +310,7 @@ Partial Public Class frmDreiecke
                     intX1 = CInt(dY + l - dX1 + ShiftX - dImax)
                     intY1 = CInt(dX - dY1 + dImax * Math.Tan((dWA - 90) * dPI / 180) + ShiftY)
                     intX2 = CInt(dY + l - dX1 + ShiftX - dImax - 1)
-                    intY2 = CInt(dX - dY1 + (dImax - 1) * Math.Tan((dWA - 90) * dPI / 180) + ShiftY)
+                    intY2 = CInt(dX - dY1 + (dImax + 1) * Math.Tan((dWA - 90) * dPI / 180) + ShiftY)
                     dGraphic.DrawLine(dPstft, intX1, intY1, intX2, intY2)
                 Next
             End If
@@ -614,10 +614,10 @@ Partial Public Class frmDreiecke
                 dGraphic.DrawLine(dPstft, intX1, intY1, intX2, intY2)
             End If
 
-            'MSA
-            If cbMSA.Checked = True Then
+            'MSB
+            If cbMSB.Checked = True Then
                 dPstft.Width = 2
-                dPstft.Color = cbMSA.BackColor
+                dPstft.Color = cbMSB.BackColor
                 dXC = 0.5 * dSB * Math.Cos(dWA * dPI / 180)
                 dX1 = dXC * dZ
                 dYC = 0.5 * dSB * Math.Sin(dWA * dPI / 180)
@@ -633,17 +633,17 @@ Partial Public Class frmDreiecke
                     intX1 = CInt(dY + dX1 + ShiftX - dImax)
                     intY1 = CInt(dX - dY1 + dImax * Math.Tan((dWA - 90) * dPI / 180) + ShiftY)
                     intX2 = CInt(dY + dX1 + ShiftX - dImax - 1)
-                    intY2 = CInt(dX - dY1 + (dImax - 1) * Math.Tan((dWA - 90) * dPI / 180) + ShiftY)
+                    intY2 = CInt(dX - dY1 + (dImax + 1) * Math.Tan((dWA - 90) * dPI / 180) + ShiftY)
                     dGraphic.DrawLine(dPstft, intX1, intY1, intX2, intY2)
 
                 Next
             End If
 
-            'MSB
-            If cbMSB.Checked = True Then
+            'MSA
+            If cbMSA.Checked = True Then
                 dPstft.Width = 2
-                dPstft.Color = cbMSB.BackColor
-                dXC = 0.5 * dSA / Math.Cos((180 - dWB) * dPI / 180)
+                dPstft.Color = cbMSA.BackColor
+                dXC = 0.5 * dSA * Math.Cos((180 - dWB) * dPI / 180)
                 dX1 = dXC * dZ
                 dYC = 0.5 * dSA / Math.Sin((180 - dWB) * dPI / 180)
                 dY1 = dYC * dZ
@@ -658,7 +658,7 @@ Partial Public Class frmDreiecke
                     intX1 = CInt(dY + dB + ShiftX - dImax)
                     intY1 = CInt(dX - dY1 + dImax * Math.Tan((90 - dWB) * dPI / 180) + ShiftY)
                     intX2 = CInt(dY + dB + ShiftX - dImax - 1)
-                    intY2 = CInt(dX - dY1 + (dImax - 1) * Math.Tan((90 - dWB) * dPI / 180) + ShiftY)
+                    intY2 = CInt(dX - dY1 + (dImax + 1) * Math.Tan((90 - dWB) * dPI / 180) + ShiftY)
                     dGraphic.DrawLine(dPstft, intX1, intY1, intX2, intY2)
                 Next
             End If
@@ -974,7 +974,7 @@ Partial Public Class frmDreiecke
                     intX1 = CInt(dY + l + dB - dX1 + ShiftX - dImax)
                     intY1 = CInt(dX - dY1 + dImax * Math.Tan((90 - dWB) * dPI / 180) + ShiftY)
                     intX2 = CInt(dY + l + dB - dX1 + ShiftX - dImax - 1)
-                    intY2 = CInt(dX - dY1 + (dImax - 1) * Math.Tan((90 - dWB) * dPI / 180) + ShiftY)
+                    intY2 = CInt(dX - dY1 + (dImax + 1) * Math.Tan((90 - dWB) * dPI / 180) + ShiftY)
                     dGraphic.DrawLine(dPstft, intX1, intY1, intX2, intY2)
                 Next
             End If
@@ -998,7 +998,7 @@ Partial Public Class frmDreiecke
                     intX1 = CInt(dY + l - dX1 - dImax + ShiftX)
                     intY1 = CInt(dX - dY1 + dImax * Math.Tan((dWA - 90) * dPI / 180) + ShiftY)
                     intX2 = CInt(dY + l - dX1 - dImax - 1 + ShiftX)
-                    intY2 = CInt(dX - dY1 + (dImax - 1) * Math.Tan((dWA - 90) * dPI / 180) + ShiftY)
+                    intY2 = CInt(dX - dY1 + (dImax + 1) * Math.Tan((dWA - 90) * dPI / 180) + ShiftY)
                     dGraphic.DrawLine(dPstft, intX1, intY1, intX2, intY2)
                 Next
             End If
@@ -1093,6 +1093,8 @@ Fehler:
         lblB.Visible = False
         lblC.Visible = False
         x = MsgBox("Es ist ein Fehler beim Zeichnen aufgetreten.", vbOKOnly + vbCritical, "Dreieck zeichnen")
+        If dPstft IsNot Nothing Then dPstft.Dispose()
+        If dGraphic IsNot Nothing Then dGraphic.Dispose()
         Exit Sub
     End Sub
 End Class

@@ -127,4 +127,16 @@ Public Class FrmDreieckeTests
         Assert.True(f.IsDisposed)
         Assert.Equal(lila, Zeige(Fenster.frmDreiecke).txtWHA.BackColor.ToArgb())
     End Sub
+
+    <Fact>
+    Sub MittelsenkrechteARechterWinkelB()
+        ' a = 3, c = 4, B = 90: a steht senkrecht über B, ihre Mittelsenkrechte läuft waagrecht durch die Mitte von a
+        Dim f = Fenster.frmDreiecke
+        f.cbMSA.Checked = True : f.cbMSB.Checked = False
+        Rechne(f.cbSA, "3", f.cbSC, "4", f.cbWB, "90")
+        f.cbMSA.Checked = False
+        Dim bild As Bitmap = f.lblBG.Image, farbe = f.cbMSA.BackColor.ToArgb()
+        Dim yMitte = (f.lblB.Top - 23 + f.lblC.Top + 16) \ 2
+        Assert.Contains(Enumerable.Range(yMitte - 2, 5), Function(y) bild.GetPixel(1, y).ToArgb() = farbe And bild.GetPixel(bild.Width - 2, y).ToArgb() = farbe)
+    End Sub
 End Class
