@@ -154,6 +154,7 @@ Partial Public Class frmDreiecke
         ' =============================================
 
         Dim Datei1 As New System.IO.StreamReader(strParameterDatei)
+        Try
 
         ' Gelesen werden die gespeicherten Farben
         ' -----------------------------------------------------------
@@ -226,9 +227,11 @@ Partial Public Class frmDreiecke
         cbMSB.BackColor = Color.FromArgb(CInt(c))
         cbMSC.BackColor = Color.FromArgb(CInt(c))
 
+        Finally
         Datei1.Close()
 
         bolFormStart = False
+        End Try
 
     End Sub
 
