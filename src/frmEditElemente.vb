@@ -151,6 +151,9 @@ L0:
         arrEl(nummer, 24) = txt24.Text
         arrEl(nummer, 25) = txt25.Text
         arrEl(nummer, 26) = txt26.Text
+        For k As Integer = 1 To 26
+            arrEl(nummer, k) = Replace(Replace(Replace(CStr(arrEl(nummer, k)), "|", ""), vbCr, ""), vbLf, "")
+        Next
         ' This StreamWriter constructor truncates and replaces the file. If the write fails, the
         ' row in arrEl has already been changed.
         Using objWriter As New System.IO.StreamWriter(text)
@@ -353,6 +356,11 @@ L0:
         If e.KeyChar = vbCr Or e.KeyChar = "|" Then
             e.KeyChar = Chr(0)
         Else
+            btDSSpeichern.Visible = True
+        End If
+    End Sub
+    Private Sub txt_KeyDown(sender As Object, e As KeyEventArgs) Handles txt1.KeyDown, txt2.KeyDown, txt3.KeyDown, txt4.KeyDown, txt5.KeyDown, txt6.KeyDown, txt7.KeyDown, txt8.KeyDown, txt9.KeyDown, txt10.KeyDown, txt11.KeyDown, txt12.KeyDown, txt13.KeyDown, txt14.KeyDown, txt15.KeyDown, txt16.KeyDown, txt17.KeyDown, txt18.KeyDown, txt19.KeyDown, txt20.KeyDown, txt21.KeyDown, txt22.KeyDown, txt23.KeyDown, txt24.KeyDown, txt25.KeyDown, txt26.KeyDown
+        If e.KeyCode = Keys.Delete Then
             btDSSpeichern.Visible = True
         End If
     End Sub

@@ -73,6 +73,13 @@ Public Class FrmPeriodensystemTests
         GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.txt25, {New KeyPressEventArgs("d"c)})
         f.btDSSpeichern.PerformClick()
         Assert.Contains("|fest|metallisch gelb glänzend|0,004 ppm", File.ReadAllLines(Csv)(79))
+        ' Entf zählt als Änderung; ein eingefügter Zeilenumbruch oder "|" teilt die Zeile nicht.
+        f.txt25.Text = "gelb" & vbCrLf & "glänzend|"
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.txt25, {New KeyEventArgs(Keys.Delete)})
+        f.btDSSpeichern.PerformClick()
+        Dim zeilen = File.ReadAllLines(Csv)
+        Assert.Equal(119, zeilen.Length)
+        Assert.Contains("|fest|gelbglänzend|0,004 ppm", zeilen(79))
         f.Close()
     End Sub
 
