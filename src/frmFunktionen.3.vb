@@ -282,9 +282,9 @@ Fehler:
                 z = Replace(x, "(X)", "(" & Xx2 & ")")
                 Yy1 = msc.Eval(y)
                 Yy2 = msc.Eval(z)
-                ' Error 5 skips this segment. This happens, for example, when a point lies outside
+                ' Any error skips this segment. This happens, for example, when a point lies outside
                 ' the function's domain.
-                If Err.Number = 5 Then
+                If Err.Number <> 0 Then
                     ' Nichts machen
                 Else
                     ' Hier nur Punkte innerhalb des Rahmens darstellen
@@ -301,6 +301,7 @@ Fehler:
                 ' suppress every later segment.
                 i = 0 : Err.Number = 0
             Next
+            myPen.Dispose() : graphPic.Dispose()
         End If
 
         lblWarten.Visible = False

@@ -76,6 +76,29 @@ Public Class FrmFunktionenTests
     End Sub
 
     <Fact>
+    Sub Zeichnen_Funktion1_PolstelleOhneFalscheLinie()
+        Dim f = Fenster_Funktionen()
+        f.btReset.PerformClick()
+        f.txtIntervall.Text = "20"                                  'Schritt 1: x = 0 wird getroffen, Fehler 11
+        f.txtFKT1.Text = "1/(X)"
+        Dim Bild As New Bitmap(430, 430)
+        Using m As New Meldungen
+            f.btF1.PerformClick()
+            Using g = Graphics.FromImage(Bild)
+                g.CopyFromScreen(f.lblBG.PointToScreen(Point.Empty), Point.Empty, Bild.Size)
+            End Using
+            Application.DoEvents()
+            Assert.Empty(m.Texte)
+        End Using
+        f.txtIntervall.Text = "1000" : f.btCF1.PerformClick()
+        Dim Punkte = Function(x0 As Integer, x1 As Integer, y0 As Integer, y1 As Integer) Enumerable.Range(x0, x1 - x0).Sum(
+            Function(x) Enumerable.Range(y0, y1 - y0).Count(Function(y) Bild.GetPixel(x, y).ToArgb() = f.lblF1.BackColor.ToArgb()))
+        Assert.True(Punkte(0, 190, 216, 430) > 50, "linker Ast")
+        Assert.True(Punkte(236, 430, 0, 214) > 50, "rechter Ast")
+        Assert.Equal(0, Punkte(0, 214, 0, 210))                     'links der Polstelle nichts über der x-Achse
+    End Sub
+
+    <Fact>
     Sub Zeichenflaeche_KlickZeigtPunkt_RechtsklickZoomt_RSetztZurueck()
         Dim f = Fenster_Funktionen()
         f.btReset.PerformClick()
