@@ -103,11 +103,11 @@ Partial Public Class frmFunktionen
                     g = objScriptControl.Eval(strFunktionZeile22)
 
                     ' Error 5 from VBScript (invalid argument, such as Sqr of a negative number)
-                    ' skips only this point, leaving a gap. Any other error except 91 stops the
-                    ' plot and reports it at ExitPath.
+                    ' skips only this point, leaving a gap. Any other error stops the plot and
+                    ' reports it at ExitPath.
                     If Err().Number = 5 Then
 
-                    ElseIf Err.Number > 0 And Err.Number <> 91 Then
+                    ElseIf Err.Number > 0 Then
                         GoTo ExitPath
 
                     ElseIf f < CDbl(txtIY2.Text) And f > CDbl(txtIY1.Text) Then
@@ -134,6 +134,8 @@ Partial Public Class frmFunktionen
                     Err.Number = 0
 
                 Next i
+                objGr.Dispose()
+                objPen.Dispose()
             End If
         End If
         lblWarten.Visible = False
@@ -143,12 +145,16 @@ ExitPath:
         ' Error 91 is reported as msscript.ocx not being registered.
         If Err().Number = 91 Then
             MsgBox("Fehler bei der Registrierung von msscript.ocx" & vbCrLf & Err().Number)
+            objGr.Dispose()
+            objPen.Dispose()
             lblWarten.Visible = False
             Exit Sub
         ElseIf lngFehler = 1 Then
             MsgBox("Fehler in der 2. Funktion" & vbCrLf & Err().Number & vbCrLf & Err.Description, MsgBoxStyle.Critical)
             lngFehler = 0
             Err.Number = 0
+            objGr.Dispose()
+            objPen.Dispose()
             lblWarten.Visible = False
             Exit Sub
         End If
@@ -236,10 +242,10 @@ ExitPath:
                     f = objScriptControl.Eval(strFunktionZeile2)
                     g = objScriptControl.Eval(strFunktionZeile22)
 
-                    ' Error 5 skips the point. Other errors except 91 end the plot at ExitPath.
+                    ' Error 5 skips the point. Other errors end the plot at ExitPath.
                     If Err().Number = 5 Then
 
-                    ElseIf Err.Number > 0 And Err.Number <> 91 Then
+                    ElseIf Err.Number > 0 Then
                         GoTo ExitPath
 
                     ElseIf f < CDbl(txtIY2.Text) And f > CDbl(txtIY1.Text) Then
@@ -260,6 +266,8 @@ ExitPath:
                     Err.Number = 0
 
                 Next i
+                objGr.Dispose()
+                objPen.Dispose()
 
             End If
         End If
@@ -269,12 +277,16 @@ ExitPath:
 ExitPath:
         If Err().Number = 91 Then
             MsgBox("Fehler bei der Registrierung von msscript.ocx" & vbCrLf & Err().Number)
+            objGr.Dispose()
+            objPen.Dispose()
             lblWarten.Visible = False
             Exit Sub
         ElseIf lngFehler = 1 Then
             MsgBox("Fehler in der 3. Funktion" & vbCrLf & Err().Number & vbCrLf & Err.Description, MsgBoxStyle.Critical)
             lngFehler = 0
             Err.Number = 0
+            objGr.Dispose()
+            objPen.Dispose()
             lblWarten.Visible = False
             Exit Sub
         End If
