@@ -118,7 +118,7 @@ Partial Public Class frmFunktionen
                 ' goes on.
                 If Err.Number = 5 Then
                     GoTo fehler
-                ElseIf Err.Number > 0 And Err.Number <> 91 Then
+                ElseIf Err.Number > 0 Then
                     GoTo Fehler1
                 Else
                     'Unterspringen von None-Values (Grenzwerte)
@@ -142,7 +142,9 @@ fehler:
                 ' Clearing the error lets the next point's check see only its own error.
                 Err.Number = 0
             Next
+            GrafikObjekt.Dispose()
         End If
+        blueStrich.Dispose()
         lblWarten.Visible = False
         Exit Sub
         'Fehlertexte
@@ -150,6 +152,8 @@ Fehler1:
         If Err.Number = 91 Then
             MsgBox("Fehler bei der Registrierung von msscript.ocx" & vbCrLf & Err.Number)
             lblWarten.Visible = False
+            GrafikObjekt.Dispose()
+            blueStrich.Dispose()
             Exit Sub
         End If
 
@@ -160,6 +164,8 @@ Fehler1:
             Err.Number = 0
             lblWarten.Visible = False
         End If
+        GrafikObjekt.Dispose()
+        blueStrich.Dispose()
     End Sub
 
     ''' <summary>
@@ -267,7 +273,7 @@ Fehler1:
                 ' Error 5 skips only this point and plotting goes on.
                 If Err.Number = 5 Then
                     GoTo fehler
-                ElseIf Err.Number > 0 And Err.Number <> 91 Then
+                ElseIf Err.Number > 0 Then
                     GoTo Fehler1
                 Else
                     'Unterspringen von None-Values (Grenzwerte)
@@ -287,7 +293,9 @@ fehler:
                 ' Clearing the error lets the next point's check see only its own error.
                 Err.Number = 0
             Next
+            GrafikObjekt.Dispose()
         End If
+        blueStrich.Dispose()
         lblWarten.Visible = False
         Exit Sub
         'Fehlertexte
@@ -295,6 +303,8 @@ Fehler1:
         If Err.Number = 91 Then
             MsgBox("Fehler bei der Registrierung von msscript.ocx" & vbCrLf & Err.Number)
             lblWarten.Visible = False
+            GrafikObjekt.Dispose()
+            blueStrich.Dispose()
             Exit Sub
         End If
 
@@ -304,6 +314,8 @@ Fehler1:
             Err.Number = 0
             lblWarten.Visible = False
         End If
+        GrafikObjekt.Dispose()
+        blueStrich.Dispose()
     End Sub
 
 End Class
