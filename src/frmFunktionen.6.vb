@@ -143,7 +143,7 @@ Partial Public Class frmFunktionen
                 ' on.
                 If Err.Number = 5 Then
 
-                ElseIf (Err.Number > 0) And (Err.Number <> 91) Then
+                ElseIf Err.Number > 0 Then
                     GoTo Err_Handler
                 Else
                     '-------------------------------------------
@@ -174,6 +174,8 @@ Partial Public Class frmFunktionen
                 ' would make every later point look failed too.
                 Err.Number = 0
             Next x
+            Stift.Dispose()
+            Zeichenfläche.Dispose()
         End If
 
         ' Also reached with an empty formula, where only the waiting label is hidden.
@@ -181,7 +183,7 @@ Partial Public Class frmFunktionen
         Exit Sub
 
 Err_Handler:
-        ' From inside the loop only errors other than 5 and 91 jump here, and the message tells
+        ' From inside the loop only errors other than 5 jump here, and the message tells
         ' them apart by Klammer.
         If Err.Number = 91 Then
             MsgBox("Fehler bei der Registrierung von msscript.ocx" + vbNewLine + CStr(Err.Number), MsgBoxStyle.OkOnly)
@@ -192,6 +194,8 @@ Err_Handler:
             Err.Number = 0
             lblWarten.Visible = False
         End If
+        Stift.Dispose()
+        Zeichenfläche.Dispose()
 
     End Sub
 
