@@ -67,6 +67,16 @@ Partial Public Class frmKomplex
             If Not Mid(sText, i, 1) = " " Then VTRIM = VTRIM & Mid(sText, i, 1)
         Next i
     End Function
+    Private Function VZPos(ByVal sT As String, ByVal sVZ As String) As Integer
+        Dim i As Integer
+        VZPos = 0
+        For i = 2 To Len(sT)
+            If Mid(sT, i, 1) = sVZ And Not Mid(sT, i - 1, 1) = "E" Then
+                VZPos = i
+                Exit Function
+            End If
+        Next i
+    End Function
     ''' <summary>
     ''' Splits a complex number typed as "a+bj" into real and imaginary parts and writes them to
     ''' txtSK1, txtR1 and txtJ1. Any runtime failure jumps to Error_Handler before those boxes are
@@ -79,16 +89,16 @@ Partial Public Class frmKomplex
         sT = VTRIM(sText)
         lj = InStr(1, sT, "j") 'liegt ein j vor
         If InStr(1, sT, "E+") > 0 Then
-            ' The sign inside an exponent must not be taken as the separator, so the search starts
-            ' after the first "E+". Only the first exponent is skipped this way.
-            pzt = InStr(InStr(1, sT, "E+") + 2, sT, "+")
+            ' The sign inside an exponent must not be taken as the separator, so a sign directly
+            ' after an "E" is skipped. Every exponent is skipped this way.
+            pzt = VZPos(sT, "+")
         Else
             ' The search starts at position 2 so a leading sign belongs to the real part. For
             ' example, "-2-5j" gives the separator at position 3, not 1.
             pzt = InStr(2, sT, "+")
         End If
         If InStr(1, sT, "E-") > 0 Then
-            pzm = InStr(InStr(1, sT, "E-") + 2, sT, "-")
+            pzm = VZPos(sT, "-")
         Else
             pzm = InStr(2, sT, "-")
         End If
@@ -136,12 +146,12 @@ Error_Handler:
         sT = VTRIM(sText)
         lj = InStr(1, sT, "j") 'liegt ein j vor
         If InStr(1, sT, "E+") > 0 Then
-            pzt = InStr(InStr(1, sT, "E+") + 2, sT, "+")
+            pzt = VZPos(sT, "+")
         Else
             pzt = InStr(2, sT, "+")
         End If
         If InStr(1, sT, "E-") > 0 Then
-            pzm = InStr(InStr(1, sT, "E-") + 2, sT, "-")
+            pzm = VZPos(sT, "-")
         Else
             pzm = InStr(2, sT, "-")
         End If
@@ -182,12 +192,12 @@ Error_Handler:
         sT = VTRIM(sText)
         lj = InStr(1, sT, "j") 'liegt ein j vor
         If InStr(1, sT, "E+") > 0 Then
-            pzt = InStr(InStr(1, sT, "E+") + 2, sT, "+")
+            pzt = VZPos(sT, "+")
         Else
             pzt = InStr(2, sT, "+")
         End If
         If InStr(1, sT, "E-") > 0 Then
-            pzm = InStr(InStr(1, sT, "E-") + 2, sT, "-")
+            pzm = VZPos(sT, "-")
         Else
             pzm = InStr(2, sT, "-")
         End If
@@ -228,12 +238,12 @@ Error_Handler:
         sT = VTRIM(sText)
         lj = InStr(1, sT, "j") 'liegt ein j vor
         If InStr(1, sT, "E+") > 0 Then
-            pzt = InStr(InStr(1, sT, "E+") + 2, sT, "+")
+            pzt = VZPos(sT, "+")
         Else
             pzt = InStr(2, sT, "+")
         End If
         If InStr(1, sT, "E-") > 0 Then
-            pzm = InStr(InStr(1, sT, "E-") + 2, sT, "-")
+            pzm = VZPos(sT, "-")
         Else
             pzm = InStr(2, sT, "-")
         End If

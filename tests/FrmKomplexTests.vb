@@ -26,6 +26,9 @@ Public Class FrmKomplexTests
         f.txtResult.Text = "1 + 1 j"
         f.bt1DurchX.PerformClick()
         Assert.Equal("0,5 - 0,5 j", f.txtResult.Text)
+        f.txtResult.Text = "1 - 2E-05 j"
+        f.btKonKom.PerformClick()
+        Assert.Equal("1 + 2E-05 j", f.txtResult.Text)
     End Sub
 
     <Fact>
