@@ -615,6 +615,7 @@ SubERROR:
             txtResult.Text = ""
             ' Division multiplies by the conjugate of the divisor over its squared magnitude. For
             ' example, (1 + 2 j) / (3 + 4 j) gives R2 = 11 / 25 = 0.44 and J2 = 2 / 25 = 0.08.
+            If ((R1 * R1) + (J1 * J1)) = 0 Then GoTo SubERROR
             R2 = ((RS * R1) + (JS * J1)) / ((R1 * R1) + (J1 * J1))
             ' J2 still needs the old RS, which is why the quotient goes through R2 and J2 before
             ' RS and JS are replaced.
