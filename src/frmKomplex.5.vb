@@ -183,6 +183,7 @@ MyError:
         R1J1(txtResult.Text)
         ' The reciprocal is the conjugate divided by the squared magnitude. For example, 3 + 4 j
         ' gives 3/25 = 0,12 and -4/25 = -0,16.
+        If ((R1 * R1) + (J1 * J1)) = 0 Then GoTo MyError
         RS = R1 / ((R1 * R1) + (J1 * J1))
         JS = (-J1) / ((R1 * R1) + (J1 * J1))
 
@@ -210,8 +211,7 @@ MyError:
             Exit Sub
         End If
 
-        ' Reached only when JS is NaN, which fails all three comparisons above. This happens when
-        ' the input is 0, because 0/0 in Double gives NaN instead of raising. The display then
+        ' Reached only when JS is NaN, which fails all three comparisons above. The display then
         ' keeps its old text.
         txtResult.Focus()
         bolGleich = True
@@ -376,7 +376,8 @@ MyError:
             txtResult.Text = ""
             ' Division is (RS + JS j) / (R1 + J1 j), with the stored value as dividend. For
             ' example, (1 + 2 j) / (3 + 4 j) gives 11/25 = 0,44 and 2/25 = 0,08. A zero divisor
-            ' gives Infinity or NaN in Double, not an error.
+            ' shows ERROR.
+            If (R1 * R1 + J1 * J1) = 0 Then GoTo MyError
             R2 = (RS * R1 + JS * J1) / (R1 * R1 + J1 * J1)
             J2 = (JS * R1 - RS * J1) / (R1 * R1 + J1 * J1)
             If J2 = 0 Then
@@ -391,11 +392,13 @@ MyError:
 
         If bolHN Then
             txtResult.Focus() : bolGleich = True
+            If R1 < 0 And RP = 0 And JP = 0 Then GoTo MyError
             ' R1 is turned into text here, so a fractional exponent is found only where the
             ' current culture writes a comma as decimal separator. A fractional exponent is
             ' allowed only for a real base (JP = 0).
             If InStr(1, R1, ",", vbBinaryCompare) > 0 And JP = 0 Then
                 txtResult.Text = RP ^ R1  ' Nicht ganzzahlig
+                bolHN = False
                 Exit Sub
             ElseIf InStr(1, R1, ",", vbBinaryCompare) > 0 And JP <> 0 Then
                 GoTo MyError
@@ -507,6 +510,7 @@ MyError:
 MyError:
         txtResult.Text = "ERROR"
         bolGleich = True
+        bolHN = False
         txtResult.Select(Len(txtResult.Text), 1)
     End Sub
 
@@ -531,9 +535,9 @@ MyError:
             keyAscii = 106
         End If
 
-        If InStr(txtResult.Text, "j", vbBinaryCompare) > 1 And keyAscii = 106 Then
+        If InStr(txtResult.Text, "j", vbBinaryCompare) > 0 And keyAscii = 106 Then
             e.Handled = True
-        ElseIf InStr(txtResult.Text, ",", vbBinaryCompare) > 0 And keyAscii = 44 Then
+        ElseIf InStrRev(txtResult.Text, ",") > Math.Max(InStrRev(txtResult.Text, "+"), InStrRev(txtResult.Text, "-")) And keyAscii = 44 Then
             e.Handled = True
         ElseIf txtResult.Text = "" And e.KeyChar = "," Then
             txtResult.Text = "0,"

@@ -32,6 +32,22 @@ Public Class FrmKomplexTests
     End Sub
 
     <Fact>
+    Sub DurchNullGibtError()
+        Dim f = Komplex()
+        Tasten(f, f.bt1, f.btDurch, f.bt0, f.btGleich)
+        Assert.Equal("ERROR", f.txtResult.Text)
+        Tasten(f, f.btC, f.bt1, f.btDurch, f.bt0, f.btDurch)
+        Assert.Equal("ERROR", f.txtResult.Text)
+        f.txtResult.Text = "0"
+        f.bt1DurchX.PerformClick()
+        Assert.Equal("ERROR", f.txtResult.Text)
+        f.btC.PerformClick()
+        f.txtResult.Text = "0"
+        Tasten(f, f.btHn, f.btVZMinus, f.bt1, f.btGleich)
+        Assert.Equal("ERROR", f.txtResult.Text)
+    End Sub
+
+    <Fact>
     Sub MalKette()
         Dim f = Komplex()
         Tasten(f, f.bt2, f.btMal, f.bt3, f.btMal, f.bt4, f.btGleich)
@@ -47,6 +63,10 @@ Public Class FrmKomplexTests
         ' die nächste Ziffer beginnt eine neue Zahl
         f.bt7.PerformClick()
         Assert.Equal("7", f.txtResult.Text)
+        ' nach einer gebrochenen Hochzahl rechnet "=" nicht nochmals die Potenz
+        f.txtResult.Text = "2"
+        Tasten(f, f.btHn, f.bt0, f.btKomma, f.bt5, f.btGleich, f.bt3, f.btGleich)
+        Assert.Equal("3", f.txtResult.Text)
     End Sub
 
     <Fact>
