@@ -592,9 +592,10 @@ Err:
         pRed = q - p * p / 3
         U = 2 * p * p * p / 27 - p * q / 3 + z
         Discrimante = U * U / 4 + pRed * pRed * pRed / 27
-        ' Rounding to 6 decimals lets the floating-point residue of a double root land exactly on
-        ' 0 and take the middle branch. Any |discriminant| below 0.0000005 counts as 0.
-        Discrimante = Int(Discrimante * 1000000 + 0.5) / 1000000
+        ' Setting a tiny discriminant to 0 lets the floating-point residue of a double root land
+        ' exactly on 0 and take the middle branch. Any |discriminant| below 0.0000005 times the
+        ' sum of the magnitudes of its two terms counts as 0.
+        If Abs(Discrimante) < 0.0000005 * (U * U / 4 + Abs(pRed * pRed * pRed / 27)) Then Discrimante = 0
         If Discrimante > 0 Then
 
             ' A negative base raised to ^ (1/3) gives NaN, so a negative radicand is negated, its
@@ -717,7 +718,7 @@ Err:
     End Function
 
     ''' <summary>
-    ''' Same discriminant as KubGl, but rounded to 9 decimals instead of 6. Returns 0 when A = 0.
+    ''' Same discriminant formula as KubGl, rounded to 9 decimals. Returns 0 when A = 0.
     ''' </summary>
     Private Function Disc(A As Double, B As Double, C As Double, D As Double) As Double
         Dim p As Double

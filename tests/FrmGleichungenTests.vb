@@ -33,6 +33,10 @@ Public Class FrmGleichungenTests
         Assert.Equal({"1", "2", "3"}, {f.lblX1.Text, f.lblX2.Text, f.lblX3.Text}.OrderBy(Function(s) s))
         f.btX3toX.PerformClick()
         Assert.Equal(f.lblX3.Text, m.txtInput.Text)
+        ' x³ - 0,01x: kleine Diskriminante, aber drei verschiedene Wurzeln
+        f.txtB.Text = "0" : f.txtC.Text = "-0,01" : f.txtD.Text = "0"
+        f.btBerechnen.PerformClick()
+        Assert.Equal({"-0,1", "0", "0,1"}, {f.lblX1.Text, f.lblX2.Text, f.lblX3.Text}.OrderBy(Function(s) CDbl(s)))
     End Sub
 
     <Fact>
