@@ -93,11 +93,11 @@ Partial Public Class frmKurvendiskussion
             fx = sc.Eval(Eingabetext1) 'gibt den y-Wert raus
             fx2 = sc.Eval(Eingabetext2)
 
-            ' Error 5 drops only this segment. Any other positive number except 91 stops the
+            ' Error 5 drops only this segment. Any other positive number stops the
             ' drawing. An error left over from the setup lines above is also first seen here.
             If Err.Number = 5 Then
                 GoTo naechste
-            ElseIf Err.Number > 0 And Err.Number <> 91 Then
+            ElseIf Err.Number > 0 Then
                 GoTo Fehler
             End If
 
@@ -132,6 +132,8 @@ naechste:
             Err.Number = 0
         Next i
 
+        BG.Dispose()
+        Wert.Dispose()
         Exit Sub
 
 Fehler:
@@ -139,6 +141,8 @@ Fehler:
         ' nothing more is drawn.
         If Err.Number = 91 Then
             MsgBox("Fehler bei der Registrierung von msscript.ocx" & vbCrLf & Err.Number)
+            BG.Dispose()
+            Wert.Dispose()
             Exit Sub
         End If
         ' Reports which formula failed and the error number, then leaves the method. Later points
@@ -148,6 +152,8 @@ Fehler:
             flag = 0
             Err.Number = 0
         End If
+        BG.Dispose()
+        Wert.Dispose()
 
     End Sub
 
@@ -216,7 +222,7 @@ Fehler:
 
             If Err.Number = 5 Then
                 GoTo naechste
-            ElseIf Err.Number > 0 And Err.Number <> 91 Then
+            ElseIf Err.Number > 0 Then
                 GoTo Fehler
             End If
 
@@ -243,11 +249,15 @@ naechste:
             Err.Number = 0
         Next i
 
+        BG.Dispose()
+        Wert.Dispose()
         Exit Sub
 
 Fehler:
         If Err.Number = 91 Then
             MsgBox("Fehler bei der Registrierung von msscript.ocx" & vbCrLf & Err.Number)
+            BG.Dispose()
+            Wert.Dispose()
             Exit Sub
         End If
         If flag = 1 Then
@@ -255,6 +265,8 @@ Fehler:
             flag = 0
             Err.Number = 0
         End If
+        BG.Dispose()
+        Wert.Dispose()
 
     End Sub
 
@@ -322,7 +334,7 @@ Fehler:
 
             If Err.Number = 5 Then
                 GoTo naechste
-            ElseIf Err.Number > 0 And Err.Number <> 91 Then
+            ElseIf Err.Number > 0 Then
                 GoTo Fehler
             End If
 
@@ -349,11 +361,15 @@ naechste:
             Err.Number = 0
         Next i
 
+        BG.Dispose()
+        Wert.Dispose()
         Exit Sub
 
 Fehler:
         If Err.Number = 91 Then
             MsgBox("Fehler bei der Registrierung von msscript.ocx" & vbCrLf & Err.Number)
+            BG.Dispose()
+            Wert.Dispose()
             Exit Sub
         End If
         If flag = 1 Then
@@ -361,6 +377,8 @@ Fehler:
             flag = 0
             Err.Number = 0
         End If
+        BG.Dispose()
+        Wert.Dispose()
 
     End Sub
 
