@@ -191,10 +191,12 @@ Partial Public Class frmLinGS3x3
         Exit Sub
 Errorhandler:
         ' CDbl raises error 13 for text it cannot read as a number, such as an empty field or a
-        ' lone "-". Only that number gets a message, and any other error ends the handler
-        ' silently.
+        ' lone "-". That number gets this message, and any other error shows its own
+        ' description.
         If Err.Number = 13 Then
             MsgBox("Die hellgrünen Koeffizientenfelder dürfen nicht leer sein!")
+        Else
+            MsgBox(Err.Description)
         End If
     End Sub
 
