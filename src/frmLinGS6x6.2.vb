@@ -90,6 +90,7 @@ Partial Public Class frmLinGS6x6
         lblAC44.Text = "ac44"
         lblAC45.Text = "ac45"
         lblAC46.Text = "ac46"
+        lblBC4.Text = "bc4"
 
         lblC51.Text = "c51"
         lblAC51.Text = "ac51"
