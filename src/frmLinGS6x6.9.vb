@@ -197,8 +197,8 @@ Partial Public Class frmLinGS6x6
     ''' "0", so Loesung_ausblenden would show every row.
     ''' </summary>
     Private Sub C_Result()
-        txtX.Text = "" : txtY.Text = "" : txtZ.Text = "" : txtU.Text = "" : txtV.Text = "" :
-        lblX.Text = "x" : lblY.Text = "y" : lblZ.Text = "z" : lblU.Text = "u" : lblV.Text = "v"
+        txtX.Text = "" : txtY.Text = "" : txtZ.Text = "" : txtU.Text = "" : txtV.Text = "" : txtW.Text = ""
+        lblX.Text = "x" : lblY.Text = "y" : lblZ.Text = "z" : lblU.Text = "u" : lblV.Text = "v" : lblW.Text = "w"
         lblA11.Text = "a11" : lblA12.Text = "a12" : lblA13.Text = "a13" : lblA14.Text = "a14" : lblA15.Text = "a15" : lblA16.Text = "a16" : lblB1.Text = "b1"
         lblC21.Text = "c21" : lblA21.Text = "a21" : lblA22.Text = "a22" : lblA23.Text = "a23" : lblA24.Text = "a24" : lblA25.Text = "a25" : lblA26.Text = "a26" : lblB2.Text = "b2"
         lblAC21.Text = "ac21" : lblAC22.Text = "ac22" : lblAC23.Text = "ac23" : lblAC24.Text = "ac24" : lblAC25.Text = "ac25" : lblAC26.Text = "ac26" : lblBC2.Text = "bc2"
@@ -207,7 +207,7 @@ Partial Public Class frmLinGS6x6
         lblC41.Text = "c41" : lblA41.Text = "a41" : lblA42.Text = "a42" : lblA43.Text = "a43" : lblA44.Text = "a44" : lblA45.Text = "a45" : lblA46.Text = "a46" : lblB4.Text = "b4"
         lblAC41.Text = "ac41" : lblAC42.Text = "ac42" : lblAC43.Text = "ac43" : lblAC44.Text = "ac44" : lblAC45.Text = "ac45" : lblAC46.Text = "ac46" : lblBC4.Text = "bc4"
         lblC51.Text = "c51" : lblA51.Text = "a51" : lblA52.Text = "a52" : lblA53.Text = "a53" : lblA54.Text = "a54" : lblA55.Text = "a55" : lblA56.Text = "a56" : lblB5.Text = "b5"
-        lblAC51.Text = "ac51" : lblAC52.Text = "ac52" : lblAC53.Text = "ac53" : lblAC54.Text = "ac54" : lblAC55.Text = "ac55" : lblAC55.Text = "ac55" : lblBC5.Text = "bc5"
+        lblAC51.Text = "ac51" : lblAC52.Text = "ac52" : lblAC53.Text = "ac53" : lblAC54.Text = "ac54" : lblAC55.Text = "ac55" : lblAC56.Text = "ac56" : lblBC5.Text = "bc5"
         lblC61.Text = "c61" : lblA61.Text = "a61" : lblA62.Text = "a62" : lblA63.Text = "a63" : lblA64.Text = "a64" : lblA65.Text = "a65" : lblA66.Text = "a66" : lblB6.Text = "b6"
         lblAC61.Text = "ac61" : lblAC62.Text = "ac62" : lblAC63.Text = "ac63" : lblAC64.Text = "ac64" : lblAC65.Text = "ac65" : lblAC66.Text = "ac66" : lblBC6.Text = "bc6"
         lblAs21.Text = "as21" : lblAs22.Text = "as22" : lblAs23.Text = "as23" : lblAs24.Text = "as24" : lblAs25.Text = "as25" : lblAs26.Text = "as26" : lblBs2.Text = "bs2"
