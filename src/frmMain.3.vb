@@ -83,6 +83,7 @@ Partial Class frmMain
         ' culture and throws if the text is not a number, for example one that contains "#".
         If txtM1.Text = "" Then txtM1.Text = "0"
         If txtInput.Text = "" Then txtInput.Text = "0"
+        If Not IsNumeric(txtInput.Text) Then Exit Sub
         txtM1.Text = CDbl(txtM1.Text) + CDbl(txtInput.Text)
         flgErgebnis = 1
     End Sub
@@ -90,6 +91,7 @@ Partial Class frmMain
     Private Sub btM1M_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btM1M.Click
         If txtM1.Text = "" Then txtM1.Text = "0"
         If txtInput.Text = "" Then txtInput.Text = "0"
+        If Not IsNumeric(txtInput.Text) Then Exit Sub
         txtM1.Text = CDbl(txtM1.Text) - CDbl(txtInput.Text)
         flgErgebnis = 1
     End Sub
@@ -119,6 +121,7 @@ Partial Class frmMain
     Private Sub btM2P_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btM2P.Click
         If txtM2.Text = "" Then txtM2.Text = "0"
         If txtInput.Text = "" Then txtInput.Text = "0"
+        If Not IsNumeric(txtInput.Text) Then Exit Sub
         txtM2.Text = CDbl(txtM2.Text) + CDbl(txtInput.Text)
         flgErgebnis = 1
     End Sub
@@ -126,6 +129,7 @@ Partial Class frmMain
     Private Sub btM2M_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btM2M.Click
         If txtM2.Text = "" Then txtM2.Text = "0"
         If txtInput.Text = "" Then txtInput.Text = "0"
+        If Not IsNumeric(txtInput.Text) Then Exit Sub
         txtM2.Text = CDbl(txtM2.Text) - CDbl(txtInput.Text)
         flgErgebnis = 1
     End Sub

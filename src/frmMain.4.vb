@@ -34,6 +34,7 @@ Partial Public Class frmMain
         ' An empty register and an empty display both count as 0. The sum is written back through
         ' the culture-dependent Double-to-String conversion, so a comma decimal separator appears
         ' when the current culture uses one.
+        If Not IsNumeric(txtInput.Text) Then Exit Sub
         txtM3.Text = CDbl(txtM3.Text) + CDbl(txtInput.Text)
         flgErgebnis = 1
     End Sub
@@ -45,6 +46,7 @@ Partial Public Class frmMain
         If txtInput.Text = "" Then
             txtInput.Text = "0"
         End If
+        If Not IsNumeric(txtInput.Text) Then Exit Sub
         txtM3.Text = CDbl(txtM3.Text) - CDbl(txtInput.Text)
         flgErgebnis = 1
     End Sub
@@ -88,6 +90,7 @@ Partial Public Class frmMain
         If txtInput.Text = "" Then
             txtInput.Text = "0"
         End If
+        If Not IsNumeric(txtInput.Text) Then Exit Sub
         txtM4.Text = CDbl(txtM4.text) + CDbl(txtInput.Text)
         flgErgebnis = 1
     End Sub
@@ -99,6 +102,7 @@ Partial Public Class frmMain
         If txtInput.Text = "" Then
             txtInput.Text = "0"
         End If
+        If Not IsNumeric(txtInput.Text) Then Exit Sub
         txtM4.Text = CDbl(txtM4.Text) - CDbl(txtInput.Text)
         flgErgebnis = 1
     End Sub
@@ -290,7 +294,7 @@ L0:     txtInput.Text = "ERROR"
     '   Basistasten
 
     Private Sub btPlus_Click(sender As Object, e As EventArgs) Handles btPlus.Click
-        If txtInput.Text = "" Then Exit Sub
+        If Not IsNumeric(txtInput.Text) Then Exit Sub
         ' With no operator pending, the display becomes the first operand. Otherwise the pending
         ' operator is applied first, so evaluation runs strictly left to right with no precedence:
         ' 2 + 3 × 4 = gives 20, not 14.
@@ -318,7 +322,7 @@ L0:     txtInput.Text = "ERROR"
     End Sub
 
     Private Sub btMinus_Click(sender As Object, e As EventArgs) Handles btMinus.Click
-        If txtInput.Text = "" Then Exit Sub
+        If Not IsNumeric(txtInput.Text) Then Exit Sub
         If bolPlus = False And bolMinus = False And bolDurch = False And bolMal = False And bolXhY = False And bolXuY = False Then dZW = CDbl(txtInput.Text)
         If bolPlus = True Then dZW = dZW + CDbl(txtInput.Text) : bolPlus = False
         If bolMinus = True Then dZW = dZW - CDbl(txtInput.Text) : bolMinus = False
@@ -339,7 +343,7 @@ L0:     txtInput.Text = "ERROR"
     End Sub
 
     Private Sub btMal_Click(sender As Object, e As EventArgs) Handles btMal.Click
-        If txtInput.Text = "" Then Exit Sub
+        If Not IsNumeric(txtInput.Text) Then Exit Sub
         If bolPlus = False And bolMinus = False And bolDurch = False And bolMal = False And bolXhY = False And bolXuY = False Then dZW = CDbl(txtInput.Text)
         If bolPlus = True Then dZW = dZW + CDbl(txtInput.Text) : bolPlus = False
         If bolMinus = True Then dZW = dZW - CDbl(txtInput.Text) : bolMinus = False
@@ -360,7 +364,7 @@ L0:     txtInput.Text = "ERROR"
     End Sub
 
     Private Sub btDurch_Click(sender As Object, e As EventArgs) Handles btDurch.Click
-        If txtInput.Text = "" Then Exit Sub
+        If Not IsNumeric(txtInput.Text) Then Exit Sub
         If bolPlus = False And bolMinus = False And bolDurch = False And bolMal = False And bolXhY = False And bolXuY = False Then dZW = CDbl(txtInput.Text)
         If bolPlus = True Then dZW = dZW + CDbl(txtInput.Text) : bolPlus = False
         If bolMinus = True Then dZW = dZW - CDbl(txtInput.Text) : bolMinus = False
@@ -381,7 +385,7 @@ L0:     txtInput.Text = "ERROR"
     End Sub
 
     Private Sub btGleich_Click(sender As Object, e As EventArgs) Handles btGleich.Click
-        If txtInput.Text = "" Then Exit Sub
+        If Not IsNumeric(txtInput.Text) Then Exit Sub
         If bolPlus = False And bolMinus = False And bolDurch = False And bolMal = False And bolXhY = False And bolXuY = False Then dZW = CDbl(txtInput.Text)
         If bolPlus = True Then dZW = dZW + CDbl(txtInput.Text) : bolPlus = False
         If bolMinus = True Then dZW = dZW - CDbl(txtInput.Text) : bolMinus = False
@@ -515,7 +519,7 @@ L0:     txtInput.Text = "ERROR"
     End Sub
 
     Private Sub btXhY_Click(sender As Object, e As EventArgs) Handles btXhY.Click
-        If txtInput.Text = "" Then Exit Sub
+        If Not IsNumeric(txtInput.Text) Then Exit Sub
         If bolPlus = False And bolMinus = False And bolDurch = False And bolMal = False And bolXhY = False And bolXuY = False Then dZW = CDbl(txtInput.Text)
         If bolPlus = True Then dZW = dZW + CDbl(txtInput.Text) : bolPlus = False
         If bolMinus = True Then dZW = dZW - CDbl(txtInput.Text) : bolMinus = False
@@ -536,7 +540,7 @@ L0:     txtInput.Text = "ERROR"
     End Sub
 
     Private Sub btXuberY_Click(sender As Object, e As EventArgs) Handles btXuberY.Click
-        If txtInput.Text = "" Then Exit Sub
+        If Not IsNumeric(txtInput.Text) Then Exit Sub
         If bolPlus = False And bolMinus = False And bolDurch = False And bolMal = False And bolXhY = False And bolXuY = False Then dZW = CDbl(txtInput.Text)
         If bolPlus = True Then dZW = dZW + CDbl(txtInput.Text) : bolPlus = False
         If bolMinus = True Then dZW = dZW - CDbl(txtInput.Text) : bolMinus = False
