@@ -90,6 +90,7 @@ lblError:
       flgErgebnis = 1
       Exit Sub
     End If
+    If Double.IsNaN(Math.Asin(CDbl(txtInput.Text))) Then GoTo lblError
     If txtRadDeg.Text = "rad" Then
       txtInput.Text = Math.Asin(txtInput.Text)
     Else
@@ -128,6 +129,7 @@ lblError:
         Exit Sub
       End If
     End If
+    If Double.IsNaN(Math.Acos(CDbl(txtInput.Text))) Then GoTo lblError
     If txtRadDeg.Text = "rad" Then
       txtInput.Text = Math.Acos(txtInput.Text)
     Else
@@ -207,7 +209,7 @@ lblError:
     Dim ZW As Double
     ZW = txtInput.Text
     ' ln(x + √(x²+1)) is defined for every real x; for example, 0 gives 0.
-    txtInput.Text = Math.Log(ZW + Math.Sqrt(ZW * ZW + 1))
+    txtInput.Text = Math.Sign(ZW) * Math.Log(Math.Abs(ZW) + Math.Sqrt(ZW * ZW + 1))
     bolGleich = True
     Exit Sub
 lblError:
@@ -294,29 +296,45 @@ lblError:
   End Sub
 
   Private Sub btKugelV_Click(sender As Object, e As EventArgs) Handles btKugelV.Click
+    On Error GoTo lblError
     ' V = 4/3·π·r³. For example, r = 3 gives about 113.097.
     txtInput.Text = 4 / 3 * Math.PI * txtInput.Text * txtInput.Text * txtInput.Text
     bolGleich = True
     flgKomma = 0
+    Exit Sub
+lblError:
+    txtInput.Text = "ERROR"
   End Sub
 
   Private Sub btKugelAo_Click(sender As Object, e As EventArgs) Handles btKugelAo.Click
+    On Error GoTo lblError
     ' A = 4·π·r². For r = 3 this also gives about 113.097.
     txtInput.Text = 4 * Math.PI * txtInput.Text * txtInput.Text
     bolGleich = True
     flgKomma = 0
+    Exit Sub
+lblError:
+    txtInput.Text = "ERROR"
   End Sub
 
   Private Sub btKreisU_Click(sender As Object, e As EventArgs) Handles btKreisU.Click
+    On Error GoTo lblError
     txtInput.Text = 2 * Math.PI * txtInput.Text
     bolGleich = True
     flgKomma = 0
+    Exit Sub
+lblError:
+    txtInput.Text = "ERROR"
   End Sub
 
   Private Sub btKreisF_Click(sender As Object, e As EventArgs) Handles btKreisF.Click
+    On Error GoTo lblError
     txtInput.Text = Math.PI * txtInput.Text * txtInput.Text
     bolGleich = True
     flgKomma = 0
+    Exit Sub
+lblError:
+    txtInput.Text = "ERROR"
   End Sub
 
   Private Sub btLinGlSy_Click(sender As Object, e As EventArgs) Handles btLinGlSy.Click
@@ -448,7 +466,7 @@ lblError:
 
   Private Sub btYard2M_Click(sender As Object, e As EventArgs) Handles btYard2M.Click
     On Error GoTo lblError
-    txtInput.Text = (Int(txtInput.Text * 0.914 * 1000 + 0.5)) / 1000
+    txtInput.Text = (Int(txtInput.Text * 0.9144 * 1000 + 0.5)) / 1000
     bolGleich = True
     flgKomma = 0
     Exit Sub
@@ -458,7 +476,7 @@ lblError:
 
   Private Sub btM2Yard_Click(sender As Object, e As EventArgs) Handles btM2Yard.Click
     On Error GoTo lblError
-    txtInput.Text = (Int(txtInput.Text / 0.914 * 1000 + 0.5)) / 1000
+    txtInput.Text = (Int(txtInput.Text / 0.9144 * 1000 + 0.5)) / 1000
     bolGleich = True
     flgKomma = 0
     Exit Sub
@@ -476,14 +494,16 @@ lblError:
     Dim Grad As Integer
     Grad = Int(Zahl)
     Zahl = Zahl - Grad
+    Zahl = Int(Zahl * 3600 + 0.5)
+    If Zahl = 3600 Then Grad = Grad + 1 : Zahl = 0
     Dim Minute As String
-    Minute = Int(Zahl * 60)
+    Minute = Int(Zahl / 60)
     ' Minutes and seconds are padded to two digits, so the text always ends in a comma followed by
     ' four digits, which btGMS2Deg depends on.
     If Len(Minute) = 1 Then Minute = "0" & Minute
-    Zahl = Zahl - Minute / 60
+    Zahl = Zahl - Minute * 60
     Dim Sekunde As String
-    Sekunde = Int((Zahl * 3600 * 10 + 0.5) / 10)
+    Sekunde = Zahl
     If Len(Sekunde) = 1 Then Sekunde = "0" & Sekunde
     txtInput.Text = Grad & "," & Minute & Sekunde
     bolGleich = True

@@ -130,6 +130,39 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
+    Sub UmkehrfunktionenGmsUndYard()
+        Dim f = Hauptfenster()
+        f.btC.PerformClick()
+        f.txtRadDeg.Text = "deg"
+        For Each t In {f.btASinX, f.btACosX}
+            f.txtInput.Text = "2" : t.PerformClick()
+            Assert.Equal("ERROR", f.txtInput.Text)
+        Next
+        Assert.Equal(-Math.Log(200000000.0), Mit(f, "-100000000", f.btASinhX), 8)
+        Assert.Equal(91.44, Mit(f, "100", f.btYard2M), 10)
+        f.txtInput.Text = "12,1" : f.btDeg2GMS.PerformClick()
+        Assert.Equal("12,0600", f.txtInput.Text)
+        f.txtInput.Text = CStr(12 + 44.6 / 3600) : f.btDeg2GMS.PerformClick()
+        Assert.Equal("12,0045", f.txtInput.Text)
+        f.txtRadDeg.Text = "deg"
+    End Sub
+
+    <Fact>
+    Sub TextOhneZahlStuerztNichtAb()
+        Dim f = Hauptfenster()
+        For Each t In {f.btKugelV, f.btKugelAo, f.btKreisU, f.btKreisF}
+            f.txtInput.Text = "1 # 2" : t.PerformClick()
+            Assert.Equal("ERROR", f.txtInput.Text)
+        Next
+        For Each t In {f.btM1P, f.btM1M, f.btM2P, f.btM2M, f.btM3P, f.btM3M, f.btM4P, f.btM4M,
+                       f.btPlus, f.btMinus, f.btMal, f.btDurch, f.btXhY, f.btXuberY, f.btGleich}
+            f.txtInput.Text = "1 # 2" : t.PerformClick()
+            Assert.Equal("1 # 2", f.txtInput.Text)
+        Next
+        For Each t In {f.btC, f.btM1C, f.btM2C, f.btM3C, f.btM4C} : t.PerformClick() : Next
+    End Sub
+
+    <Fact>
     Sub KreisUndKugel()
         Dim f = Hauptfenster()
         f.btC.PerformClick()
