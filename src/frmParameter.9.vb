@@ -456,6 +456,9 @@ Partial Public Class frmParameter
             'InputBox für den Funktionsnamen aufrufen
             Dim strFktName As String
             strFktName = InputBox("Bitte geben Sie einen Namen für die Funktion ein.", "Funktion speichern")
+            If strFktName = "" Then
+                Exit Sub
+            End If
             ' Slots 0 to 600 are searched, and the first empty slot takes the new entry. When no
             ' slot is free, nothing is added, but the list and file are still rewritten.
             For index = 0 To 600
@@ -518,8 +521,9 @@ Partial Public Class frmParameter
         End If
         Exit Sub
 
-' Any runtime error in this handler closes the whole dialog without a message.
+' Any runtime error in this handler shows its message and then closes the whole dialog.
 ErrorHandler:
+        MsgBox(Err.Description, MsgBoxStyle.Critical, "Funktion speichern")
         'Für den Fehlerfall Fenster schließen
         Me.Close()
 

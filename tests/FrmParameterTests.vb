@@ -209,6 +209,18 @@ Public Class FrmParameterTests
     End Sub
 
     <Fact>
+    Sub AbgebrochenerNameSpeichertNichts()
+        Dim f = Bereit()
+        Dim datei = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(frmParameter).Assembly.Location), "FunctionsParam.txt")
+        Dim vorher = IO.File.ReadAllLines(datei)
+        f.txtF.Text = "(A)*COS(3(T))"
+        Using e As New Eingabe("Funktion speichern", "")
+            f.cbSpeichernP.PerformClick()
+        End Using
+        Assert.Equal(vorher, IO.File.ReadAllLines(datei))
+    End Sub
+
+    <Fact>
     Sub HilfeOeffnetSich()
         Dim f = Bereit()
         f.btHelp.PerformClick()
