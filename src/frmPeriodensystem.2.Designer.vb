@@ -77,7 +77,7 @@ Partial Class frmPeriodensystem
         Me.bt81.Name = "bt81"
         Me.bt81.Size = New System.Drawing.Size(50, 50)
         Me.bt81.TabIndex = 80
-        Me.bt81.Text = "Ti"
+        Me.bt81.Text = "Tl"
         Me.bt81.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.bt81.UseVisualStyleBackColor = False
         '
@@ -183,7 +183,7 @@ Partial Class frmPeriodensystem
         Me.bt112.Size = New System.Drawing.Size(50, 50)
         Me.bt112.TabIndex = 111
         Me.bt112.Tag = "Cn"
-        Me.bt112.Text = "Hg"
+        Me.bt112.Text = "Cn"
         Me.bt112.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.bt112.UseVisualStyleBackColor = False
         '
