@@ -186,7 +186,7 @@ Partial Class frmPeriodensystem
         Me.bt16.Name = "bt16"
         Me.bt16.Size = New System.Drawing.Size(50, 50)
         Me.bt16.TabIndex = 15
-        Me.bt16.Text = "16"
+        Me.bt16.Text = "S"
         Me.bt16.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.ToolTip.SetToolTip(Me.bt16, "Schwefel")
         Me.bt16.UseVisualStyleBackColor = False
