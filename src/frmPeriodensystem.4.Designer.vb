@@ -211,7 +211,7 @@ Partial Class frmPeriodensystem
         Me.Label285.Size = New System.Drawing.Size(25, 19)
         Me.Label285.TabIndex = 466
         Me.Label285.Text = "2"
-        Me.ToolTip.SetToolTip(Me.Label285, "Periode 1")
+        Me.ToolTip.SetToolTip(Me.Label285, "Periode 2")
         '
         'Label286
         '
@@ -222,7 +222,7 @@ Partial Class frmPeriodensystem
         Me.Label286.Size = New System.Drawing.Size(25, 19)
         Me.Label286.TabIndex = 467
         Me.Label286.Text = "3"
-        Me.ToolTip.SetToolTip(Me.Label286, "Periode 1")
+        Me.ToolTip.SetToolTip(Me.Label286, "Periode 3")
         '
         'Label287
         '
@@ -233,7 +233,7 @@ Partial Class frmPeriodensystem
         Me.Label287.Size = New System.Drawing.Size(25, 19)
         Me.Label287.TabIndex = 468
         Me.Label287.Text = "4"
-        Me.ToolTip.SetToolTip(Me.Label287, "Periode 1")
+        Me.ToolTip.SetToolTip(Me.Label287, "Periode 4")
         '
         'Label288
         '
@@ -244,7 +244,7 @@ Partial Class frmPeriodensystem
         Me.Label288.Size = New System.Drawing.Size(25, 19)
         Me.Label288.TabIndex = 469
         Me.Label288.Text = "5"
-        Me.ToolTip.SetToolTip(Me.Label288, "Periode 1")
+        Me.ToolTip.SetToolTip(Me.Label288, "Periode 5")
         '
         'Label289
         '
@@ -255,7 +255,7 @@ Partial Class frmPeriodensystem
         Me.Label289.Size = New System.Drawing.Size(25, 19)
         Me.Label289.TabIndex = 470
         Me.Label289.Text = "6"
-        Me.ToolTip.SetToolTip(Me.Label289, "Periode 1")
+        Me.ToolTip.SetToolTip(Me.Label289, "Periode 6")
         '
         'Label290
         '
@@ -266,7 +266,7 @@ Partial Class frmPeriodensystem
         Me.Label290.Size = New System.Drawing.Size(25, 19)
         Me.Label290.TabIndex = 471
         Me.Label290.Text = "7"
-        Me.ToolTip.SetToolTip(Me.Label290, "Periode 1")
+        Me.ToolTip.SetToolTip(Me.Label290, "Periode 7")
         '
         'Label7
         '
