@@ -938,7 +938,7 @@ Partial Class frmPeriodensystem
         Me.lbl58b.Name = "lbl58b"
         Me.lbl58b.Size = New System.Drawing.Size(40, 14)
         Me.lbl58b.TabIndex = 48
-        Me.lbl58b.Text = "22,989"
+        Me.lbl58b.Text = "140,12"
         Me.lbl58b.TextAlign = System.Drawing.ContentAlignment.BottomRight
         '
         'lbl58a
