@@ -208,7 +208,7 @@ Partial Class frmPeriodensystemKurz
         Me.bt81.Name = "bt81"
         Me.bt81.Size = New System.Drawing.Size(55, 40)
         Me.bt81.TabIndex = 80
-        Me.bt81.Text = "Ti"
+        Me.bt81.Text = "Tl"
         Me.bt81.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.bt81.UseVisualStyleBackColor = False
         '
@@ -314,7 +314,7 @@ Partial Class frmPeriodensystemKurz
         Me.bt112.Size = New System.Drawing.Size(55, 45)
         Me.bt112.TabIndex = 111
         Me.bt112.Tag = "Cn"
-        Me.bt112.Text = "Hg"
+        Me.bt112.Text = "Cn"
         Me.bt112.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.bt112.UseVisualStyleBackColor = False
         '
