@@ -540,7 +540,7 @@ Partial Class frmPeriodensystemKurz
         Me.Label21.TabIndex = 1421
         Me.Label21.Text = "VII"
         Me.Label21.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ToolTip.SetToolTip(Me.Label21, "2. Hauptgruppe")
+        Me.ToolTip.SetToolTip(Me.Label21, "7. Hauptgruppe")
         '
         'Label19
         '
@@ -552,7 +552,7 @@ Partial Class frmPeriodensystemKurz
         Me.Label19.TabIndex = 1419
         Me.Label19.Text = "VI"
         Me.Label19.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ToolTip.SetToolTip(Me.Label19, "2. Hauptgruppe")
+        Me.ToolTip.SetToolTip(Me.Label19, "6. Hauptgruppe")
         '
         'Label9
         '
@@ -564,7 +564,7 @@ Partial Class frmPeriodensystemKurz
         Me.Label9.TabIndex = 1417
         Me.Label9.Text = "V"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ToolTip.SetToolTip(Me.Label9, "2. Hauptgruppe")
+        Me.ToolTip.SetToolTip(Me.Label9, "5. Hauptgruppe")
         '
         'Label5
         '
@@ -576,7 +576,7 @@ Partial Class frmPeriodensystemKurz
         Me.Label5.TabIndex = 1415
         Me.Label5.Text = "IV"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ToolTip.SetToolTip(Me.Label5, "2. Hauptgruppe")
+        Me.ToolTip.SetToolTip(Me.Label5, "4. Hauptgruppe")
         '
         'Label14
         '
@@ -588,7 +588,7 @@ Partial Class frmPeriodensystemKurz
         Me.Label14.TabIndex = 1407
         Me.Label14.Text = "III"
         Me.Label14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ToolTip.SetToolTip(Me.Label14, "2. Hauptgruppe")
+        Me.ToolTip.SetToolTip(Me.Label14, "3. Hauptgruppe")
         '
         'Label68
         '
@@ -665,7 +665,7 @@ Partial Class frmPeriodensystemKurz
         Me.Label290.Size = New System.Drawing.Size(25, 19)
         Me.Label290.TabIndex = 1375
         Me.Label290.Text = "7"
-        Me.ToolTip.SetToolTip(Me.Label290, "Periode 1")
+        Me.ToolTip.SetToolTip(Me.Label290, "Periode 7")
         '
         'Label289
         '
@@ -676,7 +676,7 @@ Partial Class frmPeriodensystemKurz
         Me.Label289.Size = New System.Drawing.Size(25, 19)
         Me.Label289.TabIndex = 1374
         Me.Label289.Text = "6"
-        Me.ToolTip.SetToolTip(Me.Label289, "Periode 1")
+        Me.ToolTip.SetToolTip(Me.Label289, "Periode 6")
         '
         'Label288
         '
@@ -687,7 +687,7 @@ Partial Class frmPeriodensystemKurz
         Me.Label288.Size = New System.Drawing.Size(25, 19)
         Me.Label288.TabIndex = 1373
         Me.Label288.Text = "5"
-        Me.ToolTip.SetToolTip(Me.Label288, "Periode 1")
+        Me.ToolTip.SetToolTip(Me.Label288, "Periode 5")
         '
         'Label287
         '
@@ -698,7 +698,7 @@ Partial Class frmPeriodensystemKurz
         Me.Label287.Size = New System.Drawing.Size(25, 19)
         Me.Label287.TabIndex = 1372
         Me.Label287.Text = "4"
-        Me.ToolTip.SetToolTip(Me.Label287, "Periode 1")
+        Me.ToolTip.SetToolTip(Me.Label287, "Periode 4")
         '
         'Label286
         '
@@ -709,7 +709,7 @@ Partial Class frmPeriodensystemKurz
         Me.Label286.Size = New System.Drawing.Size(25, 19)
         Me.Label286.TabIndex = 1371
         Me.Label286.Text = "3"
-        Me.ToolTip.SetToolTip(Me.Label286, "Periode 1")
+        Me.ToolTip.SetToolTip(Me.Label286, "Periode 3")
         '
         'Label285
         '
@@ -720,7 +720,7 @@ Partial Class frmPeriodensystemKurz
         Me.Label285.Size = New System.Drawing.Size(25, 19)
         Me.Label285.TabIndex = 1370
         Me.Label285.Text = "2"
-        Me.ToolTip.SetToolTip(Me.Label285, "Periode 1")
+        Me.ToolTip.SetToolTip(Me.Label285, "Periode 2")
         '
         'Label284
         '
