@@ -60,6 +60,9 @@ Public Class frmRadionuklid
         ' Letzten Datensatz löschen
         arrRN(0, iDSmax) = ""
         arrRN(1, iDSmax) = ""
+        For j = 2 To 14
+            arrRN(j, iDSmax) = ""
+        Next
 
         ' The list is rebuilt from arrRN and ends at the first empty name.
         cbIsotop.Items.Clear()
@@ -107,6 +110,7 @@ Public Class frmRadionuklid
         cbIsotop.Focus()
         Exit Sub
 L0:
+        MsgBox("Der Datensatz konnte nicht gelöscht werden." & vbNewLine & Err.Description, MsgBoxStyle.Critical, "Fehler")
     End Sub
 
     ''' <summary>
@@ -212,6 +216,7 @@ L0:
 ' Any error also ends new-record mode.
 L0:
         iNeuDS = 0 ' Anzeiger für Bearbeitung oder Neuanlage DS.
+        MsgBox("Der Datensatz konnte nicht gespeichert werden." & vbNewLine & Err.Description, MsgBoxStyle.Critical, "Fehler")
     End Sub
 
     ''' <summary>
