@@ -668,6 +668,7 @@ TeilSchall:
         Exit Sub
 
 ENDE:
+        MsgBox("Der Datensatz konnte nicht gespeichert werden." & vbNewLine & Err.Description, MsgBoxStyle.Critical, "Fehler")
         ' The flag is reset on failure as well, so the form does not stay in new-entry mode.
         iNeuDSDichte = 0
     End Sub
@@ -753,6 +754,7 @@ ENDE:
         Exit Sub
 
 ENDE:
+        MsgBox("Der Datensatz konnte nicht gelöscht werden." & vbNewLine & Err.Description, MsgBoxStyle.Critical, "Fehler")
     End Sub
     ''' <summary>
     ''' Same delete steps as for density, applied to all eight columns.
@@ -797,7 +799,7 @@ ENDE:
         arrEFST(4, 300) = ""
         arrEFST(5, 300) = ""
         arrEFST(6, 300) = ""
-        arrEFST(6, 300) = ""
+        arrEFST(7, 300) = ""
 
         ' Den cbEFST leeren.
         Call Me.cbEFST.Items.Clear()
@@ -857,6 +859,7 @@ ENDE:
         Exit Sub
 
 ENDE:
+        MsgBox("Der Datensatz konnte nicht gelöscht werden." & vbNewLine & Err.Description, MsgBoxStyle.Critical, "Fehler")
     End Sub
     Private Sub btEigenNeu_Click _
     (ByVal sender As Object, ByVal e As System.EventArgs) Handles btEigenNeu.Click
@@ -1012,6 +1015,7 @@ ENDE:
         Exit Sub
 
 ENDE:
+        MsgBox("Der Datensatz konnte nicht gespeichert werden." & vbNewLine & Err.Description, MsgBoxStyle.Critical, "Fehler")
     End Sub
 
     Private Sub cbBrennstoff_Click _
@@ -1216,6 +1220,7 @@ ENDE:
         Exit Sub
 
 ENDE:
+        MsgBox("Der Datensatz konnte nicht gespeichert werden." & vbNewLine & Err.Description, MsgBoxStyle.Critical, "Fehler")
         ' Merker zurücksetzen.
         iNeuDSHW = 0
 
@@ -1332,6 +1337,7 @@ ENDE:
         Exit Sub
 
 ENDE:
+        MsgBox("Der Datensatz konnte nicht gelöscht werden." & vbNewLine & Err.Description, MsgBoxStyle.Critical, "Fehler")
     End Sub
 
     Private Sub btSEWNeu_Click _
@@ -1412,6 +1418,7 @@ ENDE:
         Exit Sub
 
 ENDE:
+        MsgBox("Der Datensatz konnte nicht gespeichert werden." & vbNewLine & Err.Description, MsgBoxStyle.Critical, "Fehler")
 
         iNeuDSSEW = 0
     End Sub
@@ -1521,6 +1528,7 @@ ENDE:
         Exit Sub
 
 ENDE:
+        MsgBox("Der Datensatz konnte nicht gelöscht werden." & vbNewLine & Err.Description, MsgBoxStyle.Critical, "Fehler")
     End Sub
 
     Private Sub btNeuSchall_Click _
@@ -1604,6 +1612,7 @@ ENDE:
         Exit Sub
 
 ENDE:
+        MsgBox("Der Datensatz konnte nicht gespeichert werden." & vbNewLine & Err.Description, MsgBoxStyle.Critical, "Fehler")
         iNeuDSSchall = 0
 
     End Sub
