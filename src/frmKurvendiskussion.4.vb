@@ -310,6 +310,8 @@ FEHLFKT:
                 intBremse = 0
                 Err.Number = 0
             Next
+            grafikdaten.Dispose()
+            Stift1.Dispose()
         End If
         Exit Sub
 FehlerUnd91:
@@ -322,13 +324,15 @@ FehlerUnd91:
         ' Any other evaluation error ends the plot at that point with a message.
         If intBremse = 1 Then
             MsgBox("Fehler in der 1. Funktion" & vbCrLf & Err.Number, MsgBoxStyle.Critical)
+            grafikdaten.Dispose()
+            Stift1.Dispose()
             intBremse = 0
             Err.Number = 0
         End If
     End Sub
     Private Sub btF2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btZ2.Click
         ' Errors fall through to the checks in the loop. Error 5 skips that point; other errors
-        ' except 91 jump to Fehler.
+        ' jump to Fehler.
         On Error Resume Next
         Dim dblY1 As Double
         Dim dblY2 As Double
@@ -391,7 +395,7 @@ FehlerUnd91:
                 dblY2 = sc.Eval(strFormelX2)
 
                 If Err.Number = 5 Then
-                ElseIf Err.Number > 0 And Err.Number <> 91 Then
+                ElseIf Err.Number > 0 Then
                     GoTo Fehler
                 ElseIf dblY1 < CDbl(txtIY2.Text) And dblY1 > CDbl(txtIY1.Text) Then
                     dblSY10 = 0 + (((dblXI - CDbl(txtIX1.Text)) / ((CDbl(txtIX2.Text) - CDbl(txtIX1.Text)))) * 430)
@@ -406,6 +410,8 @@ FehlerUnd91:
                 ' Reset on each step so one failing x does not affect the next.
                 Err.Number = 0
             Next
+            grafikdaten.Dispose()
+            Stift1.Dispose()
         End If
 
         Exit Sub
@@ -416,6 +422,8 @@ Fehler: If Err.Number = 91 Then
         End If
         If intBremse = 1 Then
             MsgBox("Fehler in der 2. Funktion" & vbCrLf & Err.Number, MsgBoxStyle.Critical)
+            grafikdaten.Dispose()
+            Stift1.Dispose()
             intBremse = 0
             Err.Number = 0
         End If
