@@ -438,7 +438,7 @@ Err214:
         End If
         If Z01 = 1 And Len(strZ) > 1 Then
             e.KeyChar = Chr(0)
-            txtSA.Text = Mid(strZ, Z01 + 1, Len(CDbl(strZ) - Z01))
+            txtSA.Text = Mid(strZ, Z01 + 1, Len(strZ) - Z01)
         End If
 
         Exit Sub
@@ -475,7 +475,7 @@ Err62: e.KeyChar = Chr(0) : Exit Sub
         End If
         If Z01 = 1 And Len(strZ) > 1 Then
             e.KeyChar = Chr(0)
-            txtSB.Text = Mid(strZ, Z01 + 1, Len(CDbl(strZ) - Z01))
+            txtSB.Text = Mid(strZ, Z01 + 1, Len(strZ) - Z01)
         End If
 
         Exit Sub
