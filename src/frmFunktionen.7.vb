@@ -157,6 +157,7 @@ Partial Public Class frmFunktionen
         Exit Sub
 
 ErrorHandler:
+        MsgBox(Err.Description, MsgBoxStyle.Critical, "Funktion speichern")
         'Für den Fehlerfall Fenster schließen
         Me.Close()
     End Sub
