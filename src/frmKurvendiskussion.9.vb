@@ -437,10 +437,9 @@ Fehler:
 
         ' D_par = (z2/2)^2 + (y2/3)^3.
         D_par = (z2 * z2) / 4 + (y2 * y2 * y2) / 27
-        ' Rounds to six decimals so that a discriminant within about 5E-7 of zero counts as zero,
-        ' i.e. as a double root. Int floors, so adding 0.5 rounds half up. Example: -4E-7 becomes
-        ' 0.
-        D_par = Int(D_par * 1000000 + 0.5) / 1000000 'Tolenranz der Vergleichsoperatoren erhöhen
+        ' A discriminant below 5E-7 times the sum of the magnitudes of its two terms counts as
+        ' zero, i.e. as a double root.
+        If Abs(D_par) < 0.0000005 * ((z2 * z2) / 4 + Abs((y2 * y2 * y2) / 27)) Then D_par = 0 'Tolenranz der Vergleichsoperatoren erhöhen
         'Loesungen in Abhaengigkeit von D
         If D_par > 0 Then
             'Eine reale Loesung und zwei komplexe

@@ -57,6 +57,8 @@ Public Class FrmKurvendiskussionTests
         Assert.Equal({"1,0000", "0,0000", "min"}, {f.txtPE1X.Text, f.txtPE1Y.Text, f.lblMMPE1.Text})
         Assert.Equal({"-1,0000", "4,0000", "max"}, {f.txtPE2X.Text, f.txtPE2Y.Text, f.lblMMPE2.Text})
         Assert.Equal({"0,0000", "2,0000"}, {f.txtPW1X.Text, f.txtPW1Y.Text})
+        ' Drei nahe Nullstellen: die kleine Diskriminante ist keine Doppelwurzel
+        Assert.Equal({"-0,1000", "0,0000", "0,1000"}, Nullstellen(Analyse("", "1", "", "-0,01", "")))
     End Sub
 
     <Fact>
