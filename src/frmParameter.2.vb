@@ -1,3 +1,0 @@
-Partial Public Class frmParameter
-    Inherits System.Windows.Forms.Form
-End Class
