@@ -1,4 +1,0 @@
-Partial Class frmUmrechnungen
-    Inherits System.Windows.Forms.Form
-
-End Class
