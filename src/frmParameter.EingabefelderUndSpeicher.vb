@@ -129,7 +129,7 @@ Partial Public Class frmParameter
     ''' so on up to FKT8 for 4y. The same numbering is used for the double-click handlers and for
     ''' btCF1 to btCF8.
     ''' </summary>
-    Private Sub txtFKT1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFkt1xp.KeyPress
+    Private Sub txtFkt1xp_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFkt1xp.KeyPress
         Dim ka As Integer
 
         'KeyChar in den Ascii-Wert umwandeln
@@ -144,7 +144,7 @@ Partial Public Class frmParameter
 
     End Sub
 
-    Private Sub txtFKT2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFkt1yp.KeyPress
+    Private Sub txtFkt1yp_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFkt1yp.KeyPress
         Dim ka As Integer
 
         'KeyChar in den Ascii-Wert umwandeln
@@ -159,7 +159,7 @@ Partial Public Class frmParameter
 
     End Sub
 
-    Private Sub txtFKT3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFkt2xp.KeyPress
+    Private Sub txtFkt2xp_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFkt2xp.KeyPress
         Dim ka As Integer
 
         'KeyChar in den Ascii-Wert umwandeln
@@ -174,7 +174,7 @@ Partial Public Class frmParameter
 
     End Sub
 
-    Private Sub txtFKT4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFkt2yp.KeyPress
+    Private Sub txtFkt2yp_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFkt2yp.KeyPress
         Dim ka As Integer
 
         'KeyChar in den Ascii-Wert umwandeln
@@ -189,7 +189,7 @@ Partial Public Class frmParameter
 
     End Sub
 
-    Private Sub txtFKT5_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFkt3xp.KeyPress
+    Private Sub txtFkt3xp_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFkt3xp.KeyPress
         Dim ka As Integer
 
         'KeyChar in den Ascii-Wert umwandeln
@@ -204,7 +204,7 @@ Partial Public Class frmParameter
 
     End Sub
 
-    Private Sub txtFKT6_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFkt3yp.KeyPress
+    Private Sub txtFkt3yp_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFkt3yp.KeyPress
         Dim ka As Integer
 
         'KeyChar in den Ascii-Wert umwandeln
@@ -219,7 +219,7 @@ Partial Public Class frmParameter
 
     End Sub
 
-    Private Sub txtFKT7_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFkt4xp.KeyPress
+    Private Sub txtFkt4xp_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFkt4xp.KeyPress
         Dim ka As Integer
 
         'KeyChar in den Ascii-Wert umwandeln
@@ -234,7 +234,7 @@ Partial Public Class frmParameter
 
     End Sub
 
-    Private Sub txtFKT8_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFkt4yp.KeyPress
+    Private Sub txtFkt4yp_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFkt4yp.KeyPress
         Dim ka As Integer
 
         'KeyChar in den Ascii-Wert umwandeln
@@ -252,35 +252,35 @@ Partial Public Class frmParameter
     ''' <summary>
     ''' Loads the field's formula into txtF and replaces whatever was being edited there.
     ''' </summary>
-    Private Sub txtFKT1_DoubleClick(sender As Object, e As EventArgs) Handles txtFkt1xp.DoubleClick
+    Private Sub txtFkt1xp_DoubleClick(sender As Object, e As EventArgs) Handles txtFkt1xp.DoubleClick
         txtF.Text = txtFkt1xp.Text
     End Sub
 
-    Private Sub txtFKT2_DoubleClick(sender As Object, e As EventArgs) Handles txtFkt1yp.DoubleClick
+    Private Sub txtFkt1yp_DoubleClick(sender As Object, e As EventArgs) Handles txtFkt1yp.DoubleClick
         txtF.Text = txtFkt1yp.Text
     End Sub
 
-    Private Sub txtFKT3_DoubleClick(sender As Object, e As EventArgs) Handles txtFkt2xp.DoubleClick
+    Private Sub txtFkt2xp_DoubleClick(sender As Object, e As EventArgs) Handles txtFkt2xp.DoubleClick
         txtF.Text = txtFkt2xp.Text
     End Sub
 
-    Private Sub txtFKT4_DoubleClick(sender As Object, e As EventArgs) Handles txtFkt2yp.DoubleClick
+    Private Sub txtFkt2yp_DoubleClick(sender As Object, e As EventArgs) Handles txtFkt2yp.DoubleClick
         txtF.Text = txtFkt2yp.Text
     End Sub
 
-    Private Sub txtFKT5_DoubleClick(sender As Object, e As EventArgs) Handles txtFkt3xp.DoubleClick
+    Private Sub txtFkt3xp_DoubleClick(sender As Object, e As EventArgs) Handles txtFkt3xp.DoubleClick
         txtF.Text = txtFkt3xp.Text
     End Sub
 
-    Private Sub txtFKT6_DoubleClick(sender As Object, e As EventArgs) Handles txtFkt3yp.DoubleClick
+    Private Sub txtFkt3yp_DoubleClick(sender As Object, e As EventArgs) Handles txtFkt3yp.DoubleClick
         txtF.Text = txtFkt3yp.Text
     End Sub
 
-    Private Sub txtFKT7_DoubleClick(sender As Object, e As EventArgs) Handles txtFkt4xp.DoubleClick
+    Private Sub txtFkt4xp_DoubleClick(sender As Object, e As EventArgs) Handles txtFkt4xp.DoubleClick
         txtF.Text = txtFkt4xp.Text
     End Sub
 
-    Private Sub txtFKT8_DoubleClick(sender As Object, e As EventArgs) Handles txtFkt4yp.DoubleClick
+    Private Sub txtFkt4yp_DoubleClick(sender As Object, e As EventArgs) Handles txtFkt4yp.DoubleClick
         txtF.Text = txtFkt4yp.Text
     End Sub
 
