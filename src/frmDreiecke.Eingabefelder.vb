@@ -151,7 +151,7 @@ Fehler:
     Private Sub txtSB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSB.Click
         If cbSB.Checked = True Then Varianten_Zuruecksetzen()
     End Sub
-    Private Sub txtSC_Clickk(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSC.Click
+    Private Sub txtSC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSC.Click
         If cbSC.Checked = True Then Varianten_Zuruecksetzen()
     End Sub
 
@@ -213,7 +213,7 @@ Fehler:
     ''' The shift boxes take whole numbers only. Comma and dot are rejected before Tastatureingabe
     ''' is asked.
     ''' </summary>
-    Private Sub txtSchiftX_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtShiftX.KeyPress
+    Private Sub txtShiftX_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtShiftX.KeyPress
         On Error GoTo Fehler
         If e.KeyChar = "," Or e.KeyChar = "." Then e.KeyChar = ControlChars.NullChar : Exit Sub
         ' A minus is let through directly, without Tastatureingabe, as long as the text has no
@@ -244,7 +244,7 @@ Fehler:
     ''' Same rules as txtShiftX: whole numbers, and at most one minus, which bypasses
     ''' Tastatureingabe.
     ''' </summary>
-    Private Sub txtSchiftY_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtShiftY.KeyPress
+    Private Sub txtShiftY_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtShiftY.KeyPress
         On Error GoTo Fehler
         If e.KeyChar = "," Or e.KeyChar = "." Then e.KeyChar = ControlChars.NullChar : Exit Sub
         If e.KeyChar = "-" And InStr(txtShiftY.Text, "-") = 0 Then Exit Sub
