@@ -7,7 +7,7 @@ Partial Public Class frmPeriodensystemKurz
     ''' file has been read. Any parse error on any line stops the load before a single control is
     ''' filled.
     ''' </summary>
-    Private Sub frmPeriodensystem_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmPeriodensystemKurz_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The path is built from the application's directory rather than the current working
         ' directory. This way the existence check, the creation step and the reader all refer to
         ' the same file no matter where the program was started from.
