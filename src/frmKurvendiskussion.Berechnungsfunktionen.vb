@@ -541,11 +541,11 @@ Fehler:
             einheitswnkel = einheitswnkel * 180 / PI
             barg = einheitswnkel / 3
             'Ermittlung der Wurzel x1
-            x11 = 2 * Sqrt(-1 * y2 / 3) * Cos(barg * 3.141592653589793 / 180) 'für 0<60
+            x11 = 2 * Sqrt(-1 * y2 / 3) * Cos(barg * PI / 180) 'für 0<60
             'Ermittlung der Wurzel x2
-            y11 = 2 * Sqrt(-1 * y2 / 3) * Cos((barg + 120) * 3.141592653589793 / 180) 'für 120<180
+            y11 = 2 * Sqrt(-1 * y2 / 3) * Cos((barg + 120) * PI / 180) 'für 120<180
             'Ermittlung der Wurzel x3
-            z11 = 2 * Sqrt(-1 * y2 / 3) * Cos((barg + 240) * 3.141592653589793 / 180) 'für 240<300
+            z11 = 2 * Sqrt(-1 * y2 / 3) * Cos((barg + 240) * PI / 180) 'für 240<300
 
             '=====================================================================
             'Drei reele Loesungen
