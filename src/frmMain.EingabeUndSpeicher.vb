@@ -79,8 +79,8 @@ Partial Class frmMain
 
 
     Private Sub btM1P_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btM1P.Click
-        ' An empty register or input counts as 0 and is written back as "0". CDbl uses the current
-        ' culture and throws if the text is not a number, for example one that contains "#".
+        ' An empty register or input counts as 0 and is written back as "0". Text that is not a
+        ' number, for example one that contains "#", leaves the register as it is.
         If txtM1.Text = "" Then txtM1.Text = "0"
         If txtInput.Text = "" Then txtInput.Text = "0"
         If Not IsNumeric(txtInput.Text) Then Exit Sub
