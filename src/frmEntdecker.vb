@@ -12,10 +12,10 @@ Public Class frmEntdecker
 
     Private Sub cbOZ_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cbOZ.SelectedIndexChanged
 
-        ' Empty or non-numeric text leaves the labels unchanged.
-        If Not IsNumeric(cbOZ.Text) Then Exit Sub
+        ' Empty or non-numeric text, or a number below 1, leaves the labels unchanged.
+        If Not IsNumeric(cbOZ.Text) OrElse CDbl(cbOZ.Text) < 1 Then Exit Sub
 
-        If CInt(cbOZ.Text) > 118 Then
+        If CDbl(cbOZ.Text) > 118 Then
             lblSymbolName.Text = "So etwas gibt es (noch) nicht."
             ' Numbers above 118 show the current year.
             lblJahr.Text = Format(Now, "yyyy")

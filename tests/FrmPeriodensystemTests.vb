@@ -93,6 +93,10 @@ Public Class FrmPeriodensystemTests
         Assert.Equal("1774", f.lblJahr.Text)
         f.cbOZ.Text = "119"
         Assert.Equal("Da kannst Du noch was entdecken!", f.lblEntdecker.Text)
+        ' Negative und sehr große Zahlen halten das Fenster nicht an.
+        f.cbOZ.Text = "-1"
+        f.cbOZ.Text = "99999999999"
+        Assert.Equal("Da kannst Du noch was entdecken!", f.lblEntdecker.Text)
         f.Close()
     End Sub
 
