@@ -99,7 +99,7 @@ Partial Public Class frmPeriodensystem
             StreamWriterDatei.WriteLine("55|Cs|132,91|I|0,262|0,165|(+1)|55|2|8|18|18|8|1||28,44|690|1,90||Cäsium|Caesium|1860|Kirchhoff/Bunsen|Deutschland|fest|silberweiß glänzend, goldgelb (bei wenig O)|6,5 ppm")
             StreamWriterDatei.WriteLine("56|Ba|137,3|II|0,215|0,143|(+2)|56|2|8|18|18|8|2||727|1637|3,62||Barium|Barium|1808|Davy|England|fest|weiß-grau metallisch|0,026 %")
             StreamWriterDatei.WriteLine("57|La|138,91|III|0,159|0,115|(+3)|57|2|8|18|18|9|2||920|3470|6,17||Lanthan|Lanthanum|1839|Mosander|Schweden|fest|silbrig weiß|17 ppm")
-            StreamWriterDatei.WriteLine("58|Ce|140,11|III, IV|0,185|0,111|(+3)|58|2|8|18|21|8|2||795|3470|6,773||Cer|Cerium|1803|v. Hisinger/Berzelius|Deutschland/Schweden|fest| " & vbTab & "silbrig weiß|43 ppm")
+            StreamWriterDatei.WriteLine("58|Ce|140,11|III, IV|0,185|0,111|(+3)|58|2|8|18|19|9|2||795|3470|6,773||Cer|Cerium|1803|v. Hisinger/Berzelius|Deutschland/Schweden|fest| " & vbTab & "silbrig weiß|43 ppm")
             StreamWriterDatei.WriteLine("59|Pr|140,91|III|0,182|0,109|(+3)|59|2|8|18|21|8|2||935|3130|6,475||Praseodym|Praseodymium|1885|v. Welsbach|Östereich|fest|silbrig weiß, gelblicher Farbton|5,2 ppm")
             StreamWriterDatei.WriteLine("60|Nd|144,24|III|0,185|0,108|(+3)|60|2|8|18|22|8|2||1024|3030|7,003||Neodym|Neodymium|1895|v. Welsbach|Österreich|fest|silbrigweiß, gelblicher Farbton|22 ppm")
             StreamWriterDatei.WriteLine("61|Pm|146,9|III|0,185|0,106|(+3)|61|2|8|18|23|8|2||1080|3000|7,2||Promethium|Promethium|1945|Marinsky/Glendenin|USA|fest|metallisch|1,5E−15 ppm")
@@ -144,7 +144,7 @@ Partial Public Class frmPeriodensystem
             ' From here on the abundance field is empty. The line still ends with a pipe so that
             ' the row keeps its 27 fields.
             StreamWriterDatei.WriteLine("95|Am|243,06|III|0,184|0,106|(+3)|95|2|8|18|32|25|8|2|1176|2607|13,67||Americium|Americium|1944|Seaborg|USA|fest|silbrig-weißes Metall|")
-            StreamWriterDatei.WriteLine("96|Cm|247,07|III|0,174|||96|2|8|18|32|25|8|2|1340|3110|13,51||Curium|Curium|1944|Seaborg|USA|fest|silbrig-weißes Metall|")
+            StreamWriterDatei.WriteLine("96|Cm|247,07|III|0,174|||96|2|8|18|32|25|9|2|1340|3110|13,51||Curium|Curium|1944|Seaborg|USA|fest|silbrig-weißes Metall|")
             StreamWriterDatei.WriteLine("97|Bk|(247)|III|0,170|||97|2|8|18|32|27|8|2|986|k.A.|14,78||Berkelium|Berkelium|1949|Seaborg|USA|fest|silberweiß|")
             StreamWriterDatei.WriteLine("98|Cf|(251)|III|0,186|||98|2|8|18|32|28|8|2|900|k.a.|15,1||Californium|Californium|1950|Seaborg|USA|fest|silbriges Metall|")
             StreamWriterDatei.WriteLine("99|Es|(252)|III|0,203|||99|2|8|18|32|29|8|2|860|996|ber. 8.84||Einsteinium|Einsteinium|1952|Seaborg|USA|fest||")

@@ -207,7 +207,7 @@ Partial Public Class frmPeriodensystemKurz
                 "57|La|138,91|III|0,159|0,115|(+3)|57|2|8|18|18|9|2||920|3470|6,17||Lanthan|Lanthanum|1839|Mosander|Schweden|fest|silbrig weiß|17 ppm")
 
             Schreiber.WriteLine(
-                "58|Ce|140,11|III, IV|0,185|0,111|(+3)|58|2|8|18|21|8|2||795|3470|6,773||Cer|Cerium|1803|v. Hisinger/Berzelius|Deutschland/Schweden|fest| " & vbTab & "silbrig weiß|43 ppm")
+                "58|Ce|140,11|III, IV|0,185|0,111|(+3)|58|2|8|18|19|9|2||795|3470|6,773||Cer|Cerium|1803|v. Hisinger/Berzelius|Deutschland/Schweden|fest| " & vbTab & "silbrig weiß|43 ppm")
 
             Schreiber.WriteLine(
                 "59|Pr|140,91|III|0,182|0,109|(+3)|59|2|8|18|21|8|2||935|3130|6,475||Praseodym|Praseodymium|1885|v. Welsbach|Östereich|fest|silbrig weiß, gelblicher Farbton|5,2 ppm")
@@ -329,7 +329,7 @@ Partial Public Class frmPeriodensystemKurz
                 "95|Am|243,06|III|0,184|0,106|(+3)|95|2|8|18|32|25|8|2|1176|2607|13,67||Americium|Americium|1944|Seaborg|USA|fest|silbrig-weißes Metall|")
 
             Schreiber.WriteLine(
-                "96|Cm|247,07|III|0,174|||96|2|8|18|32|25|8|2|1340|3110|13,51||Curium|Curium|1944|Seaborg|USA|fest|silbrig-weißes Metall|")
+                "96|Cm|247,07|III|0,174|||96|2|8|18|32|25|9|2|1340|3110|13,51||Curium|Curium|1944|Seaborg|USA|fest|silbrig-weißes Metall|")
 
             Schreiber.WriteLine(
                 "97|Bk|(247)|III|0,170|||97|2|8|18|32|27|8|2|986|k.A.|14,78||Berkelium|Berkelium|1949|Seaborg|USA|fest|silberweiß|")

@@ -25,10 +25,15 @@ Public Class FrmPeriodensystemTests
         ' Die vom Langperiodensystem geschriebene Rf-Zeile hat ihre Felder an der richtigen Stelle.
         Assert.Equal("Rutherfordium", modMain.arrEl(104, 19))
         Assert.Equal("Flerow/Ghiorso", modMain.arrEl(104, 22))
+        ' Die Elektronen der Schalen ergeben in jeder Zeile die Ordnungszahl.
+        Dim schalen = Sub() Assert.All(Enumerable.Range(1, 118), Sub(z) Assert.Equal(z, Enumerable.Range(8, 7).Sum(Function(j) Val(modMain.arrEl(z, j)))))
+        schalen()
+        File.Delete(Csv)
         Fenster.frmPeriodensystemKurz.Close()
         Dim k = Zeige(Fenster.frmPeriodensystemKurz)
         Assert.Equal("Fe", k.bt26.Text)
         Assert.Equal("55,85", k.lbl26b.Text)
+        schalen()
     End Sub
 
     <Fact>
