@@ -584,7 +584,8 @@ Fehlermeldung:
 
             SaveFileDialog1.FileName = "X.txt"
             SaveFileDialog1.InitialDirectory = strPfad
-            SaveFileDialog1.ShowDialog()
+            ' A cancelled dialog writes no file and unticks the box again.
+            If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then cbXin.Checked = False : Exit Sub
 
             DateinameX = SaveFileDialog1.FileName
 

@@ -183,7 +183,8 @@ L0:     txtInput.Text = "ERROR"
             If cbXYin.Checked = True Then
                 SaveFileDialog1.FileName = "XY.txt"
                 SaveFileDialog1.InitialDirectory = DateinamePfad
-                SaveFileDialog1.ShowDialog()
+                ' A cancelled dialog writes no file and unticks the box again.
+                If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then cbXYin.Checked = False : Exit Sub
                 DateinameXY = SaveFileDialog1.FileName
                 ' The new file holds only the header until the next pair is entered.
                 Using namen As New System.IO.StreamWriter(DateinameXY)

@@ -223,7 +223,8 @@ Fehler:
             SaveFileDialog1.InitialDirectory = Pfad
             ' The name chosen in the dialog becomes the target for every later rewrite of the Y
             ' file.
-            SaveFileDialog1.ShowDialog()   'Dialog anzeigen
+            ' A cancelled dialog writes no file and unticks the box again.
+            If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then cbYin.Checked = False : Exit Sub   'Dialog anzeigen
             DateinameY = SaveFileDialog1.FileName
             ' This writes the heading line and replaces any earlier content of the chosen file.
             Using text As New StreamWriter(DateinameY)

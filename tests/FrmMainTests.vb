@@ -288,13 +288,18 @@ Public Class FrmMainTests
         f.btC.PerformClick()
     End Sub
 
-    ''' <summary>Bestätigt jeden Datei-Dialog (Speichern/Öffnen) mit seiner Standardtaste.</summary>
+    ''' <summary>Bestätigt jeden Datei-Dialog (Speichern/Öffnen) mit seiner Standardtaste, oder bricht ihn ab.</summary>
     Private Class Dateidialoge
         Implements IDisposable
+        Private ReadOnly Abbrechen As Boolean
         Private WithEvents Uhr As New Timer With {.Interval = 100, .Enabled = True}
+        Sub New(Optional Abbrechen As Boolean = False)
+            Me.Abbrechen = Abbrechen
+        End Sub
         Private Sub Uhr_Tick(sender As Object, e As EventArgs) Handles Uhr.Tick
             For Each g As Form In Application.OpenForms.Cast(Of Form).ToList()
-                If g.GetType().Name = "DialogForm" AndAlso g.AcceptButton IsNot Nothing Then CType(g.AcceptButton, Button).PerformClick()
+                Dim taste = If(Abbrechen, g.CancelButton, g.AcceptButton)
+                If g.GetType().Name = "DialogForm" AndAlso taste IsNot Nothing Then CType(taste, Button).PerformClick()
             Next
         End Sub
         Public Sub Dispose() Implements IDisposable.Dispose
@@ -352,6 +357,21 @@ Public Class FrmMainTests
         End Using
         Assert.Equal({"2", "1,5"}, {f.btNY, f.btMWY}.Select(Function(b) Tasten(f, b)))
         f.btCY.PerformClick()
+    End Sub
+
+    <Fact>
+    Sub AbgebrochenerSpeicherdialogUeberschreibtNichts()
+        Dim f = Hauptfenster()
+        For Each d In {(f.cbXin, "X.txt"), (f.cbYin, "Y.txt"), (f.cbXYin, "XY.txt")}
+            Dim datei = IO.Path.GetFullPath(d.Item2)
+            IO.File.WriteAllText(datei, "alt")
+            Using New Dateidialoge(Abbrechen:=True)
+                d.Item1.Checked = True
+            End Using
+            Assert.False(d.Item1.Checked)
+            Assert.Equal("alt", IO.File.ReadAllText(datei))
+            IO.File.Delete(datei)
+        Next
     End Sub
 
     <Fact>
