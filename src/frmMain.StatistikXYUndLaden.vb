@@ -32,8 +32,8 @@ Partial Public Class frmMain
             Exit Sub
         End If
 
-        ' The counters are raised before the limit check, so the 200th pair triggers the message
-        ' and is not stored. Data rows run from 1 to 199.
+        ' The counters are raised before the limit check, so the 200th pair triggers the message,
+        ' is not stored and is not counted. Data rows run from 1 to 199.
         bolGleich = -1
         ' A value CDbl cannot parse jumps to L0 and shows ERROR, before anything is counted.
         db1 = CDbl(Mid(txtInput.Text, 1, lng2 - 1))
@@ -45,6 +45,7 @@ Partial Public Class frmMain
         If DatenanzahlXY = 200 Then
             MsgBox("Die maximale Anzahl von 200 Datensätzen für X # Y wurde erreicht." & vbCrLf & _
                    "Dieser Datensatz kann nicht mehr gespeichert werden.", MsgBoxStyle.Exclamation, "Satistik X # Y")
+            DatenanzahlXY -= 1 : DatenanzahlX -= 1 : DatenanzahlY -= 1
             Exit Sub
         End If
 

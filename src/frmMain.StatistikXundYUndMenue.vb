@@ -17,13 +17,14 @@ Partial Public Class frmMain
         bXYXY = "X"
         Dim dbWert As Double = CDbl(txtInput.Text)  'keine Zahl -> Fehler, bevor gezählt wird
 
-        ' The count is raised before the limit check, so the 200th input is refused and data
-        ' occupies columns 1 to 199 of the 201 columns.
+        ' The count is raised before the limit check, so the 200th input is refused, its count is
+        ' taken back, and data occupies columns 1 to 199 of the 201 columns.
         DatenanzahlX += 1
 
         If DatenanzahlX = 200 Then
             MsgBox("Die Maximale Anzahl von 200 Datensätzen für X wurde erreicht." & vbCrLf & _
                    "Dieser Datensatz kann nicht mehr gespeichert werden.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Statistik für X")
+            DatenanzahlX -= 1
             Exit Sub
         End If
 
@@ -260,6 +261,7 @@ Fehler:
         If DatenanzahlY = 200 Then  'Liste voll -> Abbruch
             MsgBox("Die Maximale Anzahl von 200 Datensätzen für Y wurde erreicht." & vbCrLf & _
                    "Dieser Datensatz kann nicht mehr gespeichert werden.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Statistik für Y")
+            DatenanzahlY -= 1
             Exit Sub
         End If
 

@@ -375,6 +375,23 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
+    Sub ZweihundertsterWertWirdNichtGezaehlt()
+        Dim f = Hauptfenster()
+        PaareLoeschen(f)
+        f.btCX.PerformClick() : f.btCY.PerformClick()
+        Using m As New Meldungen
+            For Each t In {(f.btInX, "1", f.btNX, f.btCX), (f.btInY, "1", f.btNY, f.btCY), (f.btInXY, "1 # 2", f.btNX, f.btCXY)}
+                For i = 1 To 201
+                    f.txtInput.Text = t.Item2 : t.Item1.PerformClick()
+                Next
+                Assert.Equal("199", Tasten(f, t.Item3))
+                t.Item4.PerformClick()
+            Next
+            Assert.Equal(6, m.Texte.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Sub AbgelehnterWertZaehltNicht()
         Dim f = Hauptfenster()
         PaareLoeschen(f)
