@@ -129,10 +129,9 @@ TeilDichte:
             Dim swriter As New StreamWriter(PfadDichte)
             swriter.WriteLine("Stoff|Dichte in g/cm³")
             swriter.Close()
-            Call Meldung("dichte.txt")
-            ' Rerun this section. The file now exists, so it is read and gives an empty combobox
-            ' and an empty index label.
-            GoTo TeilDichte
+            ' Rerun this section once the file exists, so it is read and gives an empty combobox and
+            ' an empty index label. If it could not be created, loading goes on with the next file.
+            If My.Computer.FileSystem.FileExists(Datei) Then Call Meldung("dichte.txt") : GoTo TeilDichte
 
         End If
 
@@ -219,8 +218,7 @@ TeilFest:
                          "spez. Wärmekapazität in kJ/(kg * K)|spez. Schmelzwärme in kJ/kg|" & _
                          "spez. Verdampfungswärme In kJ/kg bei 1013 hPa")
             swriter.Close()
-            Call Meldung("fest.txt")
-            GoTo TeilFest
+            If My.Computer.FileSystem.FileExists(Datei) Then Call Meldung("fest.txt") : GoTo TeilFest
 
         End If
 
@@ -292,8 +290,7 @@ TeilHW:
             Dim swriter As New StreamWriter(PfadHeizwert)
             swriter.WriteLine("Brennstoff|Heizwert In MJ/kg|Heizwert In MJ/l|Heizwert In kJ/l")
             swriter.Close()
-            Call Meldung("heizwert.txt")
-            GoTo TeilHW
+            If My.Computer.FileSystem.FileExists(Datei) Then Call Meldung("heizwert.txt") : GoTo TeilHW
 
         End If
 
@@ -364,8 +361,7 @@ TeilSpezElektrWiderstand:
             Dim swriter As New StreamWriter(PfadSpezelektrwiderstand)
             swriter.WriteLine("Stoff|spez.elektr.Widerstand bei 20°C in Ohm*mm²/m")
             swriter.Close()
-            Call Meldung("spezelektrwiderstand.txt")
-            GoTo TeilSpezElektrWiderstand
+            If My.Computer.FileSystem.FileExists(Datei) Then Call Meldung("spezelektrwiderstand.txt") : GoTo TeilSpezElektrWiderstand
 
         End If
 
@@ -433,8 +429,7 @@ TeilSchall:
             Dim swriter As New StreamWriter(PfadSchallgeschwindigkeit)
             swriter.WriteLine("Stoff|Schallgeschwindigkeit in m/s")
             swriter.Close()
-            Call Meldung("schallgeschwindigkeit.txt")
-            GoTo TeilSchall
+            If My.Computer.FileSystem.FileExists(Datei) Then Call Meldung("schallgeschwindigkeit.txt") : GoTo TeilSchall
         End If
 
     End Sub

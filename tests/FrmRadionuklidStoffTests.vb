@@ -71,6 +71,15 @@ Public Class FrmRadionuklidStoffTests
         NeuAendernLoeschen(f.cbBrennstoff, f.txtHWMJkg, f.btHWNeu, f.btHWSpeichern, f.btCHW, "heizwert.txt")
         NeuAendernLoeschen(f.cbSEW, f.txtSW, f.btSEWNeu, f.btSEWSpeichern, f.btCSEW, "spezelektrwiderstand.txt")
         NeuAendernLoeschen(f.cbSchallstoff, f.txtSchall, f.btNeuSchall, f.btSpeichernSchall, f.btCSchall, "schallgeschwindigkeit.txt")
+        ' Eine Datei, die sich nicht anlegen lässt, meldet nichts und hält das Laden nicht an
+        ' (die Uhr beendet sonst die Schleife nach drei Meldungen).
+        Dim g As New frmStoffEigenschaften With {.PfadDichte = Path.Combine(Ordner, "fehlt", "dichte.txt")}
+        Using m As New Meldungen, u As New Timer With {.Interval = 50, .Enabled = True}
+            AddHandler u.Tick, Sub() If m.Texte.Count > 2 Then g.PfadDichte = Path.Combine(Ordner, "dichte.txt")
+            Zeige(g)
+            Assert.Empty(m.Texte)
+        End Using
+        g.Close()
     End Sub
 
     <Fact>
