@@ -158,7 +158,7 @@ Partial Public Class frmParameter
                     ' This maps the x range IX1..IX2 onto 0..430 pixels. For example, with IX1 =
                     ' -10 and IX2 = 10, a = 0 gives 215.
                     X1 = 0 + (a - CDbl(txtIX1.Text)) / (CDbl(txtIX2.Text) - CDbl(txtIX1.Text)) * 430
-                    X2 = 0 + ((b + ((CDbl(txtIX2.Text) - CDbl(txtIX1.Text)) / Intervall)) - CDbl(txtIX1.Text)) / (CDbl(txtIX2.Text) - CDbl(txtIX1.Text)) * 430
+                    X2 = 0 + (b - CDbl(txtIX1.Text)) / (CDbl(txtIX2.Text) - CDbl(txtIX1.Text)) * 430
                     Y1 = Y0 - c * 430 / (CDbl(txtIY2.Text) - CDbl(txtIY1.Text))
                     Y2 = Y0 - d * 430 / (CDbl(txtIY2.Text) - CDbl(txtIY1.Text))
                     ' A segment is drawn only when its start point lies inside the 430-pixel

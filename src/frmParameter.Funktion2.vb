@@ -219,7 +219,7 @@ Partial Public Class frmParameter
                     atr1 = 0 + (fkt1x - CDbl(txtIX1.Text)) / (CDbl(txtIX2.Text) - CDbl(txtIX1.Text)) * 430
                     ' Example of the x mapping: with IX1 = -5 and IX2 = 5, a value of 0 gives 0 +
                     ' 5/10 * 430 = 215.
-                    atr2 = 0 + (fkt1y + (CDbl(txtIX2.Text) - CDbl(txtIX1.Text)) / intervall - CDbl(txtIX1.Text)) / (CDbl(txtIX2.Text) - CDbl(txtIX1.Text)) * 430
+                    atr2 = 0 + (fkt1y - CDbl(txtIX1.Text)) / (CDbl(txtIX2.Text) - CDbl(txtIX1.Text)) * 430
                     yp1 = Y0 - (fkt2x * (430) / (CDbl(txtIY2.Text) - CDbl(txtIY1.Text)))
                     yp2 = Y0 - (fkt2y * (430) / (CDbl(txtIY2.Text) - CDbl(txtIY1.Text)))
                     ' Only the start point's y is checked against the range; the end point may

@@ -178,7 +178,7 @@ Partial Public Class frmParameter
                     ' Maps the value from the txtIX1 to txtIX2 range onto 430 pixels. With -10 to
                     ' 10 and Y3 = 0, zx = 215.
                     zx = 0 + ((Y3 - CDbl(txtIX1.Text)) / (CDbl(txtIX2.Text) - CDbl(txtIX1.Text))) * 430
-                    zxw = 0 + (((Y3w + (((CDbl(txtIX2.Text)) - CDbl(txtIX1.Text)) / anz3)) - CDbl(txtIX1.Text)) / (CDbl(txtIX2.Text) - CDbl(txtIX1.Text))) * 430
+                    zxw = 0 + ((Y3w - CDbl(txtIX1.Text)) / (CDbl(txtIX2.Text) - CDbl(txtIX1.Text))) * 430
                     zy = Y0 - ((X3 * 430) / (CDbl(txtIY2.Text) - CDbl(txtIY1.Text)))
                     zyw = Y0 - ((X3w * 430) / (CDbl(txtIY2.Text) - CDbl(txtIY1.Text)))
                     ' Only the start point of the segment is checked against the height of 0 to

@@ -222,7 +222,7 @@ Partial Public Class frmParameter
                         'Koordinaten der zwei Punkte berechnen:
                         '-------------------------------------------------------------------------------------------
                         XWertTA = ((Xa - CDbl(txtIX1.Text)) / (CDbl(txtIX2.Text) - CDbl(txtIX1.Text))) * 430  'X-Koordinaten der zwei Punkte
-                        XWertTA2 = ((Xa2 + (CDbl(txtIX2.Text) - CDbl(txtIX1.Text)) / u - CDbl(txtIX1.Text)) / (CDbl(txtIX2.Text) - CDbl(txtIX1.Text))) * 430
+                        XWertTA2 = ((Xa2 - CDbl(txtIX1.Text)) / (CDbl(txtIX2.Text) - CDbl(txtIX1.Text))) * 430
                         ' The Y scale is 430 pixels over the Y range. Example: IY1 = -10, IY2 = 10
                         ' gives 21.5 pixels per unit.
                         YWertTA = Y0 - (Ya * 430 / (CDbl(txtIY2.Text) - CDbl(txtIY1.Text))) 'Y-Koordinaten der zwei Punkte

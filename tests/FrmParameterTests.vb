@@ -98,6 +98,8 @@ Public Class FrmParameterTests
             For Each farbe In {f.lblF1p, f.lblF2p, f.lblF3p, f.lblF4p}
                 Dim kurve = Punkte(b, farbe.BackColor)
                 Assert.True(kurve.Count > 50, farbe.Name)
+                ' Jede Strecke endet am nächsten Kurvenpunkt: der Kreis reicht rechts so weit wie links.
+                Assert.InRange(kurve.Max(Function(p) p.X) + kurve.Min(Function(p) p.X) - 430, -1, 1)
             Next
             ' Die y-Achse steht auch bei Werten ab 0 bei x = 0.
             Assert.True(Gleich(b.GetPixel(215, 20), f.lblFHA.BackColor))
