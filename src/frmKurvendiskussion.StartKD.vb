@@ -214,7 +214,7 @@ Partial Public Class frmKurvendiskussion
                     txtPW1X.Text = Format(dE1X, "0.0000")
                     txtPW1Y.Text = Format(dA * dE1X ^ 4 + dB * dE1X ^ 3 + dC * dE1X ^ 2 + dD * dE1X + dF, "0.0000")
                 End If
-                If strPo1 = "" Then
+                If strPo2 = "" Then
                     txtPW2X.Text = ""
                     txtPW2Y.Text = ""
                 Else
