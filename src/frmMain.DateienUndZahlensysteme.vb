@@ -13,16 +13,17 @@ Partial Public Class frmMain
         Dim strZeile As String
 
         strZeile = ""
-        ' The previous X series is discarded before the dialog opens, so a cancelled or failed
-        ' load leaves arrX empty or only partly filled. Row index runs 0 to 200, so a file of more
-        ' than 201 lines raises an error and goes to Fehlermeldung.
-        Erase arrX
-        ReDim arrX(7, 200)
         OpenFileDialog1.FileName = "X.txt"
         OpenFileDialog1.DefaultExt = ".txt"
         OpenFileDialog1.InitialDirectory = strPfad
 
-        OpenFileDialog1.ShowDialog()
+        ' A cancelled dialog loads nothing and keeps the series.
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        ' The previous X series is discarded once a file is chosen, so a failed load leaves arrX
+        ' empty or only partly filled. Row index runs 0 to 200, so a file of more than 201 lines
+        ' raises an error and goes to Fehlermeldung.
+        Erase arrX
+        ReDim arrX(7, 200)
 
         DateinameX = OpenFileDialog1.FileName
 
@@ -93,13 +94,13 @@ Fehlermeldung:
         strZeile = ""
         ' Same layout and limits as the X loader: eight fields per line, at most 201 lines, totals
         ' taken from the last line.
-        Erase arrY
-        ReDim arrY(7, 200)
         OpenFileDialog1.FileName = "Y.txt"
         OpenFileDialog1.DefaultExt = ".txt"
         OpenFileDialog1.InitialDirectory = strPfad
 
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Erase arrY
+        ReDim arrY(7, 200)
 
         DateinameY = OpenFileDialog1.FileName
 
@@ -161,15 +162,15 @@ Fehlermeldung:
         Dim strZeile As String
 
         strZeile = ""
-        Erase arrXY
-        ' An XY line has twenty fields separated by nineteen semicolons, and at most 201 lines
-        ' fit.
-        ReDim arrXY(19, 200)
         OpenFileDialog1.FileName = "XY.txt"
         OpenFileDialog1.DefaultExt = ".txt"
         OpenFileDialog1.InitialDirectory = strPfad
 
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Erase arrXY
+        ' An XY line has twenty fields separated by nineteen semicolons, and at most 201 lines
+        ' fit.
+        ReDim arrXY(19, 200)
 
         DateinameXY = OpenFileDialog1.FileName
 

@@ -360,13 +360,15 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
-    Sub AbgebrochenerSpeicherdialogUeberschreibtNichts()
+    Sub AbgebrochenerDateidialogSchreibtUndLiestNichts()
         Dim f = Hauptfenster()
-        For Each d In {(f.cbXin, "X.txt"), (f.cbYin, "Y.txt"), (f.cbXYin, "XY.txt")}
+        For Each d In {(f.cbXin, "X.txt", f.menXtxtLaden), (f.cbYin, "Y.txt", f.menYtxtLaden), (f.cbXYin, "XY.txt", f.menXYtxtLaden)}
             Dim datei = IO.Path.GetFullPath(d.Item2)
             IO.File.WriteAllText(datei, "alt")
-            Using New Dateidialoge(Abbrechen:=True)
+            Using m As New Meldungen, dialoge As New Dateidialoge(Abbrechen:=True)
                 d.Item1.Checked = True
+                d.Item3.PerformClick()
+                Assert.Empty(m.Texte)   'kein Ladefehler aus der Datei des Standardnamens
             End Using
             Assert.False(d.Item1.Checked)
             Assert.Equal("alt", IO.File.ReadAllText(datei))
