@@ -491,6 +491,9 @@ lblError:
   Private Sub btDeg2GMS_Click(sender As Object, e As EventArgs) Handles btDeg2GMS.Click
     On Error GoTo lblError
     Dim Zahl As Double = txtInput.Text
+    ' A negative angle is converted as its amount and gets the sign in front: -12.5 gives "-12,3000".
+    Dim Vorzeichen As String = IIf(Zahl < 0, "-", "")
+    Zahl = Math.Abs(Zahl)
     Dim Grad As Integer
     Grad = Int(Zahl)
     Zahl = Zahl - Grad
@@ -505,7 +508,7 @@ lblError:
     Dim Sekunde As String
     Sekunde = Zahl
     If Len(Sekunde) = 1 Then Sekunde = "0" & Sekunde
-    txtInput.Text = Grad & "," & Minute & Sekunde
+    txtInput.Text = Vorzeichen & Grad & "," & Minute & Sekunde
     bolGleich = True
     flgKomma = 0
     ' The mode label becomes "°ms". It is not "rad", so the trig buttons treat later input as
@@ -530,6 +533,8 @@ lblError:
     Dim Grad As Double = CDbl(Mid(String1, 1, AnzahlZeichen - 5))
     Dim Minute As Double = CDbl(Mid(String1, Position1 + 1, 2)) / 60
     Dim Sekunde As Double = CDbl(Mid(String1, Position1 + 3, 2)) / 3600
+    ' Minutes and seconds carry the sign of the degrees: "-12,3000" gives -12.5.
+    If Mid(String1, 1, 1) = "-" Then Minute = -Minute : Sekunde = -Sekunde
     txtInput.Text = Grad + Minute + Sekunde
     bolGleich = True
     flgKomma = 0

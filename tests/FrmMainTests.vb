@@ -127,6 +127,10 @@ Public Class FrmMainTests
         Assert.Equal("12,3045", f.txtInput.Text)
         Assert.Equal(12.5125, Mit(f, f.txtInput.Text, f.btGMS2Deg), 10)
         Assert.Equal("deg", f.txtRadDeg.Text)
+        ' Ein negativer Winkel: Grad, Minuten und Sekunden seines Betrags mit dem Vorzeichen davor.
+        f.txtInput.Text = "-12,5" : f.btDeg2GMS.PerformClick()
+        Assert.Equal("-12,3000", f.txtInput.Text)
+        Assert.Equal(-12.5, Mit(f, f.txtInput.Text, f.btGMS2Deg), 10)
     End Sub
 
     <Fact>
