@@ -104,7 +104,7 @@ Partial Public Class frmPeriodensystem
             StreamWriterDatei.WriteLine("60|Nd|144,24|III|0,185|0,108|(+3)|60|2|8|18|22|8|2||1024|3030|7,003||Neodym|Neodymium|1895|v. Welsbach|Österreich|fest|silbrigweiß, gelblicher Farbton|22 ppm")
             StreamWriterDatei.WriteLine("61|Pm|146,9|III|0,185|0,106|(+3)|61|2|8|18|23|8|2||1080|3000|7,2||Promethium|Promethium|1945|Marinsky/Glendenin|USA|fest|metallisch|1,5E−15 ppm")
             StreamWriterDatei.WriteLine("62|Sm|150,36|III|0,185|0,104|(+3)|62|2|8|18|24|8|2||1072|1900|7,536||Samarium|Samarium|1879|Lecoq de Boisbaudran|Frankreich|fest| " & vbTab & "silbrig weiß|6 ppm")
-            StreamWriterDatei.WriteLine("63|Eu|151,96|III|0,185|0,112|(+2)|63|2|8|18|25|8|2||826|440|5,245||Europium|Europium|1901|Demacay|Frankreich|fest|silbrig weiß|0,099 ppm")
+            StreamWriterDatei.WriteLine("63|Eu|151,96|III|0,185|0,112|(+2)|63|2|8|18|25|8|2||826|1440|5,245||Europium|Europium|1901|Demacay|Frankreich|fest|silbrig weiß|0,099 ppm")
             StreamWriterDatei.WriteLine("64|Gd|157,25|III|0,188|||64|2|8|18|25|9|2||1312|3000|7,886||Gadolinium|Gadolinium|1880|de Marignac|Schweiz|fest|silbrig weiß|5,9 ppm")
             StreamWriterDatei.WriteLine("65|Tb|158,92|III|0,177|0,100|(+3)|65|2|8|18|27|8|2||1356|3123|8,253||Terbium|Terbium|1843|Mosander|Schweden|fest|silbrig weiß|0,85 ppm")
             StreamWriterDatei.WriteLine("66|Dy|162,5|III|0,175|0,099|(+3)|66|2|8|18|28|8|2||1407|2600|8,559||Dysprosium|Dysprosium|1886|Lecoq de Boisbaudran|Frankreich|fest|silbrig weiß|4,3 ppm")
@@ -134,7 +134,7 @@ Partial Public Class frmPeriodensystem
             ' removing them first.
             StreamWriterDatei.WriteLine("86|Rn|(222)|0||||86|2|8|18|32|18|8||-71|-61,8|9,73 g/l||Radon|Radon|1900|Dorn|Deutschland|gasförmig|farblos|6,1E−11 ppm")
             StreamWriterDatei.WriteLine("87|Fr|223,02|I|||(+1)|87|2|8|18|32|18|8|1|27|677|k.a.||Francium|Francium|1939|Perey|Frankreich|fest|unbekannt|1,3E−18 ppm")
-            StreamWriterDatei.WriteLine("88|Ra|223,02|I||0,176|(+1)|88|2|8|18|32|18|8|2|20|700|5,5.||Radium|Radium|1898|Marie u. Pierre Curie|Frankreich|fest|silbrig-weiß-metallisch|9,5E−11 ppm")
+            StreamWriterDatei.WriteLine("88|Ra|226,03|II||0,176|(+2)|88|2|8|18|32|18|8|2|20|700|5,5.||Radium|Radium|1898|Marie u. Pierre Curie|Frankreich|fest|silbrig-weiß-metallisch|9,5E−11 ppm")
             StreamWriterDatei.WriteLine("89|Ac|227,0|III|0,195|0,118|(+3)|89|2|8|18|32|18|9|2|1050|3300|10,07||Actinium|Actinium|1899|Debierne|Frankreich|fest|silbrig|6E−14 ppm")
             StreamWriterDatei.WriteLine("90|Th|232,04|IV|0,180|0,114|(+3)|90|2|8|18|32|18|10|2|1755|4788|11,72||Thorium|Thorium|1798|Cavendish|England|fest|silbrig weiß|11 ppm")
             StreamWriterDatei.WriteLine("91|Pa|231,04|V|0,180|0,12|(+3)|91|2|8|18|32|20|9|2|1568||15,37||Protactinium|Protactinium|1917|Doddy/Cranston/Hahn|England/Deutschland|fest|hell, silbrig, metallisch glänzend|9E−8 ppm")

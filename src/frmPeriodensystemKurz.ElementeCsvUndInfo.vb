@@ -222,7 +222,7 @@ Partial Public Class frmPeriodensystemKurz
                 "62|Sm|150,36|III|0,185|0,104|(+3)|62|2|8|18|24|8|2||1072|1900|7,536||Samarium|Samarium|1879|Lecoq de Boisbaudran|Frankreich|fest| " & vbTab & "silbrig weiß|6 ppm")
 
             Schreiber.WriteLine(
-                "63|Eu|151,96|III|0,185|0,112|(+2)|63|2|8|18|25|8|2||826|440|5,245||Europium|Europium|1901|Demacay|Frankreich|fest|silbrig weiß|0,099 ppm")
+                "63|Eu|151,96|III|0,185|0,112|(+2)|63|2|8|18|25|8|2||826|1440|5,245||Europium|Europium|1901|Demacay|Frankreich|fest|silbrig weiß|0,099 ppm")
 
             Schreiber.WriteLine(
                 "64|Gd|157,25|III|0,188|||64|2|8|18|25|9|2||1312|3000|7,886||Gadolinium|Gadolinium|1880|de Marignac|Schweiz|fest|silbrig weiß|5,9 ppm")
@@ -303,7 +303,7 @@ Partial Public Class frmPeriodensystemKurz
                 "87|Fr|223,02|I|||(+1)|87|2|8|18|32|18|8|1|27|677|k.a.||Francium|Francium|1939|Perey|Frankreich|fest|unbekannt|1,3E−18 ppm")
 
             Schreiber.WriteLine(
-                "88|Ra|223,02|I||0,176|(+1)|88|2|8|18|32|18|8|2|20|700|5,5.||Radium|Radium|1898|Marie u. Pierre Curie|Frankreich|fest|silbrig-weiß-metallisch|9,5E−11 ppm")
+                "88|Ra|226,03|II||0,176|(+2)|88|2|8|18|32|18|8|2|20|700|5,5.||Radium|Radium|1898|Marie u. Pierre Curie|Frankreich|fest|silbrig-weiß-metallisch|9,5E−11 ppm")
 
             Schreiber.WriteLine(
                 "89|Ac|227,0|III|0,195|0,118|(+3)|89|2|8|18|32|18|9|2|1050|3300|10,07||Actinium|Actinium|1899|Debierne|Frankreich|fest|silbrig|6E−14 ppm")

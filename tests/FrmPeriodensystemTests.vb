@@ -25,8 +25,15 @@ Public Class FrmPeriodensystemTests
         ' Die vom Langperiodensystem geschriebene Rf-Zeile hat ihre Felder an der richtigen Stelle.
         Assert.Equal("Rutherfordium", modMain.arrEl(104, 19))
         Assert.Equal("Flerow/Ghiorso", modMain.arrEl(104, 22))
-        ' Die Elektronen der Schalen ergeben in jeder Zeile die Ordnungszahl.
-        Dim schalen = Sub() Assert.All(Enumerable.Range(1, 118), Sub(z) Assert.Equal(z, Enumerable.Range(8, 7).Sum(Function(j) Val(modMain.arrEl(z, j)))))
+        Dim schalen = Sub()
+                          ' Die Elektronen der Schalen ergeben in jeder Zeile die Ordnungszahl.
+                          Assert.All(Enumerable.Range(1, 118), Sub(z) Assert.Equal(z, Enumerable.Range(8, 7).Sum(Function(j) Val(modMain.arrEl(z, j)))))
+                          ' Wo beide Temperaturen stehen, liegt der Siedepunkt über dem Schmelzpunkt (Europium).
+                          Assert.All(Enumerable.Range(1, 118).Where(Function(z) IsNumeric(modMain.arrEl(z, 15)) And IsNumeric(modMain.arrEl(z, 16))),
+                                     Sub(z) Assert.True(CDbl(modMain.arrEl(z, 16)) > CDbl(modMain.arrEl(z, 15)), modMain.arrEl(z, 1)))
+                          ' Radium hat seine eigene Masse und ist zweiwertig.
+                          Assert.Equal({"226,03", "II", "(+2)"}, {modMain.arrEl(88, 2), modMain.arrEl(88, 3), modMain.arrEl(88, 6)})
+                      End Sub
         schalen()
         File.Delete(Csv)
         Fenster.frmPeriodensystemKurz.Close()
