@@ -112,6 +112,8 @@ Partial Public Class frmParameter
             End If
 
             For i = t To u1 Step u1 / Intervall
+                ' Zero turns give a step of 0, with which the loop would never end: nothing is drawn.
+                If u1 = 0 Then Exit For
                 f1x_tString = Replace(f1x_String, "(T)", "(" & i & ")")
                 f1y_tString = Replace(f1y_String, "(T)", "(" & i & ")")
                 ' The number i is formatted with the current culture and may contain a comma, but

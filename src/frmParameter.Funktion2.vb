@@ -150,6 +150,8 @@ Partial Public Class frmParameter
                 anfang = z1 * (-1)
             End If
             For t = anfang To z1 Step z1 / intervall
+                ' Zero turns give a step of 0, with which the loop would never end: nothing is drawn.
+                If z1 = 0 Then Exit For
 
                 ' The current culture may format t with a decimal comma, for example "(0,5)". The
                 ' next two replacements turn it into "(0.5)" so VBScript reads it as one number.

@@ -123,6 +123,8 @@ Partial Public Class frmParameter
                 von = bis * (-1)
             End If
             For aktuell = von To bis Step bis / anz3
+                ' Zero turns give a step of 0, with which the loop would never end: nothing is drawn.
+                If bis = 0 Then Exit For
                 Dim ersatz3, ersatz31 As String
                 ' The number is formatted with the current culture and may contain a decimal
                 ' comma, hence the replacement below.

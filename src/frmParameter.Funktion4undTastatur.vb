@@ -172,6 +172,8 @@ Partial Public Class frmParameter
             ' Example: u = 100 gives 100 segments from 0 to 2*pi when checked, or 200 segments
             ' from -pi to pi when not.
             For y = t To n Step n / u
+                ' Zero turns give a step of 0, with which the loop would never end: nothing is drawn.
+                If n = 0 Then Exit For
 
                 ' Turning y into text uses the current culture and can produce a decimal comma,
                 ' which the next two lines turn into a point for VBScript.

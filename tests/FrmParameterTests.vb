@@ -104,6 +104,18 @@ Public Class FrmParameterTests
             ' Die y-Achse steht auch bei Werten ab 0 bei x = 0.
             Assert.True(Gleich(b.GetPixel(215, 20), f.lblFHA.BackColor))
             Assert.Empty(m.Texte)
+
+            ' Null Umdrehungen (Schrittweite 0) zeichnen nichts und kehren zurück. Die Schleife lässt sich
+            ' unter On Error Resume Next nicht abbrechen: endet sie nicht, beendet ein Wächter den Testlauf.
+            For Each z In {f.txtZ1p, f.txtZ2p, f.txtZ3p, f.txtZ4p} : z.Text = "0" : Next
+            For Each c In {f.cbF1, f.cbf2, f.cbF3, f.cbF4} : c.Checked = False : Next
+            f.btCFkt.PerformClick()
+            Dim fertig As New Threading.ManualResetEvent(False)
+            Call New Threading.Thread(Sub() If Not fertig.WaitOne(20000) Then Console.Error.WriteLine("frmParameter: Zeichnen mit 0 Umdrehungen endet nicht") : Environment.Exit(1)).Start()
+            f.btAlleZ.PerformClick()
+            fertig.Set()
+            Assert.Empty(Punkte(Bild(f), f.lblF4p.BackColor))
+            For Each z In {f.txtZ1p, f.txtZ2p, f.txtZ3p, f.txtZ4p} : z.Text = "1" : Next
         End Using
         For Each c In {f.btCF1, f.btCF2, f.btCF3, f.btCF4, f.btCF5, f.btCF6, f.btCF7, f.btCF8}
             c.PerformClick()
