@@ -52,6 +52,12 @@ Public Class FrmRadionuklidStoffTests
         Dim zeilen = File.ReadAllLines(Path.Combine(Ordner, datei))
         Assert.Equal(2, zeilen.Length)
         Assert.StartsWith("Zinn|7,3", zeilen(1))
+        ' Ein Name, der nicht angelegt ist, wird nicht gespeichert, und eine Meldung sagt es.
+        Using m As New Meldungen
+            cb.Text = "Eisen" : txt.Text = "7,9" : btSpeichern.PerformClick()
+            Assert.Single(m.Texte)
+        End Using
+        Assert.Equal(zeilen, File.ReadAllLines(Path.Combine(Ordner, datei)))
     End Sub
 
     <Fact>
